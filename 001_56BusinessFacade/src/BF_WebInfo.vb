@@ -1,0 +1,4 @@
+Imports _tortaRel
+
+Public Class BF_WebInfo
+End Class

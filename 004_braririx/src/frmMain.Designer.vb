@@ -1,0 +1,67 @@
+Partial Class frmMain
+    Inherits _lanteFen.FormCss
+
+    Friend WithEvents MenuItem4 As System.Windows.Forms.MenuItem
+    Friend WithEvents list_leftbtn As System.Windows.Forms.ImageList
+    Friend WithEvents b_collection As _lanteFen.MyManuLabel
+    Friend WithEvents b_reg As System.Windows.Forms.LinkLabel
+    Friend WithEvents b_login As System.Windows.Forms.LinkLabel
+    Friend WithEvents MenuItem6 As System.Windows.Forms.MenuItem
+    Friend WithEvents b_addYun As _lanteFen.MyManuLabel
+    Friend WithEvents m_system As System.Windows.Forms.MenuItem
+    Friend WithEvents m_sysUpdate As System.Windows.Forms.MenuItem
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents Grid As DevExpress.XtraGrid.GridControl
+    Friend WithEvents img_icon As System.Windows.Forms.ImageList
+    Friend WithEvents img_6 As System.Windows.Forms.Label
+    Friend WithEvents img_l_icon As System.Windows.Forms.ImageList
+    Friend WithEvents img_3 As System.Windows.Forms.Label
+    Friend WithEvents img_1 As System.Windows.Forms.Label
+    Friend WithEvents img_2 As System.Windows.Forms.Label
+    Friend WithEvents img_7 As System.Windows.Forms.Label
+    Friend WithEvents img_4 As System.Windows.Forms.Label
+    Friend WithEvents img_5 As System.Windows.Forms.Label
+    Friend WithEvents PageYuninfo1 As _lanteFen.PageYuninfo
+    Friend WithEvents m_checkupdate As System.Windows.Forms.MenuItem
+    Friend WithEvents t_webinfo As System.Windows.Forms.Timer
+    Friend WithEvents t_ReadWebInfo As System.Windows.Forms.Timer
+    Friend WithEvents b_track As _lanteFen.MyManuLabel
+    Friend WithEvents p_l As System.Windows.Forms.Panel
+    Friend WithEvents l_typetitle As System.Windows.Forms.Label
+    Friend WithEvents b_manager As _lanteFen.MyManuLabel
+    Friend WithEvents x_tabpage1 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents x_tabpage2 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents tab_main As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents b_aboutYun As System.Windows.Forms.Label
+    Friend WithEvents x_tabpage3 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents img_trackmenu As System.Windows.Forms.ImageList
+    Friend WithEvents img_9 As System.Windows.Forms.Label
+    Friend WithEvents img_usetrack As System.Windows.Forms.ImageList
+    Friend WithEvents p_loginTitle As System.Windows.Forms.Panel
+    Friend WithEvents p_CsOnline As System.Windows.Forms.Panel
+    Friend WithEvents b_displayCs As System.Windows.Forms.Label
+    Friend WithEvents lnk_qq1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents lnk_qq2 As System.Windows.Forms.LinkLabel
+    Friend WithEvents lnk_qq3 As System.Windows.Forms.LinkLabel
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents GridColumn9 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn10 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn11 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn12 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn13 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn14 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn15 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn16 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn17 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn18 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn22 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn24 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn30 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemImageComboBox3 As DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox
+    Friend WithEvents RepositoryItemComboBox2 As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Friend WithEvents RepositoryItemImageComboBox4 As DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox
+    Friend WithEvents AdvGrid As DevExpress.XtraGrid.GridControl
+    Friend WithEvents AdvView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GridColumn34 As DevExpress.XtraGrid.Columns.GridColumn
+
+End Class

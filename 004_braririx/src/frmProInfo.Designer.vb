@@ -1,0 +1,62 @@
+Partial Public Class frmProInfo
+	Inherits _lanteFen.FormCss
+
+    Friend WithEvents p_img As System.Windows.Forms.PictureBox
+    Friend WithEvents b_buy As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents b_try As System.Windows.Forms.Label
+    Friend WithEvents b_down As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents b_pre As System.Windows.Forms.Label
+    Friend WithEvents b_next As System.Windows.Forms.Label
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents t_version As System.Windows.Forms.Label
+    Friend WithEvents l_softsize As System.Windows.Forms.Label
+    Friend WithEvents l_img As System.Windows.Forms.Label
+    Friend WithEvents l_version1 As System.Windows.Forms.Label
+    Friend WithEvents l_version2 As System.Windows.Forms.Label
+    Friend WithEvents l_proName As System.Windows.Forms.Label
+    Friend WithEvents l_appGroup2 As System.Windows.Forms.Label
+    Friend WithEvents l_appGroup1 As System.Windows.Forms.Label
+    Friend WithEvents l_bbs2 As System.Windows.Forms.Label
+    Friend WithEvents l_bbs1 As System.Windows.Forms.Label
+    Friend WithEvents b_close As System.Windows.Forms.Label
+    Friend WithEvents l_line0 As System.Windows.Forms.Label
+    Friend WithEvents t_content As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents b_comment As System.Windows.Forms.Label
+    Friend WithEvents tb_1 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents tb_2 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents tb_3 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents tb_4 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents tb_5 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents tb_6 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents p_bbs1 As _lanteFen.MyPanel
+    Friend WithEvents l_pagebar1 As _lanteFen.PageBarCmt
+    Friend WithEvents p_bbs0 As _lanteFen.MyPanel
+    Friend WithEvents tb_bbs As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents p_bbs2 As _lanteFen.MyPanel
+    Friend WithEvents p_bbs3 As _lanteFen.MyPanel
+    Friend WithEvents p_bbs4 As _lanteFen.MyPanel
+    Friend WithEvents p_bbs5 As _lanteFen.MyPanel
+    Friend WithEvents p_bbs6 As _lanteFen.MyPanel
+    Friend WithEvents l_pagebar2 As _lanteFen.PageBarCmt
+    Friend WithEvents l_pagebar3 As _lanteFen.PageBarCmt
+    Friend WithEvents l_pagebar4 As _lanteFen.PageBarCmt
+    Friend WithEvents l_pagebar5 As _lanteFen.PageBarCmt
+    Friend WithEvents l_pagebar6 As _lanteFen.PageBarCmt
+    Friend WithEvents rg_type As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents l_price As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents l_desc As System.Windows.Forms.Label
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents imgl_state As System.Windows.Forms.ImageList
+
+End Class

@@ -1,0 +1,71 @@
+Partial Public Class frmUpdateLoading
+    Inherits _lanteFen.FormCss
+    Public fileName As String
+    Private len As Integer = 0
+    Public requestFileName As String
+    Dim num As Short
+
+    Public Sub New()
+        MyBase.New()
+
+        'This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+        'Add any initialization after the InitializeComponent() call
+
+    End Sub
+
+    Private t1 As Threading.Thread
+    Private Sub frmUpdateLoading_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Try
+            T1 = New Threading.Thread(AddressOf Down)
+            t1.Start()
+            Dim myRequest As System.Net.HttpWebRequest = System.Net.WebRequest.Create(requestFileName)
+            Dim myReponse As System.Net.HttpWebResponse = myRequest.GetResponse
+            len = myReponse.ContentLength
+            myReponse.Close()
+            Me.Timer1.Start()
+        Catch ex As Exception
+            Me.Timer1.Stop()
+            MsgBox("自动更新失败, 请至官网手动下载最新版本或拨打服务热线400-000-0000！", MsgBoxStyle.Information, "56云提示")
+            Me.Close()
+        End Try
+    End Sub
+    Public Sub Down()
+        Try
+            Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
+            Dim wc As System.Net.WebClient = New System.Net.WebClient
+            wc.DownloadFile(requestFileName, fileName)
+            System.Diagnostics.Process.Start(fileName)
+            Me.Cursor = System.Windows.Forms.Cursors.Default
+            Me.DialogResult = DialogResult.Yes
+        Catch ex As Exception
+            Me.Timer1.Stop()
+            Me.Cursor = System.Windows.Forms.Cursors.Default
+            Me.Close()
+        End Try
+
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        Try
+            Dim fl As New System.IO.FileInfo(fileName)
+            num = fl.Length / len * 100
+            p_Loading.Size = New System.Drawing.Size(4 * num, 20)
+            Me.p_Loading.Update()
+            l_Num.Text = "已完成 " & num & "%"
+            Me.l_Num.Update()
+        Catch ex As Exception
+            Me.Close()
+        End Try
+    End Sub
+
+    Private Sub frmUpdateLoading_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+        T1.Abort()
+    End Sub
+
+    Private Sub b_exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_exit.Click
+        Me.Close()
+        Me.Dispose()
+    End Sub
+End Class
