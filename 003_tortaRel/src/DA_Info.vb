@@ -168,7 +168,7 @@ Public Class DA_Info
         SaveReYunInfo = return_value
     End Function
     Public Function SaveWebInfoLog(ByVal webname As String, ByVal infono As String, ByVal TypeName As String, ByVal mob As String)
-        Dim db As New DBOP.DBOP56135
+        Dim db As New DBOP56135
         webname = "手机尾号" & webname & "用户"
         Dim strSql As String
         strSql = "insert into WebInfoLog (Type,Company,memberno,orderno,content,nick,pid,inptname) values ('41','" & _
@@ -196,7 +196,7 @@ Public Class DA_Info
         If P1 Is Nothing Then P1 = ""
         If P2 Is Nothing Then P2 = ""
         If P3 Is Nothing Then P3 = ""
-        Dim db As New DBOP.DBOP247
+        Dim db As New DBOP247
         Dim dt As New System.Data.DataTable
         Dim _searchtime As String
         Dim SearchTab As String = "YunSearchTab"
@@ -251,7 +251,7 @@ Public Class DA_Info
             Case "6"
                 SearchTab = "CommentSearchTab"
         End Select
-        Dim db As New DBOP.DBOP247
+        Dim db As New DBOP247
         Dim cmd As New SqlCommand
         Dim dt As New System.Data.DataTable
         Dim _returnRecord As String
@@ -286,7 +286,7 @@ Public Class DA_Info
     ''' </summary>
     Public Function YunInfo(ByVal infotype As String, ByVal area As String, ByVal istop As String) As System.Data.DataTable
         Dim dt As New System.Data.DataTable
-        Dim db As New DBOP.DBOPYun
+        Dim db As New DBOPYun
         Try
             Dim ds As System.Data.DataSet = db.exePro("SearchYunInfo", 3, infotype, area, istop, "", "", "", "", "", "", "", "")
             If ds.Tables.Count > 0 Then

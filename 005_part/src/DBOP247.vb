@@ -62,7 +62,7 @@ Public Class DBOP247
             ' ADO.NET allows the connection string to be set only while the connection is closed,
             ' so any other state is returned as it is.
             If conn.State = ConnectionState.Closed Then
-                conn.ConnectionString = "server=db7.sqlhost.example,5635;connect timeout=20; uid=YOUR_DB_USER;pwd=YOUR_DB_PASSWORD;database=Workljzx;pooling=true;Min pool size=50;Max pool size=200;connection lifeTime=20;"
+                conn.ConnectionString = Configuration.ConfigurationManager.ConnectionStrings("DBOP247").ConnectionString
                 conn.Open()
             End If
             Return conn
@@ -151,7 +151,7 @@ Public Class DBOP247
         Return ds
     End Function
 
-    Public Function exePro(ByVal Proname As String, ByVal Num As Integer, ByVal S0 As String, ByVal S1 As String, ByVal S2 As String, ByVal S3 As String, ByVal S4 As String, ByVal S5 As String, ByVal S6 As String, ByVal S7 As String, ByVal S8 As String, ByVal S9 As String, ByVal S10 As String) As DataSet
+    Public Function exePro(ByVal Proname As String, ByVal Num As Integer, Optional ByVal S0 As String = Nothing, Optional ByVal S1 As String = Nothing, Optional ByVal S2 As String = Nothing, Optional ByVal S3 As String = Nothing, Optional ByVal S4 As String = Nothing, Optional ByVal S5 As String = Nothing, Optional ByVal S6 As String = Nothing, Optional ByVal S7 As String = Nothing, Optional ByVal S8 As String = Nothing, Optional ByVal S9 As String = Nothing, Optional ByVal S10 As String = Nothing) As DataSet
         ' Num is how many of S0..S10 are sent, in order, from 0 to 11. For example, Num = 3 sends
         ' @P0, @P1 and @P2 from S0, S1 and S2, and S3..S10 are ignored. An out-of-range Num
         ' returns Nothing.
@@ -215,7 +215,7 @@ Public Class DBOP247
         exePro = ds
     End Function
 
-    Public Function exeProUpdate(ByVal Proname As String, ByVal Num As Integer, ByVal S0 As String, ByVal S1 As String, ByVal S2 As String, ByVal S3 As String, ByVal S4 As String, ByVal S5 As String, ByVal S6 As String, ByVal S7 As String, ByVal S8 As String, ByVal S9 As String, ByVal S10 As String, ByVal S11 As String, ByVal S12 As String, ByVal S13 As String, ByVal S14 As String, ByVal S15 As String, ByVal S16 As String, ByVal S17 As String, ByVal S18 As String, ByVal S19 As String, ByVal S20 As String) As Boolean
+    Public Function exeProUpdate(ByVal Proname As String, ByVal Num As Integer, Optional ByVal S0 As String = Nothing, Optional ByVal S1 As String = Nothing, Optional ByVal S2 As String = Nothing, Optional ByVal S3 As String = Nothing, Optional ByVal S4 As String = Nothing, Optional ByVal S5 As String = Nothing, Optional ByVal S6 As String = Nothing, Optional ByVal S7 As String = Nothing, Optional ByVal S8 As String = Nothing, Optional ByVal S9 As String = Nothing, Optional ByVal S10 As String = Nothing, Optional ByVal S11 As String = Nothing, Optional ByVal S12 As String = Nothing, Optional ByVal S13 As String = Nothing, Optional ByVal S14 As String = Nothing, Optional ByVal S15 As String = Nothing, Optional ByVal S16 As String = Nothing, Optional ByVal S17 As String = Nothing, Optional ByVal S18 As String = Nothing, Optional ByVal S19 As String = Nothing, Optional ByVal S20 As String = Nothing) As Boolean
         ' This method takes up to 21 parameters, S0..S20. It returns True after the procedure runs
         ' through Fill and any rows are discarded; an out-of-range Num returns False.
         If Num < 0 Or Num > 21 Then

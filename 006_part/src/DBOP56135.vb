@@ -92,7 +92,7 @@ Public Class DBOP56135
 				' The string is assigned every time the connection is found closed, not only when
 				' it is created, because each query method disposes the shared connection when it
 				' finishes; with pooling on, reopening takes a pooled connection.
-				conn.ConnectionString = "server=db9.example,5635;connect timeout=20; uid=appuser;pwd=<password>;database=AppDB;pooling=true;Min pool size=50;Max pool size=200;connection lifeTime=20;"
+				conn.ConnectionString = Configuration.ConfigurationManager.ConnectionStrings("DBOP56135").ConnectionString
 				conn.Open()
 			End If
 
@@ -179,9 +179,9 @@ Public Class DBOP56135
 
 	End Function
 
-	Public Function exePro(ByVal Proname As String, ByVal Num As Integer, ByVal S0 As String, ByVal S1 As String, ByVal S2 As String, _
-	ByVal S3 As String, ByVal S4 As String, ByVal S5 As String, ByVal S6 As String, ByVal S7 As String, ByVal S8 As String, ByVal S9 As String, _
-	ByVal S10 As String) As DataSet
+	Public Function exePro(ByVal Proname As String, ByVal Num As Integer, Optional ByVal S0 As String = Nothing, Optional ByVal S1 As String = Nothing, Optional ByVal S2 As String = Nothing, _
+	Optional ByVal S3 As String = Nothing, Optional ByVal S4 As String = Nothing, Optional ByVal S5 As String = Nothing, Optional ByVal S6 As String = Nothing, Optional ByVal S7 As String = Nothing, Optional ByVal S8 As String = Nothing, Optional ByVal S9 As String = Nothing, _
+	Optional ByVal S10 As String = Nothing) As DataSet
 
 		' A Num outside 0 to 11 returns Nothing without touching the database; 11 uses every
 		' string.
@@ -252,17 +252,17 @@ Public Class DBOP56135
 	End Function
 
 	'execute update/ECHO store procedure
-	Public Function exeProUpdate(ByVal Proname As String, ByVal Num As Integer, ByVal S0 As String, _
-	ByVal S1 As String, ByVal S2 As String, _
-	ByVal S3 As String, ByVal S4 As String, _
-	ByVal S5 As String, ByVal S6 As String, _
-	ByVal S7 As String, ByVal S8 As String, _
-	ByVal S9 As String, ByVal S10 As String, _
-	ByVal S11 As String, ByVal S12 As String, _
-	ByVal S13 As String, ByVal S14 As String, _
-	ByVal S15 As String, ByVal S16 As String, _
-	ByVal S17 As String, ByVal S18 As String, _
-	ByVal S19 As String, ByVal S20 As String) As Boolean
+	Public Function exeProUpdate(ByVal Proname As String, ByVal Num As Integer, Optional ByVal S0 As String = Nothing, _
+	Optional ByVal S1 As String = Nothing, Optional ByVal S2 As String = Nothing, _
+	Optional ByVal S3 As String = Nothing, Optional ByVal S4 As String = Nothing, _
+	Optional ByVal S5 As String = Nothing, Optional ByVal S6 As String = Nothing, _
+	Optional ByVal S7 As String = Nothing, Optional ByVal S8 As String = Nothing, _
+	Optional ByVal S9 As String = Nothing, Optional ByVal S10 As String = Nothing, _
+	Optional ByVal S11 As String = Nothing, Optional ByVal S12 As String = Nothing, _
+	Optional ByVal S13 As String = Nothing, Optional ByVal S14 As String = Nothing, _
+	Optional ByVal S15 As String = Nothing, Optional ByVal S16 As String = Nothing, _
+	Optional ByVal S17 As String = Nothing, Optional ByVal S18 As String = Nothing, _
+	Optional ByVal S19 As String = Nothing, Optional ByVal S20 As String = Nothing) As Boolean
 
 		' A Num outside 0 to 21 returns False without touching the database; 21 uses every string.
 		If Num < 0 Or Num > 21 Then Exit Function

@@ -10,7 +10,7 @@ Public Class DBOPYun
             If conn Is Nothing Then conn = New SqlConnection
             ' ConnectionString can only be set while closed, so it is assigned just before Open.
             If conn.State = ConnectionState.Closed Then
-                conn.ConnectionString = "server=db.example,5635;connect timeout=20; uid=YOUR_DB_USER;pwd=YOUR_DB_PASSWORD;database=YOUR_DATABASE;pooling=true;Min pool size=50;Max pool size=200;connection lifeTime=20;"
+                conn.ConnectionString = Configuration.ConfigurationManager.ConnectionStrings("DBOPYun").ConnectionString
                 conn.Open()
             End If
             Return conn
