@@ -1,6 +1,6 @@
 Public Class BF_SMSLog
     Dim DASL As _tortaRel.DA_SMSLog = New _tortaRel.DA_SMSLog
-    Public Function Add(ByVal InptMan As String, ByRef Kind As String, ByVal CompanyNo As String, ByVal CompanyName As String, ByVal CustomerNo As String, ByVal CustomerPwd As String, ByVal TransNo As String, ByVal FromId As String, ByVal Mob As String, ByVal Context As String) As Short
+    Public Function Add(ByVal InptMan As String, ByRef Kind As String, ByVal CompanyNo As String, ByVal CompanyName As String, ByVal CustomerNo As String, ByVal CustomerPwd As String, Optional ByVal TransNo As String = "", Optional ByVal FromId As String = "", Optional ByVal Mob As String = "", Optional ByVal Context As String = "") As Short
         Try
             Dim ObjCont As String = GetContent(Kind, CompanyName, CustomerNo, CustomerPwd, TransNo, Context)
             Dim ObjNum As Short = GetMsgNum(ObjCont)
@@ -52,7 +52,7 @@ Public Class BF_SMSLog
             Return 2
         End Try
     End Function
-    Public Function GetContent(ByRef Kind As String, ByVal CompanyName As String, ByVal CustomerNo As String, ByVal CustomerPwd As String, ByVal TransNo As String, ByVal Context As String) As String
+    Public Function GetContent(ByRef Kind As String, ByVal CompanyName As String, ByVal CustomerNo As String, ByVal CustomerPwd As String, Optional ByVal TransNo As String = "", Optional ByVal Context As String = "") As String
         Select Case Kind
             Case 1 '首次发送（用户）
                 Return "您的物流供应商【" & CompanyName & "】正在使用56云跟踪，您可通过订单编号" & IIf(CustomerNo = "", "", "、云跟踪专用账号【" & CustomerNo & "】密码【" & CustomerPwd & "】") & "或您的手机号在56云跟踪平台查询订单跟踪信息。"

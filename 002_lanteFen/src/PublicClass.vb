@@ -202,7 +202,7 @@ Public Class PublicClass
     End Function
     Public Shared Function GetCountCache(ByVal typeno As Integer, ByVal tablename As String, ByVal selstr As String) As Integer
         Dim resultVal As Integer = 0
-        Dim Db As DBOPYun.DBOPYun = New DBOPYun.DBOPYun()
+        Dim Db As DBOPYun = New DBOPYun()
         Try
             Dim Cmd As System.Data.SqlClient.SqlCommand = New System.Data.SqlClient.SqlCommand
 
@@ -283,7 +283,7 @@ Public Class PublicClass
     End Function
     Public Shared Function GetCode(ByVal Str As String) As String '获取codeid
         Dim dt As New DataTable
-        Dim Db As New DBOPYun.DBOPYun()
+        Dim Db As New DBOPYun()
         Dim sexStr As String
 
         Try

@@ -92,8 +92,8 @@ Public Class frmAreaBoxList
             MsgBox("最多可以选择3个!", , "星辰提示")
             Exit Sub
         End If
-        ' Setting Yes closes the modal dialog. The ticked names are left in CheckedListBox1 and
-        ' are not written back to StaStr.
+        ' The ticked names go back into StaStr as a comma list; setting Yes closes the modal dialog.
+        StaStr = String.Join(",", CheckedListBox1.CheckedItems.Cast(Of Object)().Select(Function(o) CStr(o)).ToArray())
         Me.DialogResult = Windows.Forms.DialogResult.Yes
     End Sub
 End Class

@@ -28,9 +28,8 @@ Public Class frmGuideTrackBG
         ' This stops first because the timer keeps ticking inside the ShowDialog loop and would
         ' open more guides.
         Me.Timer1.Stop()
-        Dim frm As New frmGuideTrack
+        Dim frm As Form = NewGuide()
         frm.Size = Me.Size
-        frm.frmM = Me.frmM
 
         frm.StartPosition = FormStartPosition.Manual
         frm.Location = Me.Location
@@ -38,5 +37,14 @@ Public Class frmGuideTrackBG
         frm.ShowDialog()
         Me.Close()
     End Sub
+
+    ''' <summary>
+    ''' The guide this backdrop opens over frmM; frmGuideYunBG opens frmGuideYun instead.
+    ''' </summary>
+    Protected Overridable Function NewGuide() As Form
+        Dim frm As New frmGuideTrack
+        frm.frmM = Me.frmM
+        Return frm
+    End Function
 
 End Class

@@ -44,13 +44,13 @@ Partial Public Class frmMain
         date3 = Now()
 
         '显示登录窗体
-        Dim loginForm As New frmLogin
-        loginForm.ShowDialog()
+        Dim loginForm As New frmLogin2
+        LoginResult = (loginForm.ShowDialog() = DialogResult.Yes)
 
         If LoginResult = True Then
             Me.Update()
 
-            Bar_3.Text = "当前版本：" + loginForm.l_version.Text
+            Bar_3.Text = "当前版本：" + loginForm.l_version2.Text
         Else
             ' Exit Sub is required after Dispose so that nothing below runs against a disposed
             ' form.

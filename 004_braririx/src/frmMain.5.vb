@@ -168,7 +168,7 @@ Partial Public Class frmMain
         Dim PR As New Rectangle(0, 0, p_dgtitle.Width - 1, p_dgtitle.Height - 1)
         g.DrawRectangle(p, PR)
     End Sub
-    Private Sub menu_v1_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub menu_v1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles menu_v1.Click
         ' Unlike the left-menu buttons, these handlers search without rebinding the keyword lists
         ' first.
         _lanteFen.PublicInfo.InfoType = 1
@@ -176,54 +176,54 @@ Partial Public Class frmMain
         Search()
     End Sub
 
-    Private Sub menu_v2_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub menu_v2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles menu_v2.Click
         _lanteFen.PublicInfo.InfoType = 2
         ActiveImage()
         Search()
     End Sub
 
-    Private Sub menu_v3_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub menu_v3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles menu_v3.Click
         _lanteFen.PublicInfo.InfoType = 3
         ActiveImage()
         Search()
     End Sub
 
-    Private Sub menu_v4_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub menu_v4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles menu_v4.Click
         _lanteFen.PublicInfo.InfoType = 4
         ActiveImage()
         Search()
     End Sub
 
-    Private Sub menu_v5_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub menu_v5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles menu_v5.Click
         _lanteFen.PublicInfo.InfoType = 5
         ActiveImage()
         Search()
     End Sub
 
-    Private Sub menu_v6_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub menu_v6_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles menu_v6.Click
         _lanteFen.PublicInfo.InfoType = 6
         ActiveImage()
         Search()
     End Sub
 
-    Private Sub menu_v7_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub menu_v7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles menu_v7.Click
         _lanteFen.PublicInfo.InfoType = 7
         ActiveImage()
         Search()
     End Sub
 
-    Private Sub m_republic_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub m_republic_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles m_republic.Click
         AddYunInfo()
     End Sub
 
-    Private Sub menu_exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub menu_exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu_exit.Click, m_quit.Click
         ' The tray icon is disposed first, so it does not stay in the notification area after the
         ' window is gone.
         NotifyIcon1.Dispose()
         Me.Dispose()
     End Sub
 
-    Private Sub m_down56_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub m_down56_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles m_down56.Click
         ' With no SpreadMan the plain installer name is used. Otherwise SpreadMan is appended to
         ' the file name, so a different installer is downloaded.
         Dim url As String = "http://yun.logistics.example/yun/download" + CType(IIf(PublicInfo.SpreadMan = "", "/56云平台安装包.exe", "/56云平台安装包_" + PublicInfo.SpreadMan + ".exe"), String)
@@ -232,18 +232,18 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub m_downEnc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub m_downEnc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles m_downEnc.Click
         Dim link As String = "http://www.logistics.example/product/productenc.aspx"
         System.Diagnostics.Process.Start(link)
     End Sub
 
-    Private Sub m_logoff_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub m_logoff_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles m_logoff.Click
         '注销程序
         System.Diagnostics.Process.Start(System.Reflection.Assembly.GetEntryAssembly().Location())
         Application.Exit()
     End Sub
 
-    Private Sub m_56web_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub m_56web_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles m_56web.Click
         Dim cllink As New BF_UrlLink
         Dim url As String
         url = cllink.getUrl(2)
@@ -251,16 +251,16 @@ Partial Public Class frmMain
             System.Diagnostics.Process.Start(url)
         End If
     End Sub
-    Private Sub m_feedback_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub m_feedback_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles m_feedback.Click, m_feedback1.Click
         Dim frm As New frmFeedBack
         frm.ShowDialog()
     End Sub
 
-    Private Sub m_about_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub m_about_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles m_about.Click
         System.Diagnostics.Process.Start("http://www.logistics.example/product/productyun.aspx?id=1")
     End Sub
 
-    Private Sub m_editpwd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub m_editpwd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles m_editpwd.Click
         If PublicInfo.UserName = "" Then
 
             MsgBox("还未登录无法修改，请登录后再修改密码！", , "56云提示")
@@ -278,7 +278,7 @@ Partial Public Class frmMain
             End If
 
         End If
-        Dim frm As New frmEditPwd
+        Dim frm As New frmSetPwd
         frm.ShowDialog()
     End Sub
 
@@ -287,7 +287,7 @@ Partial Public Class frmMain
         frm.ShowDialog()
     End Sub
 
-    Private Sub menu_vinfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub menu_vinfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu_vinfo.Click
         If PublicInfo.UserName = "" Then
             MsgBox("注册用户才可查看自己发布的信息！", , "56云提示")
             Exit Sub
@@ -296,12 +296,12 @@ Partial Public Class frmMain
         frm.ShowDialog()
     End Sub
 
-    Private Sub m_reg_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub m_reg_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles m_reg.Click
         Dim m_reg As New frmRegister
         m_reg.ShowDialog()
     End Sub
 
-    Private Sub m_login_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub m_login_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles m_login.Click
         If PublicInfo.UserName <> "" Then
             MsgBox("您已登录，不需要再次登录", , "56云提示")
             Exit Sub
@@ -315,37 +315,37 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub m_search_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub m_search_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles m_search.Click
         displaySearch()
     End Sub
 
-    Private Sub m_version_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub m_version_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles m_version.Click
         Dim frm As New frmVersion
         frm.ShowDialog()
     End Sub
 
-    Private Sub menu_pwd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub menu_pwd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu_pwd.Click
         If PublicInfo.UserName = "" Then
             MsgBox("还未登录无法修改，请登录后再修改密码！", , "56云提示")
         Else
-            Dim frm As New frmEditPwd
+            Dim frm As New frmSetPwd
             frm.ShowDialog()
         End If
     End Sub
 
-    Private Sub menu_sta_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub menu_sta_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles menu_sta.Click, b_editGuide.Click
         Dim frm As New frmSelectStation
         If frm.ShowDialog = DialogResult.Yes Then
             BindKeyWord()
         End If
     End Sub
 
-    Private Sub menu_col_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub menu_col_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles menu_col.Click
         EnterMyCenter()
 
     End Sub
 
-    Private Sub menu_acc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub menu_acc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu_acc.Click
         If PublicInfo.UserName = "" Then
             MsgBox("还未登录无法修改，请登录后再修改密码！", , "56云提示")
         Else
@@ -538,7 +538,7 @@ Partial Public Class frmMain
 #Region "我要发布56云信息"
     Private Sub b_addYun_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_addYun.Click
         Dim selKey As Integer
-        Dim allkey As New frmAllKeyWords
+        Dim allkey As New frmMoreKeyWords
         allkey.InitType = -1
         ' 6 is DialogResult.Yes.
         If allkey.ShowDialog() = 6 Then
@@ -582,7 +582,7 @@ Partial Public Class frmMain
             ' The focused column decides which half of the paired row was clicked. Its ID comes
             ' from ID or ID2 to match.
             If AdvView.FocusedColumn.FieldName = "信息内容" Then
-                Dim myviewTopInfo As New frmViewAdvTopInfo
+                Dim myviewTopInfo As New frmViewInfo
                 myviewTopInfo.ID = CType(AdvView.GetFocusedRowCellValue("ID"), String)
                 myviewTopInfo.isTop = 1
                 myviewTopInfo.ShowDialog()
@@ -590,7 +590,7 @@ Partial Public Class frmMain
 
                 ' ID2 = 0 marks the blank right half added for an odd posting count.
                 If AdvView.GetFocusedRowCellValue("ID2") <> 0 Then
-                    Dim myviewTopInfo As New frmViewAdvTopInfo
+                    Dim myviewTopInfo As New frmViewInfo
                     myviewTopInfo.ID = CType(AdvView.GetFocusedRowCellValue("ID2"), String)
                     myviewTopInfo.isTop = 1
                     myviewTopInfo.ShowDialog()

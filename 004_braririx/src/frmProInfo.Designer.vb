@@ -59,4 +59,56 @@ Partial Public Class frmProInfo
     Friend WithEvents Timer2 As System.Windows.Forms.Timer
     Friend WithEvents imgl_state As System.Windows.Forms.ImageList
 
+    'Form 重写 Dispose，以清理组件列表。
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            If Not (components Is Nothing) Then
+                components.Dispose()
+            End If
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Windows 窗体设计器所必需的
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents t_proName As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents t_description As System.Windows.Forms.Label
+    Friend WithEvents l_reply As System.Windows.Forms.LinkLabel
+    Friend WithEvents t_answer As System.Windows.Forms.Label
+    Friend WithEvents l_name As System.Windows.Forms.Label
+    Friend WithEvents l_content As System.Windows.Forms.Label
+    Friend WithEvents l_time As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents l_answer As System.Windows.Forms.Label
+    Friend WithEvents p_in As _lanteFen.MyPanel
+    Friend WithEvents p_cmttype As _lanteFen.MyPanel
+    Friend WithEvents p_imgOut As _lanteFen.MyPanel
+    Friend WithEvents p_imgIn As _lanteFen.MyPanel
+    Friend WithEvents pbox_test As System.Windows.Forms.PictureBox
+    Friend WithEvents l_line1 As System.Windows.Forms.Label
+    Friend WithEvents l_line3 As System.Windows.Forms.Label
+    Friend WithEvents l_line2 As System.Windows.Forms.Label
+    Friend WithEvents t_appGroup As System.Windows.Forms.Label
+    Friend WithEvents dg As System.Windows.Forms.DataGrid
+    Friend WithEvents l_state As System.Windows.Forms.Label
+    Friend WithEvents vs1 As System.Windows.Forms.VScrollBar
+    Friend WithEvents p_out As _lanteFen.MyPanel
+    Friend WithEvents l_progressbg As System.Windows.Forms.Label
+    Friend WithEvents l_progress As System.Windows.Forms.Label
+    Friend WithEvents l_percent As System.Windows.Forms.Label
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents l_setupNum As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents l_tryNum As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents l_buyNum As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents l_dot As System.Windows.Forms.Label
+    Friend WithEvents l_latestVersion As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents l_stateMemo As System.Windows.Forms.Label
+
 End Class

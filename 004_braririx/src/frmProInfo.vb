@@ -138,7 +138,7 @@ Partial Public Class frmProInfo
 
     End Sub
 
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' The last tick snaps to exactly one slot from the start, so rounding in the linear steps
         ' never builds up over repeated moves.
         If (curTime >= moveTime) Then
@@ -252,7 +252,7 @@ Partial Public Class frmProInfo
         End Try
     End Sub
 
-    Private Sub dg_DataSourceChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub dg_DataSourceChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dg.DataSourceChanged
         Dim dtBBS As DataTable = CType(dg.DataSource, DataTable)
         ' A null or empty source keeps the controls already shown instead of clearing the panel.
         If (dtBBS Is Nothing) Then

@@ -13,7 +13,7 @@ Public Class frmReplyInfo
         If Not PublicInfo.UserName = "" Then
             ' Keeps the first three and last two characters, e.g. "zhangsan99" becomes "zha***99".
             ' A name under five characters overlaps, e.g. "abc" gives "abc***bc".
-            t_name.Text = Left(PublicInfo.UserName, 3) & "***" & Right(PublicInfo.UserName, 2)
+            t_name.Text = Strings.Left(PublicInfo.UserName, 3) & "***" & Strings.Right(PublicInfo.UserName, 2)
         End If
         
     End Sub

@@ -7,7 +7,8 @@ Public Class frmSetPwd
     Public mob As String
 
     Private Sub frmSetPwd_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-
+        ' Opened from the menus (修改密码) without a number, it changes the logged-in member's password.
+        If mob = "" Then mob = PublicInfo.UserName
     End Sub
     Private Function IsValid() As Boolean
         If t_pwd.Text.Trim = "" Then

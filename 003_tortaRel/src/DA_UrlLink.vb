@@ -1,0 +1,15 @@
+' Data access to [braririx].dbo.UrlLink: the links the program opens, by id.
+Public Class DA_UrlLink
+    Public Function Info(ByVal viewstr As String, ByVal selectstr As String, ByVal orderstr As String) As DataTable
+        Dim db As New DBOPYun
+        Dim dt As New DataTable
+        Try
+            dt = db.search(" select " & viewstr & " from [braririx].dbo.UrlLink where isdel=0 " & selectstr & orderstr).Tables(0)
+        Catch ex As Exception
+        Finally
+            Info = dt
+            db.close()
+            db.Dispose()
+        End Try
+    End Function
+End Class
