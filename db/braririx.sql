@@ -29,7 +29,7 @@
 -- MobCheckCode is where the SMS-code service records the codes it sends (mob, code, kind
 -- 0 register / 1 find password, state 1 sent / 0 send failed); Get_CheckCode and Get_FindPwd read it.
 -- Reference data seeded: codeadm counters, keywords, stations, URL links, default track types,
--- tracking SMS templates, store products.
+-- tracking SMS templates, store products and their screenshots.
 SET SESSION sql_mode = 'NO_ENGINE_SUBSTITUTION';
 
 -- ---------------------------------------------------------------- posts
@@ -1391,3 +1391,18 @@ INSERT INTO YunStorePro (proNo, proName, powerFiledName, buyFiledName, tryFiledN
  ('P00004', '客服管理', 'customerpower', 'customerbuytime', 'customertrytime', '1.0', 'http://127.0.0.1:8056/store/P00004.exe', '客户服务与投诉处理。', 4),
  ('P00005', '财务结算', 'accountpower', 'accountbuytime', 'accounttrytime', '1.0', 'http://127.0.0.1:8056/store/P00005.exe', '应收应付、对账与结算。', 5),
  ('P00006', '云跟踪', 'trackpower', 'trackbuytime', 'tracktrytime', '1.0', 'http://127.0.0.1:8056/store/P00006.exe', '订单跟踪信息发布与查询。', 6);
+
+-- Two screenshots of each product: thumbnail (imgsrc) and full size (imgsrc2).
+INSERT INTO YunStoreImg (proNo, imgsrc, imgsrc2) VALUES
+ ('P00001', 'http://127.0.0.1:8056/store/img/P00001_1_s.png', 'http://127.0.0.1:8056/store/img/P00001_1.png'),
+ ('P00001', 'http://127.0.0.1:8056/store/img/P00001_2_s.png', 'http://127.0.0.1:8056/store/img/P00001_2.png'),
+ ('P00002', 'http://127.0.0.1:8056/store/img/P00002_1_s.png', 'http://127.0.0.1:8056/store/img/P00002_1.png'),
+ ('P00002', 'http://127.0.0.1:8056/store/img/P00002_2_s.png', 'http://127.0.0.1:8056/store/img/P00002_2.png'),
+ ('P00003', 'http://127.0.0.1:8056/store/img/P00003_1_s.png', 'http://127.0.0.1:8056/store/img/P00003_1.png'),
+ ('P00003', 'http://127.0.0.1:8056/store/img/P00003_2_s.png', 'http://127.0.0.1:8056/store/img/P00003_2.png'),
+ ('P00004', 'http://127.0.0.1:8056/store/img/P00004_1_s.png', 'http://127.0.0.1:8056/store/img/P00004_1.png'),
+ ('P00004', 'http://127.0.0.1:8056/store/img/P00004_2_s.png', 'http://127.0.0.1:8056/store/img/P00004_2.png'),
+ ('P00005', 'http://127.0.0.1:8056/store/img/P00005_1_s.png', 'http://127.0.0.1:8056/store/img/P00005_1.png'),
+ ('P00005', 'http://127.0.0.1:8056/store/img/P00005_2_s.png', 'http://127.0.0.1:8056/store/img/P00005_2.png'),
+ ('P00006', 'http://127.0.0.1:8056/store/img/P00006_1_s.png', 'http://127.0.0.1:8056/store/img/P00006_1.png'),
+ ('P00006', 'http://127.0.0.1:8056/store/img/P00006_2_s.png', 'http://127.0.0.1:8056/store/img/P00006_2.png');

@@ -21,7 +21,7 @@ Namespace WebPublicFunction
             MyBase.New
             ' This is the default endpoint. Callers can set Url before invoking to reach another
             ' server.
-            Me.Url = "http://exint.example/publicfunction.asmx"
+            Me.Url = Global._lanteFen.My.MySettings.Default.lanteFen_WebPublicFunction_PublicFunction
         End Sub
         
         <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ExInterface/PublicFunction/GetIpInfo", RequestNamespace:="http://tempuri.org/ExInterface/PublicFunction", ResponseNamespace:="http://tempuri.org/ExInterface/PublicFunction", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _

@@ -20,7 +20,7 @@ Namespace yunmessage1
         '''<remarks/>
         Public Sub New()
             MyBase.New
-            Me.Url = "http://intyun.lanlerel.com/message.asmx"
+            Me.Url = Global._braririx.My.MySettings.Default.braririx_yunmessage1_Message
         End Sub
         
         '''<remarks/>
