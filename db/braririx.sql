@@ -577,9 +577,14 @@ CREATE TABLE YunStorePro (
   yearprice INT NOT NULL DEFAULT 500,
   version VARCHAR(20) NOT NULL DEFAULT '',
   downurl VARCHAR(300) NOT NULL DEFAULT '',
-  remark TEXT NOT NULL DEFAULT '',
+  description TEXT NOT NULL DEFAULT '',
+  appGroup VARCHAR(50) NOT NULL DEFAULT '',
+  versionMemo VARCHAR(200) NOT NULL DEFAULT '',
+  softSize VARCHAR(20) NOT NULL DEFAULT '',
   tryNum INT NOT NULL DEFAULT 0,
   setupNum INT NOT NULL DEFAULT 0,
+  buyNum INT NOT NULL DEFAULT 0,
+  dotNum INT NOT NULL DEFAULT 0,
   orderByNo INT NOT NULL DEFAULT 0,
   isdel INT NOT NULL DEFAULT 0,
   KEY (proNo)
@@ -1384,7 +1389,7 @@ INSERT INTO TrackSMSSpread (sendtype, context) VALUES
  ('0', '    手机号为%手机%的用户邀请您加入货物跟踪服务。加入后，您的客户可以随时查询订单跟踪信息，物流服务更安全可控。'),
  ('1', '<p>您好：</p><p>手机号为%手机%的用户邀请您加入货物跟踪服务。</p><p>加入后，您的客户可以随时查询订单跟踪信息，物流服务更安全可控，有效提升服务品质。</p>');
 
-INSERT INTO YunStorePro (proNo, proName, powerFiledName, buyFiledName, tryFiledName, version, downurl, remark, orderByNo) VALUES
+INSERT INTO YunStorePro (proNo, proName, powerFiledName, buyFiledName, tryFiledName, version, downurl, description, orderByNo) VALUES
  ('P00001', '订单管理', 'orderpower', 'orderbuytime', 'ordertrytime', '1.0', 'http://127.0.0.1:8056/store/P00001.exe', '订单录入、签收、回单与统计。', 1),
  ('P00002', '仓储管理', 'stockpower', 'stockbuytime', 'stocktrytime', '1.0', 'http://127.0.0.1:8056/store/P00002.exe', '入库、出库、盘点与库存预警。', 2),
  ('P00003', '车辆调度', 'motopower', 'motobuytime', 'mototrytime', '1.0', 'http://127.0.0.1:8056/store/P00003.exe', '提货、送货车次与调度。', 3),
