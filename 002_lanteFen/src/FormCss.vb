@@ -32,7 +32,7 @@ Public Class FormCss
         page_dot = Nothing
     End Sub
 
-    Private Sub keydown1(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub keydown1(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Dim cntl As Control = CType(sender, Control)
         If e.KeyCode = Keys.Enter Then
             SendKeys.Send("{Tab}")

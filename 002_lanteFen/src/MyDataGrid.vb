@@ -40,7 +40,7 @@ Partial Public Class myDataGrid
 
     End Sub
 
-    Private Sub mykeydown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub mykeydown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
         '处理单元选择事件
         Dim i As Integer

@@ -45,7 +45,7 @@ Partial Public Class frmMain
 
         '显示登录窗体
         Dim loginForm As New frmLogin2
-        LoginResult = (loginForm.ShowDialog() = DialogResult.Yes)
+        LoginResult = (ShowModal(loginForm) = DialogResult.Yes)
 
         If LoginResult = True Then
             Me.Update()
@@ -96,7 +96,7 @@ Partial Public Class frmMain
         If isSelStock = False Then
             Me.Update()
             Dim frm1 As New frmSelectStation
-            If frm1.ShowDialog = System.Windows.Forms.DialogResult.Yes Then
+            If ShowModal(frm1) = System.Windows.Forms.DialogResult.Yes Then
                 PublicInfo.MyAttentArea = frm1.t_Station.Text
                 PublicInfo.YunArea = frm1.t_Station.Text.Split(",")(0)
                 SearchAttent()
@@ -142,7 +142,7 @@ Partial Public Class frmMain
             frmGuide.BackColor = Color.Black
             frmGuide.Opacity = 0.6
             frmGuide.ShowInTaskbar = False
-            frmGuide.ShowDialog()
+            ShowModal(frmGuide)
         End If
 
         '省份城市加载

@@ -226,7 +226,7 @@ Partial Public Class frmMain
     Private Sub m_down56_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles m_down56.Click
         ' With no SpreadMan the plain installer name is used. Otherwise SpreadMan is appended to
         ' the file name, so a different installer is downloaded.
-        Dim url As String = "http://yun.logistics.example/yun/download" + CType(IIf(PublicInfo.SpreadMan = "", "/56云平台安装包.exe", "/56云平台安装包_" + PublicInfo.SpreadMan + ".exe"), String)
+        Dim url As String = My.Settings.ClientDownloadUrl + CType(IIf(PublicInfo.SpreadMan = "", "/56云平台安装包.exe", "/56云平台安装包_" + PublicInfo.SpreadMan + ".exe"), String)
         If url.Trim.Length > 0 Then
             System.Diagnostics.Process.Start(url)
         End If

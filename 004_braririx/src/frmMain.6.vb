@@ -4,7 +4,7 @@ Partial Public Class frmMain
     Inherits _lanteFen.FormCss
 
 #Region "菜单交互效果"
-    Public Sub Keyword_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Public Sub Keyword_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles l_keywordAll.MouseEnter
         ' Only labels with a transparent background get the hover colour.
         If CType(sender, Label).BackColor.Equals(Color.Transparent) Then
             CType(sender, Label).ForeColor = Color.FromArgb(255, 119, 0)

@@ -18,6 +18,11 @@ Partial Public Class frmMain
     ''' The label picked in the station bar: "全部" (every followed station) or one station.
     ''' </summary>
     Private selKeyword As String = "全部"
+    ''' <summary>
+    ''' How Load shows its modal dialogs (the login, the station picker, the guide): ShowDialog. A
+    ''' test puts in its own, which drives the dialog instead of waiting on it.
+    ''' </summary>
+    Public ShowModal As Func(Of Form, DialogResult) = Function(f) f.ShowDialog()
 
     Public Sub New()
         MyBase.New()
@@ -37,10 +42,28 @@ Partial Public Class frmMain
         menuColor = Color.FromArgb(220, 239, 246)
         menuActColor = Color.FromArgb(168, 208, 238)
         SearFlag = 1
+        ' The couriers of the track search ("code/letter name"), as the supplier list names them.
+        arrComTrack = frmSupplier.arrComTrack
+        ' The version the program runs, from version.txt beside it (BF_Code.ReadVersion).
+        If String.IsNullOrEmpty(PublicInfo.CurVersion) Then PublicInfo.CurVersion = bf_code.ReadVersion().Trim
         AddHandler Me.Load, AddressOf frmMain_Load
         AddHandler Me.SizeChanged, AddressOf frmMain_SizeChanged
-        AddHandler Me.Closing, AddressOf frmMain_Closing
-        AddHandler l_keywordAll.MouseEnter, AddressOf Keyword_MouseEnter
+        ' The close button asks what to do (frmMain_Closing); Application.Exit (切换帐号, a login
+        ' cancelled at the start) and the system's shutdown end the program without asking.
+        AddHandler Me.FormClosing, Sub(s As Object, e As FormClosingEventArgs)
+                                       If e.CloseReason <> CloseReason.ApplicationExitCall AndAlso e.CloseReason <> CloseReason.WindowsShutDown Then frmMain_Closing(s, e)
+                                   End Sub
+    End Sub
+
+    ''' <summary>
+    ''' A login cancelled at the start disposes the window inside its Load and ends the program;
+    ''' showing it then stops there instead of failing on the disposed window.
+    ''' </summary>
+    Protected Overrides Sub SetVisibleCore(ByVal value As Boolean)
+        Try
+            MyBase.SetVisibleCore(value)
+        Catch ex As ObjectDisposedException When IsDisposed
+        End Try
     End Sub
 
     Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
@@ -93,13 +116,27 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' 云跟踪: shows the track tab with the company's track state.
+    ''' 云跟踪: shows the track tab with the company's track state, the first time with the track
+    ''' guide (BF_Code's novice-help flag); a company with 云跟踪 goes on to manage its orders.
     ''' </summary>
     Private Sub b_track_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles b_track.Click
         ClearActiveImage()
         b_track.BackColor = menuActColor
         tab_main.SelectedTabPageIndex = 1
         BindTrackPower()
+        If bf_code.ReadNoviceHelp() = "1" Then
+            bf_code.SaveNoviceHelp("0")
+            Dim guide As New frmGuideTrackBG
+            guide.frmM = Me
+            guide.Size = Me.Size
+            guide.StartPosition = FormStartPosition.Manual
+            guide.Location = Me.Location
+            guide.BackColor = Color.Black
+            guide.Opacity = 0.6
+            guide.ShowInTaskbar = False
+            guide.ShowDialog()
+        End If
+        If HasTrackPower() Then OpenTrackAdm()
     End Sub
 #End Region
 
@@ -112,14 +149,15 @@ Partial Public Class frmMain
         l_title.Text = bf_user.UpdateTitle()
         b_login.Visible = False
         b_reg.Visible = False
+        BindTrackSearchHandler()
     End Sub
 
     ''' <summary>
-    ''' Sets the track tab for the logged-in company: with 云跟踪 in use (IsYunTrackUse = 1) it
-    ''' offers managing orders and renewal, otherwise the trial and the purchase.
+    ''' Sets the track tab for the logged-in company: with 云跟踪 bought or on trial it offers
+    ''' managing orders and renewal, otherwise the trial and the purchase.
     ''' </summary>
     Private Sub BindTrackPower()
-        Dim inUse As Boolean = PublicInfo.CompanyNo <> "" AndAlso PublicInfo.IsYunTrackUse = 1
+        Dim inUse As Boolean = HasTrackPower()
         l_state.ImageIndex = IIf(inUse, 1, 0)
         b_open.Visible = inUse
         b_addfee.Visible = inUse
@@ -251,19 +289,12 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Wires the search bar: the category buttons b_Sear_*, the three search buttons and Enter in
-    ''' their keyword boxes. Load calls it once.
+    ''' Wires the category buttons b_Sear_* of the search bar. Load calls it once.
     ''' </summary>
     Private Sub BindSearHandler()
         For Each b As Label In SearButtons()
             AddHandler b.Click, AddressOf b_Sear_Click
         Next
-        AddHandler b_AdvanceSearch1.Click, AddressOf b_AdvanceSearch_Click
-        AddHandler b_AdvanceSearch2.Click, AddressOf b_AdvanceSearch_Click
-        AddHandler b_AdvanceSearch3.Click, AddressOf b_AdvanceSearch_Click
-        AddHandler t_key_s.KeyDown, AddressOf t_key_s_KeyDown
-        AddHandler t_key_s2.KeyDown, AddressOf t_key_s_KeyDown
-        AddHandler t_key_s3.KeyDown, AddressOf t_key_s_KeyDown
     End Sub
 
     Private Function SearButtons() As Label()
@@ -289,7 +320,7 @@ Partial Public Class frmMain
     ''' Runs the search of the panel in frmSearchYunInfo: its keys are copied over and SearchWay
     ''' 1, 2 or 3 starts YunSearch1, 2 or 3 there.
     ''' </summary>
-    Private Sub b_AdvanceSearch_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub b_AdvanceSearch_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles b_AdvanceSearch1.Click, b_AdvanceSearch2.Click, b_AdvanceSearch3.Click
         Dim frm As New frmSearchYunInfo
         frm.SearFlag = SearFlag
         If sender Is b_AdvanceSearch1 Then
@@ -309,7 +340,7 @@ Partial Public Class frmMain
         showtitle()
     End Sub
 
-    Private Sub t_key_s_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub t_key_s_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles t_key_s.KeyDown, t_key_s2.KeyDown, t_key_s3.KeyDown
         If e.KeyCode <> Keys.Enter Then Return
         If sender Is t_key_s Then
             b_AdvanceSearch1.PerformClick()
@@ -361,18 +392,19 @@ Partial Public Class frmMain
 
 #Region "云跟踪查询"
     ''' <summary>
-    ''' Wires the track search of the track tab: the three query kinds (c_type/l_type switch the
-    ''' pages of tab_tracksearch) and the searches by order number and by mobile number.
+    ''' The track tab's start: the member's own mobile is offered for the search by mobile
+    ''' (l_trackregister). Load and showtitle call it; the tab's controls are joined by Handles.
     ''' </summary>
     Private Sub BindTrackSearchHandler()
-        For Each l As Label In New Label() {c_type1, c_type2, c_type3, l_type1, l_type2, l_type3}
-            AddHandler l.Click, AddressOf trackType_Click
-        Next
-        AddHandler b_trackSear1.Click, AddressOf b_trackSear_Click
-        AddHandler b_trackSear2.Click, AddressOf b_trackSear_Click
+        l_trackregister.Visible = PublicInfo.UserName <> ""
+        l_trackregister.Text = "您当前登录的手机号" & PublicInfo.UserName
     End Sub
 
-    Private Sub trackType_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    ''' <summary>
+    ''' c_type1..3 and l_type1..3: the query by order number, by mobile or by 56云 account (the
+    ''' pages of tab_tracksearch).
+    ''' </summary>
+    Private Sub trackType_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles c_type1.Click, c_type2.Click, c_type3.Click, l_type1.Click, l_type2.Click, l_type3.Click
         Dim i As Integer = CInt(Strings.Right(CType(sender, Control).Name, 1)) - 1
         tab_tracksearch.SelectedTabPageIndex = i
         c_type1.ImageIndex = IIf(i = 0, 0, 1)
@@ -381,20 +413,44 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Lists the 56云跟踪 orders of an order number (b_trackSear1) or of a mobile number
-    ''' (b_trackSear2) in frmTrackSearResult.
+    ''' The order number of t_trackword1 at the courier of t_trackType (56云跟踪 lists its own
+    ''' orders in frmTrackSearResult, another courier's tracking shows in frmTrackSearOtherExpress),
+    ''' the mobile of t_trackword2, or the 56云 account of t_trackword3 with its password (checked,
+    ''' and remembered for a member by DA_Proc.SaveTrackCustomer).
     ''' </summary>
-    Private Sub b_trackSear_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim box As TextBox = IIf(sender Is b_trackSear1, t_trackword1, t_trackword2)
+    Private Sub b_trackSear_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles b_trackSear1.Click, b_trackSear2.Click, b_trackSear3.Click
+        Dim box As TextBox = IIf(sender Is b_trackSear1, t_trackword1, IIf(sender Is b_trackSear2, t_trackword2, t_trackword3))
         Dim key As String = box.Text.Trim
-        If key = "" OrElse key.StartsWith("请输入") Then
+        If key = "" OrElse key = TrackHint(box) Then
             MsgBox("请输入查询内容！", , "56云提示")
             box.Focus()
             Return
         End If
+        If sender Is b_trackSear1 AndAlso t_trackType.Text <> "56云跟踪" Then
+            Dim other As New frmTrackSearOtherExpress
+            other.cpyname = t_trackType.Text
+            other.cpyno = ComCode(t_trackType.Text)
+            other.cpytel = (New BF_Express).GetTel(other.cpyno)
+            other.orderno = key
+            other.ShowDialog()
+            Return
+        End If
         Dim frm As New frmTrackSearResult
-        frm.type = IIf(sender Is b_trackSear1, 0, 1)
         frm.keystr = key
+        frm.type = IIf(sender Is b_trackSear1, 0, IIf(sender Is b_trackSear2, 1, 2))
+        If sender Is b_trackSear3 Then
+            Dim pwd As String = t_trackpwd3.Text
+            If pwd = "" OrElse (t_trackpwd3.PasswordChar = ChrW(0) AndAlso pwd = TrackHint(t_trackpwd3)) Then
+                MsgBox("请输入查询密码！", , "56云提示")
+                t_trackpwd3.Focus()
+                Return
+            End If
+            If YunManage.Query("select id from [braririx].dbo.CompanyCustomer where isdel = 0 and customerno = @p0 and userpwd = @p1", key, pwd).Rows.Count = 0 Then
+                MsgBox("56云跟踪专用账号或查询密码不正确！", , "56云提示")
+                Return
+            End If
+            If PublicInfo.UserNo <> "" Then proc.SaveTrackCustomer(PublicInfo.UserNo, PublicInfo.UserName, key, pwd)
+        End If
         frm.ShowDialog()
     End Sub
 #End Region

@@ -179,6 +179,15 @@ Partial Public Class frmProInfo
         End Try
     End Sub
 
+    ''' <summary>软件互动: a comment of a chosen type in frmComment (添加云互动); the list shows it.</summary>
+    Private Sub l_bbs2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles l_bbs1.Click, l_bbs2.Click
+        If Not YunManage.NeedLogin() Then Exit Sub
+        Dim frm As New frmComment
+        frm.proNo = proNo
+        frm.proName = t_proName.Text
+        If frm.ShowDialog() = DialogResult.Yes Then CmtTypeChange(cmtSelType)
+    End Sub
+
 #End Region
 
 End Class

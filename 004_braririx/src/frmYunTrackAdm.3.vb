@@ -323,7 +323,7 @@ Partial Public Class frmYunTrackAdm
         If (SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK) Then
             filename = SaveFileDialog1.FileName
             Dim myhttp As WebClient = New WebClient()
-            myhttp.DownloadFile("http://downloads.example/work/filesave/YunDemo.xls", filename)
+            myhttp.DownloadFile(My.Settings.YunDemoUrl, filename)
             MsgBox("下载成功！", MsgBoxStyle.OkOnly, "提示")
         End If
     End Sub

@@ -1,0 +1,51 @@
+Imports System.IO
+Imports _lanteFen
+Imports _tortaRel
+Imports Xunit
+
+' The start (issue 7): frmMain as My.Application creates it, its Load through the login dialog to the
+' main window. Load's dialogs go through frmMain.ShowModal, which the test drives instead of waiting.
+<Collection("PublicInfo")>
+Public Class StartTests
+    <Fact>
+    Public Sub AMemberLogsInAtTheStartAndSeesTheInfosOfTheDefaultArea()
+        ' A registered member (frmRegister's procedure) and two infos: one shown in 上海, the default
+        ' area, and one in 北京.
+        Dim mob As String = "136" & New Random(Guid.NewGuid().GetHashCode()).Next(0, 100000000).ToString("00000000")
+        Dim userno As String = "", info As New DA_Info
+        Assert.True(New DA_UserInfo().SaveUserInfo(userno, mob, "abc123", "1", "127.0.0.1", "", ""))
+        Assert.Equal(1S, info.SaveInfo("1", "上海", "上海到苏州 钢材20吨 " & mob, "张三", mob, "", "", "", "", "", "", "0", mob, "", "", userno, ""))
+        Assert.Equal(1S, info.SaveInfo("1", "北京", "北京到天津 木材10吨 " & mob, "张三", mob, "", "", "", "", "", "", "0", mob, "", "", userno, ""))
+
+        Dim old As String = Directory.GetCurrentDirectory, dir As String = Path.Combine(Path.GetTempPath, Guid.NewGuid.ToString("N"))
+        Directory.CreateDirectory(dir)
+        Directory.SetCurrentDirectory(dir)
+        Dim dialogs As New List(Of String), main As New _braririx.frmMain
+        ' frmLogin2 is filled in and confirmed as the member would; the station picker and the guide
+        ' are left unanswered, so the default area stays.
+        main.ShowModal = Function(dlg As Form)
+                             dialogs.Add(dlg.Name)
+                             Dim login As _braririx.frmLogin2 = TryCast(dlg, _braririx.frmLogin2)
+                             If login Is Nothing Then Return DialogResult.Cancel
+                             login.Controls.Find("t_UserName", True)(0).Text = mob
+                             login.Controls.Find("t_Pwd", True)(0).Text = "abc123"
+                             login.Login()
+                             Return login.DialogResult
+                         End Function
+        Try
+            main.Show()
+            Assert.Equal({"frmLogin2", "frmSelectStation", "frmGuideYunBG"}, dialogs)
+            Assert.True(main.Visible)
+            Assert.Equal({userno, mob, "上海"}, {PublicInfo.UserNo, PublicInfo.UserName, PublicInfo.YunArea})
+            Dim grid = CType(main.Controls.Find("Grid", True)(0), DevExpress.XtraGrid.GridControl)
+            Dim texts = CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("信息内容"))).ToList()
+            Assert.Contains("上海到苏州 钢材20吨 " & mob, texts)
+            Assert.DoesNotContain("北京到天津 木材10吨 " & mob, texts)
+        Finally
+            main.Dispose()
+            Directory.SetCurrentDirectory(old)
+            PublicInfo.IsUsed = 0 : PublicInfo.UserNo = "" : PublicInfo.UserName = "" : PublicInfo.Name = ""
+            PublicInfo.CompanyNo = "" : PublicInfo.CompanyName = "" : PublicInfo.TrackPower = 0 : PublicInfo.IsYunTrackUse = 0
+        End Try
+    End Sub
+End Class
