@@ -1,5 +1,3 @@
-Imports System.Data.SqlClient
-
 ''' <summary>
 ''' The page bar under each comment list of frmProInfo (l_pagebar1..6). It pages the approved topics
 ''' of one product (KindNo) and comment type (TypeNo) in [braririx].dbo.BBS, newest first, and hands
@@ -65,19 +63,6 @@ Public Class PageBarCmt
     End Sub
 
     Private Function Rows(ByVal sql As String) As DataTable
-        Dim op As New DBOPYun
-        Try
-            Using cmd As New SqlCommand(sql, op.getConn())
-                cmd.Parameters.AddWithValue("@kindNo", KindNo)
-                cmd.Parameters.AddWithValue("@typeNo", TypeNo)
-                Dim dt As New DataTable
-                Using da As New SqlDataAdapter(cmd)
-                    da.Fill(dt)
-                End Using
-                Return dt
-            End Using
-        Finally
-            op.close()
-        End Try
+        Return _tortaRel.TextRun(sql, "@kindNo", KindNo, "@typeNo", TypeNo).Tables(0)
     End Function
 End Class

@@ -82,8 +82,8 @@ Public Class DA_UserInfo
 End Class
 
 ' The procedure calls (through DBOPYun.exeProc) and parameterised SQL of the DA classes of users and
-' tracking.
-Friend Module DAProcCall
+' tracking, and of the pages that query with values of their own (PageBarCmt, YunManage).
+Public Module DAProcCall
     ' A call of the procedure [braririx].dbo.<name> with the named parameters given as name, value, name,
     ' value, ...; a value Nothing goes as "".
     Friend Function NewProc(ByVal name As String, ByVal ParamArray nameValues() As Object) As SqlCommand
@@ -97,7 +97,7 @@ Friend Module DAProcCall
     End Function
     ' Runs the SQL text sql with the named parameters given as name, value, ... on DBOPYun; Nothing when
     ' it fails.
-    Friend Function TextRun(ByVal sql As String, ByVal ParamArray nameValues() As Object) As DataSet
+    Public Function TextRun(ByVal sql As String, ByVal ParamArray nameValues() As Object) As DataSet
         Dim cmd As SqlCommand = AddParams(New SqlCommand(sql), nameValues)
         Dim db As New DBOPYun
         Dim ds As New DataSet

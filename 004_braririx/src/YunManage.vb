@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports _lanteFen
 Imports _tortaRel
 Imports _56BusinessFacade
@@ -170,23 +169,16 @@ Public Class YunManage
 
 #Region "the store's common steps"
 
-    ''' <summary>Runs sql on DBOPYun with values as @p0, @p1, ...; the rows it returns, if any.</summary>
+    ''' <summary>Runs sql on DBOPYun with values as @p0, @p1, ...; the rows it returns, if any (none when it fails).</summary>
     Friend Shared Function Query(ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
-        Dim op As New DBOPYun
-        Try
-            Using cmd As New SqlCommand(sql, op.getConn())
-                For i As Integer = 0 To values.Length - 1
-                    cmd.Parameters.AddWithValue("@p" & i, values(i))
-                Next
-                Dim dt As New DataTable
-                Using da As New SqlDataAdapter(cmd)
-                    da.Fill(dt)
-                End Using
-                Return dt
-            End Using
-        Finally
-            op.close()
-        End Try
+        Dim nameValues As New List(Of Object)
+        For i As Integer = 0 To values.Length - 1
+            nameValues.Add("@p" & i)
+            nameValues.Add(values(i))
+        Next
+        Dim ds As DataSet = _tortaRel.TextRun(sql, nameValues.ToArray())
+        If ds Is Nothing OrElse ds.Tables.Count = 0 Then Return New DataTable
+        Return ds.Tables(0)
     End Function
 
     ''' <summary>Column col of r as text; "" for no row, no such column or NULL.</summary>
