@@ -34,22 +34,19 @@ Partial Public Class frmMain
 
     ''' <summary>
     ''' The list is being read: its pages stop turning by themselves and the focused row shows.
-    ''' (The views' GotFocus and KeyDown are the grid control's; the DevExpress stand-in raises them
-    ''' there only.)
     ''' </summary>
-    Private Sub GridView1_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Grid.GotFocus
-        If Grid.MainView IsNot GridView1 Then Return
+    Private Sub GridView1_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridView1.GotFocus
         PageYuninfo1.t_autopage.Stop()
         GridView1.OptionsSelection.EnableAppearanceFocusedRow = True
     End Sub
 
-    Private Sub YunMemberView_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Grid.GotFocus
-        If Grid.MainView Is YunMemberView Then PageYuninfo1.t_autopage.Stop()
+    Private Sub YunMemberView_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles YunMemberView.GotFocus
+        PageYuninfo1.t_autopage.Stop()
     End Sub
 
     ''' <summary>Enter opens the focused info, as a double click does.</summary>
-    Private Sub GridView1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Grid.KeyDown
-        If Grid.MainView IsNot GridView1 OrElse e.KeyCode <> Keys.Enter Then Return
+    Private Sub GridView1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles GridView1.KeyDown
+        If e.KeyCode <> Keys.Enter Then Return
         e.Handled = True
         ViewYunInfo()
     End Sub
@@ -95,7 +92,7 @@ Partial Public Class frmMain
         AdvView.OptionsSelection.EnableAppearanceFocusedRow = False
     End Sub
 
-    Private Sub AdvView_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AdvGrid.Click
+    Private Sub AdvView_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AdvView.Click
         AdvView.OptionsSelection.EnableAppearanceFocusedRow = True
         PageYuninfo1.t_autopage.Stop()
     End Sub

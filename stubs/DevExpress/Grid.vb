@@ -92,6 +92,18 @@ Namespace DevExpress.XtraGrid
             MyBase.OnMouseMove(e)
             _view?.RaiseMouseMove(e)
         End Sub
+        Protected Overrides Sub OnClick(e As EventArgs)
+            MyBase.OnClick(e)
+            _view?.RaiseClick(e)
+        End Sub
+        Protected Overrides Sub OnGotFocus(e As EventArgs)
+            MyBase.OnGotFocus(e)
+            _view?.RaiseGotFocus(e)
+        End Sub
+        Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
+            _view?.RaiseKeyDown(e)
+            If Not e.Handled Then MyBase.OnKeyDown(e)
+        End Sub
         ''' <summary>Values the grid cannot format are painted by the view; no error dialog.</summary>
         Protected Overrides Sub OnDataError(displayErrorDialogIfNoHandler As Boolean, e As DataGridViewDataErrorEventArgs)
             e.ThrowException = False
@@ -107,6 +119,9 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Event DataSourceChanged As EventHandler
         Public Event DoubleClick As EventHandler
         Public Event MouseMove As MouseEventHandler
+        Public Event Click As EventHandler
+        Public Event GotFocus As EventHandler
+        Public Event KeyDown As KeyEventHandler
 
         Public Property GridControl As GridControl
             Get
@@ -127,6 +142,15 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
         Friend Sub RaiseMouseMove(e As MouseEventArgs)
             RaiseEvent MouseMove(Me, e)
+        End Sub
+        Friend Sub RaiseClick(e As EventArgs)
+            RaiseEvent Click(Me, e)
+        End Sub
+        Friend Sub RaiseGotFocus(e As EventArgs)
+            RaiseEvent GotFocus(Me, e)
+        End Sub
+        Friend Sub RaiseKeyDown(e As KeyEventArgs)
+            RaiseEvent KeyDown(Me, e)
         End Sub
     End Class
 
