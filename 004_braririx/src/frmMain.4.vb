@@ -134,15 +134,7 @@ Partial Public Class frmMain
         End If
         ' The guide shows for an empty value, "0" or "1". Any other stored value suppresses it.
         If isShowYunGuide = "" Or isShowYunGuide = "0" Or isShowYunGuide = "1" Then
-            Dim frmGuide As New frmGuideYunBG
-            frmGuide.Size = Me.Size
-            frmGuide.frmM = Me
-            frmGuide.StartPosition = FormStartPosition.Manual
-            frmGuide.Location = Me.Location
-            frmGuide.BackColor = Color.Black
-            frmGuide.Opacity = 0.6
-            frmGuide.ShowInTaskbar = False
-            ShowModal(frmGuide)
+            ShowGuide(New frmGuideYunBG)
         End If
 
         '省份城市加载

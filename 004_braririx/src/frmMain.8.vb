@@ -126,17 +126,24 @@ Partial Public Class frmMain
         BindTrackPower()
         If bf_code.ReadNoviceHelp() = "1" Then
             bf_code.SaveNoviceHelp("0")
-            Dim guide As New frmGuideTrackBG
-            guide.frmM = Me
-            guide.Size = Me.Size
-            guide.StartPosition = FormStartPosition.Manual
-            guide.Location = Me.Location
-            guide.BackColor = Color.Black
-            guide.Opacity = 0.6
-            guide.ShowInTaskbar = False
-            guide.ShowDialog()
+            ShowGuide(New frmGuideTrackBG)
         End If
         If HasTrackPower() Then OpenTrackAdm()
+    End Sub
+
+    ''' <summary>
+    ''' Shows a guide's dimmed backdrop over the whole window (frmGuideTrackBG, or frmGuideYunBG at
+    ''' the start); the backdrop opens the guide itself.
+    ''' </summary>
+    Private Sub ShowGuide(ByVal guide As frmGuideTrackBG)
+        guide.frmM = Me
+        guide.Size = Me.Size
+        guide.StartPosition = FormStartPosition.Manual
+        guide.Location = Me.Location
+        guide.BackColor = Color.Black
+        guide.Opacity = 0.6
+        guide.ShowInTaskbar = False
+        ShowModal(guide)
     End Sub
 #End Region
 
@@ -279,12 +286,20 @@ Partial Public Class frmMain
     Private Sub LoadGridImage()
         xx1 = New DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox
         xx2 = New DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox
-        xx1.SmallImages = img_icon
-        xx2.SmallImages = img_icon
+        FillCategoryImages(xx1, xx2, img_icon)
+    End Sub
+
+    ''' <summary>
+    ''' The categories' icons of the info lists: in normal with images 0 to 7 of images, in focused
+    ''' (the focused row) with 8 to 15. frmMain and frmSearchYunInfo share it.
+    ''' </summary>
+    Friend Shared Sub FillCategoryImages(ByVal normal As DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox, ByVal focused As DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox, ByVal images As ImageList)
+        normal.SmallImages = images
+        focused.SmallImages = images
         Dim names() As String = {"云车源", "云协作", "云曝光", "云货源", "云人才", "云知道", "云资讯", "云交易"}
         For i As Integer = 0 To names.Length - 1
-            xx1.Items.AddRange(New Object() {New DevExpress.XtraEditors.Controls.ImageComboBoxItem(names(i), names(i), i)})
-            xx2.Items.AddRange(New Object() {New DevExpress.XtraEditors.Controls.ImageComboBoxItem(names(i), names(i), i + 8)})
+            normal.Items.AddRange(New Object() {New DevExpress.XtraEditors.Controls.ImageComboBoxItem(names(i), names(i), i)})
+            focused.Items.AddRange(New Object() {New DevExpress.XtraEditors.Controls.ImageComboBoxItem(names(i), names(i), i + 8)})
         Next
     End Sub
 
