@@ -13,23 +13,13 @@ Namespace My
             End Get
         End Property
 
-        ' Under Mono, a SOAP proxy's base constructor starts System.Web, which points ConfigurationManager
-        ' at web.config files from then on: the program's connection strings and appSettings would be gone
-        ' after the first proxy. The proxies read their address here right after that constructor, so the
-        ' program's own configuration system is put back here (nothing to do on .NET).
-        Private Shared Sub KeepProgramConfig()
-            Dim f = GetType(Global.System.Configuration.ConfigurationManager).GetField("configSystem", Global.System.Reflection.BindingFlags.NonPublic Or Global.System.Reflection.BindingFlags.Static)
-            If f Is Nothing OrElse f.GetValue(Nothing)?.GetType().Name <> "HttpConfigurationSystem" Then Return
-            f.SetValue(Nothing, Global.System.Activator.CreateInstance(f.FieldType.Assembly.GetType("System.Configuration.ClientConfigurationSystem"), True))
-        End Sub
-
         ''' <summary>The IP web service (WebPublicFunction.PublicFunction).</summary>
         <Global.System.Configuration.ApplicationScopedSetting(),
          Global.System.Configuration.SpecialSetting(Global.System.Configuration.SpecialSetting.WebServiceUrl),
          Global.System.Configuration.DefaultSettingValue("http://127.0.0.1:8056/publicfunction.asmx")>
         Public ReadOnly Property lanteFen_WebPublicFunction_PublicFunction() As String
             Get
-                KeepProgramConfig()
+                Global._lanteFen.ProgramConfig.KeepProgramConfig()
                 Return CStr(Me("lanteFen_WebPublicFunction_PublicFunction"))
             End Get
         End Property
