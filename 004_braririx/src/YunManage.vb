@@ -57,7 +57,7 @@ Public Class YunManage
             AddLink("l_try_" & i, 680, y + 30, "申请试用", AddressOf Try_Click)
             AddLink("l_buy_" & i, 760, y + 30, "立即购买", AddressOf Buy_Click)
             AddLabel("l_line_" & i, 8, y + 74, 852, 1, "").BackColor = Color.Gainsboro
-            ReloadMyPro(CStr(i))
+            ShowPro(i)
             ReloadState(CStr(i))
         Next
     End Sub
@@ -111,6 +111,12 @@ Public Class YunManage
                 If fresh.Table.Columns.Contains(c.ColumnName) Then r(c) = fresh(c.ColumnName)
             Next
         End If
+        ShowPro(i)
+    End Sub
+
+    ''' <summary>Shows row i's product: name and version, counters, description.</summary>
+    Private Sub ShowPro(ByVal i As Integer)
+        Dim r As DataRow = dtPro.Rows(i)
         GetMyCtlByName(p_pro, "l_name_" & i).Text = Txt(r, "proName") & "  " & Txt(r, "version")
         GetMyCtlByName(p_pro, "l_count_" & i).Text = "下载数：" & Txt(r, "setupNum") & "    试用数：" & Txt(r, "tryNum") & "    购买数：" & Txt(r, "buyNum")
         GetMyCtlByName(p_pro, "l_desc_" & i).Text = Txt(r, "description")

@@ -47,11 +47,8 @@ Partial Public Class frmProInfo
         l_progressbg.Visible = False
         l_percent.Visible = False
         l_desc.Text = "尊敬的56云用户" & IIf(PublicInfo.UserName = "", "", "：" & PublicInfo.UserName) & "，您好！"
-        Try
-            ' 关注数 counts the openings of this page.
-            YunManage.Query("update [braririx].dbo.YunStorePro set dotNum = dotNum + 1 where isdel = 0 and proNo = @p0", proNo)
-        Catch ex As Exception
-        End Try
+        ' 关注数 counts the openings of this page.
+        YunManage.Query("update [braririx].dbo.YunStorePro set dotNum = dotNum + 1 where isdel = 0 and proNo = @p0", proNo)
         ReloadState()
         Timer2.Start()
     End Sub
