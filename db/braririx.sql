@@ -29,7 +29,7 @@
 -- MobCheckCode is where the SMS-code service records the codes it sends (mob, code, kind
 -- 0 register / 1 find password, state 1 sent / 0 send failed); Get_CheckCode and Get_FindPwd read it.
 -- Reference data seeded: codeadm counters, keywords, stations, URL links, default track types,
--- tracking SMS templates, store products and their screenshots.
+-- tracking SMS templates, store products and their screenshots, post templates.
 SET SESSION sql_mode = 'NO_ENGINE_SUBSTITUTION';
 
 -- ---------------------------------------------------------------- posts
@@ -1411,3 +1411,22 @@ INSERT INTO YunStoreImg (proNo, imgsrc, imgsrc2) VALUES
  ('P00005', 'http://127.0.0.1:8056/store/img/P00005_2_s.png', 'http://127.0.0.1:8056/store/img/P00005_2.png'),
  ('P00006', 'http://127.0.0.1:8056/store/img/P00006_1_s.png', 'http://127.0.0.1:8056/store/img/P00006_1.png'),
  ('P00006', 'http://127.0.0.1:8056/store/img/P00006_2_s.png', 'http://127.0.0.1:8056/store/img/P00006_2.png');
+
+-- Two post templates for each type frmAddInfo offers (yunTypeNo 1 云货源 .. 8 云配送).
+INSERT INTO YunInfoModel (id, yunTypeNo, modelName, InfoContent, orderByNo) VALUES
+ (1, '1', '整车', '【出发地】到【目的地】，【货物】【重量】吨，求【车长】米车∽装车时间：【装车时间】', 1),
+ (2, '1', '零担', '【出发地】到【目的地】，零担【件数】件，约【重量】公斤，求拼车', 2),
+ (3, '2', '回程车', '【车长】米【车型】，【所在地】回【目的地】，可载【载重】吨，求货∽发车时间：【发车时间】', 1),
+ (4, '2', '长期车源', '长期有【车长】米【车型】，跑【线路】，求长期货源', 2),
+ (5, '3', '出售', '出售【物品】【数量】，【成色】，价格【价格】元∽看货地点：【地点】', 1),
+ (6, '3', '求购', '求购【物品】【数量】，预算【价格】元∽要求：【要求】', 2),
+ (7, '4', '线路合作', '【公司】有【线路】专线，寻求合作∽合作方式：【合作方式】', 1),
+ (8, '4', '仓储合作', '【地点】有仓库【面积】平方米，寻求仓储合作', 2),
+ (9, '5', '招聘', '招聘【职位】【人数】名，工作地点：【工作地点】∽要求：【要求】，待遇：【待遇】', 1),
+ (10, '5', '求职', '求职【职位】，【年限】年经验，期望工作地点：【工作地点】', 2),
+ (11, '6', '曝光', '曝光【对象】，【事由】∽经过：【经过】', 1),
+ (12, '6', '提醒', '【时间】在【地点】遇到【事件】，请同行注意', 2),
+ (13, '7', '提问', '请问【问题】？∽补充：【补充说明】', 1),
+ (14, '7', '运价', '请问【出发地】到【目的地】，【货物】【重量】吨，运价多少？', 2),
+ (15, '8', '同城配送', '承接【城市】同城配送，【车型】【数量】辆∽价格：【价格】', 1),
+ (16, '8', '区域配送', '承接【城市】到【区域】的配送，【时效】送达', 2);

@@ -28,7 +28,10 @@ Public Class ProcedureTests
     <Fact>
     Public Sub PublishThenListThenOpen()
         Dim mob As String = Nothing, userno As String = NewUser(mob)
-        Dim text As String = "上海到广州 整车 " & Guid.NewGuid.ToString("N")
+        ' frmAddInfo lists the templates of the chosen type; the text is the first with its fields filled.
+        Dim models() As DataRow = New DA_YunInfoModel().Info("id,yunTypeNo,modelName,InfoContent,orderByNo", "", "").Select("yunTypeNo = '1'", " orderByNo asc ")
+        Dim text As String = System.Text.RegularExpressions.Regex.Replace(models(0)("InfoContent"),
+            "【[^】]*】", "上海").Replace("∽", vbNewLine) & Guid.NewGuid.ToString("N")
         Assert.Equal(1S, Publish("1", "上海", text, mob, userno, "广东"))
         Assert.Equal(0S, Publish("1", "上海", text, mob, userno, "广东"))
         ' frmViewMyInfo lists it; the viewer opens it and counts the view.
