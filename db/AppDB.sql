@@ -251,4 +251,4 @@ INSERT INTO MobileAddress (number2, Province, Prefecture) VALUES
  (1361234, '江苏', '南京'), (1371234, '浙江', '杭州'), (1501234, '广东', '广州'), (1861234, '山东', '济南');
 
 INSERT INTO VersionInfo (type, version, minversion, remark, downurl) VALUES
- ('0', '1.0.1', '1.0.0', '1. 新增货物跟踪批量导入。\r\n2. 优化信息搜索速度。\r\n3. 修正若干已知问题。', 'http://127.0.0.1:8056/update/setup.exe');
+ ('0', '1.0.1', '1.0.0', CONCAT_WS(CHAR(13, 10 USING utf8mb4), '1. 新增货物跟踪批量导入。', '2. 优化信息搜索速度。', '3. 修正若干已知问题。'), 'http://127.0.0.1:8056/update/setup.exe');
