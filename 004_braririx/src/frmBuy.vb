@@ -134,9 +134,9 @@ Public Class frmBuy
 
                 Me.db_mem.insertUser("[isadmin],code,cname,companyno,company,inptman", "1,'" & SafeSql(mob) & "','" & SafeSql(PublicInfo.Name) & "','" & SafeSql(compNo) & "','" & SafeSql(compName) & "','" & SafeSql(mob) & "'")
 
-                ' The new member row gets power 2, and the buy column receives tryTime as it
-                ' stands at this point, because nothing has loaded it yet.
-                Me.db_mem.insert("memberno,membername,inptman," & dt.Rows(0).Item("powerFiledName") & "," & dt.Rows(0).Item("buyFiledName") & " ", "'" & SafeSql(compNo) & "','" & SafeSql(compName) & "','" & SafeSql(mob) & "',2,'" & tryTime & "'")
+                ' The new member row has neither bought nor tried, as the re-query below shows it
+                ' (tryTime is unset here, and no date column takes its year 1).
+                Me.db_mem.insert("memberno,membername,inptman," & dt.Rows(0).Item("powerFiledName") & "," & dt.Rows(0).Item("buyFiledName") & " ", "'" & SafeSql(compNo) & "','" & SafeSql(compName) & "','" & SafeSql(mob) & "',0,'1900-01-01'")
                 ' This re-query does not read back the row just inserted: it selects a constant
                 ' row with power 0 and 1900-01-01 dates, so a newly created member is shown as
                 ' neither bought nor tried for this session.
