@@ -798,7 +798,7 @@ CREATE PROCEDURE Get_YunInfoDt(IN P0 VARCHAR(20))
 BEGIN
   UPDATE yuninfo y SET y.isdot = y.isdot + 1 WHERE y.id = P0 AND y.isdel = 0;
   SELECT y.id, y.infono, y.isdot, y.jsdot, y.collectnum, y.replynum, y.contents, y.contenthead, y.name, y.inpttime,
-         y.type, y.typename, y.viewarea AS Station, y.UserNo AS userno, y.mob, y.tel, y.qq, y.area, y.ishide,
+         y.type, y.typename, y.station AS Station, y.UserNo AS userno, y.mob, y.tel, y.qq, y.area, y.ishide,
          y.MobArea, y.pid, y.keywords, y.isstate
   FROM yuninfo y WHERE y.id = P0 AND y.isdel = 0;
 END//
@@ -1374,6 +1374,10 @@ INSERT INTO KeyWords (type, keywords, orderbyno) VALUES
  (6, '骗子', 1), (6, '曝光', 2),
  (7, '驾驶技巧', 1), (7, '报关', 2), (7, '保险', 3),
  (8, '配送', 1), (8, '新闻', 2), (8, '同城', 3);
+-- Type -1 (地区导航 in frmMain) offers the stations.
+INSERT INTO KeyWords (type, keywords, orderbyno)
+SELECT -1, s.station, s.orderbyno FROM StationInfo s
+WHERE s.isdel = 0 AND NOT EXISTS (SELECT 1 FROM KeyWords k WHERE k.type = -1 AND k.keywords = s.station);
 
 INSERT INTO UrlLink (id, name, url) VALUES
  (1, '首页', 'http://127.0.0.1:8056/index.html'), (2, '网站', 'http://127.0.0.1:8056/web/index.html');

@@ -48,4 +48,47 @@ Public Class StartTests
             PublicInfo.CompanyNo = "" : PublicInfo.CompanyName = "" : PublicInfo.TrackPower = 0 : PublicInfo.IsYunTrackUse = 0
         End Try
     End Sub
+
+    <Fact>
+    Public Sub AGuestGoesOnFromTheStartsLoginAndSeesTheInfosOfTheDefaultArea()
+        Dim mob As String = NewMob()
+        Assert.Equal(1S, Publish("1", "上海", "上海到杭州 钢材5吨 " & mob, mob, ""))
+        StartAsGuest(Sub(main, dialogs)
+                         Assert.Equal({"frmLogin2", "frmSelectStation", "frmGuideYunBG"}, dialogs)
+                         Assert.True(main.Visible)
+                         Assert.Equal({"", "", "上海"}, {PublicInfo.UserNo, PublicInfo.UserName, PublicInfo.YunArea})
+                         Dim grid = CType(main.Controls.Find("Grid", True)(0), DevExpress.XtraGrid.GridControl)
+                         Assert.Contains("上海到杭州 钢材5吨 " & mob, CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("信息内容"))))
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheSearchBarShowsThePanelOfTheStartingCategory()
+        ' 搜云货源 is marked at the start: the bar shows its places and keyword, not another category's.
+        StartAsGuest(Sub(main, dialogs)
+                         Assert.Equal({True, False, False}, {"p_YunSear1", "p_YunSear2", "p_YunSear3"}.Select(Function(n) main.Controls.Find(n, True)(0).Visible))
+                     End Sub)
+    End Sub
+
+    ' The start as a guest: 游客进入 in frmLogin2, the station picker and the guide left unanswered.
+    Private Shared Sub StartAsGuest(ByVal check As Action(Of _braririx.frmMain, List(Of String)))
+        Dim old As String = Directory.GetCurrentDirectory, dir As String = Path.Combine(Path.GetTempPath, Guid.NewGuid.ToString("N"))
+        Directory.CreateDirectory(dir)
+        Directory.SetCurrentDirectory(dir)
+        Dim dialogs As New List(Of String), main As New _braririx.frmMain
+        main.ShowModal = Function(dlg As Form)
+                             dialogs.Add(dlg.Name)
+                             If Not TypeOf dlg Is _braririx.frmLogin2 Then Return DialogResult.Cancel
+                             Dim guest As LinkLabel = CType(dlg.Controls.Find("l_guest", True)(0), LinkLabel)
+                             GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(guest, {New LinkLabelLinkClickedEventArgs(guest.Links(0))})
+                             Return dlg.DialogResult
+                         End Function
+        Try
+            main.Show()
+            check(main, dialogs)
+        Finally
+            main.Dispose()
+            Directory.SetCurrentDirectory(old)
+        End Try
+    End Sub
 End Class

@@ -204,6 +204,7 @@ Public Class YunManage
     ''' The member's status for product pro, as frmBuy reads it: the product names the columns of
     ''' [211].ENC.dbo.MemberInfo (row memberno = the member's company) that hold power (0 none,
     ''' 1 bought, 2 trial), the purchase expiry and the trial expiry, judged by the server's clock.
+    ''' 云跟踪 (P00006) keeps them on the user instead (UserInfo, as frmBuy's BindPowerTrack reads them).
     ''' </summary>
     Friend Shared Function ProState(ByVal pro As DataRow, ByRef power As Integer) As String
         power = 0
@@ -211,7 +212,8 @@ Public Class YunManage
         Dim bf As String = Txt(pro, "buyFiledName").Replace("]", "")
         Dim tf As String = Txt(pro, "tryFiledName").Replace("]", "")
         If PublicInfo.CompanyNo <> "" AndAlso pf <> "" AndAlso bf <> "" AndAlso tf <> "" Then
-            Dim dt As DataTable = Query("select [" & pf & "] power, [" & bf & "] buyTime, [" & tf & "] tryTime, getdate() myNowDate from [211].ENC.dbo.MemberInfo where isdel = 0 and memberno = @p0", PublicInfo.CompanyNo)
+            Dim src As String = IIf(Txt(pro, "proNo") = "P00006", "[braririx].dbo.UserInfo where isdel = 0 and mob = @p1", "[211].ENC.dbo.MemberInfo where isdel = 0 and memberno = @p0")
+            Dim dt As DataTable = Query("select [" & pf & "] power, [" & bf & "] buyTime, [" & tf & "] tryTime, getdate() myNowDate from " & src, PublicInfo.CompanyNo, PublicInfo.UserName)
             If dt.Rows.Count > 0 AndAlso Not IsDBNull(dt.Rows(0)("power")) Then
                 Dim r As DataRow = dt.Rows(0)
                 power = CInt(r("power"))
@@ -245,6 +247,10 @@ Public Class YunManage
         End If
         Dim agree As New frmTryAgreeMent
         If agree.ShowDialog() <> DialogResult.Yes Then Return False
+        If Txt(pro, "proNo") = "P00006" Then
+            MsgBox("56云跟踪服务已开通，免费试用" & TryTrack() & "天！", 64, "温馨提示")
+            Return True
+        End If
         Dim bf As New BF_MemberInfo
         If bf.tryUse(PublicInfo.UserName, PublicInfo.Name, Txt(pro, "powerFiledName"), Txt(pro, "tryFiledName"), Txt(pro, "proNo"), Txt(pro, "proName")) Then
             MsgBox("申请试用成功！", 64, "温馨提示")
@@ -252,6 +258,22 @@ Public Class YunManage
         End If
         MsgBox("申请试用失败，请稍候重试！", 64, "温馨提示")
         Return False
+    End Function
+
+    ''' <summary>
+    ''' 云跟踪's trial (免费试用开通): the member's 云跟踪 runs on trial for the configured days
+    ''' (DA_Proc.GetUseDay); a member without a company gets one as frmBuy's trial does. The days.
+    ''' </summary>
+    Friend Shared Function TryTrack() As Integer
+        Dim proc As New DA_Proc
+        If PublicInfo.CompanyNo = "" Then
+            PublicInfo.CompanyName = "试用用户" & PublicInfo.UserName
+            PublicInfo.CompanyNo = proc.SaveCompanyInfo(PublicInfo.UserName, PublicInfo.CompanyName)
+        End If
+        Dim days As Integer = Math.Max(proc.GetUseDay(PublicInfo.UserName, "track"), 0)
+        Query("update [braririx].dbo.UserInfo set trackPower = 2, trackTryTime = @p0 where isdel = 0 and userno = @p1", Now.Date.AddDays(days).ToString("yyyy-MM-dd"), PublicInfo.UserNo)
+        PublicInfo.TrackPower = 2
+        Return days
     End Function
 
     ''' <summary>Opens the order form for the product.</summary>

@@ -64,7 +64,7 @@ Public Class frmBuyEdit
             Dim dt As DataTable = db_mem.search(dt_pro.Rows(0).Item("powerFiledName") _
                                             & "," & dt_pro.Rows(0).Item("buyFiledName") _
                                             & "," & dt_pro.Rows(0).Item("tryFiledName") _
-                                            & "," & "getDate() myNowDate ", " and memberno = '" & Replace(PublicInfo.UserName, "'", "''") & "'", "")
+                                            & "," & "getDate() myNowDate ", " and memberno = '" & Replace(PublicInfo.CompanyNo, "'", "''") & "'", "")
             If dt.Rows.Count > 0 Then
                 power = dt.Rows(0).Item(dt_pro.Rows(0).Item("powerFiledName"))
                 buyTime = dt.Rows(0).Item(dt_pro.Rows(0).Item("buyFiledName"))

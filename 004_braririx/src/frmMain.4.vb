@@ -45,6 +45,10 @@ Partial Public Class frmMain
 
         '显示登录窗体
         Dim loginForm As New frmLogin2
+        ' 游客进入: the start's login also lets the user go on as a guest (no member).
+        Dim guest As New LinkLabel With {.Name = "l_guest", .Text = "游客进入", .AutoSize = True, .Location = New Point(399, 101)}
+        AddHandler guest.LinkClicked, Sub() loginForm.DialogResult = DialogResult.Yes
+        loginForm.Panel2.Controls.Add(guest)
         LoginResult = (ShowModal(loginForm) = DialogResult.Yes)
 
         If LoginResult = True Then

@@ -11,7 +11,8 @@ Partial Public Class frmMain
     Inherits _lanteFen.FormCss
 
     ''' <summary>
-    ''' Set in frmMain_Load from the startup login dialog: True once a member has logged in.
+    ''' Set in frmMain_Load from the startup login dialog: True once a member has logged in or a
+    ''' guest went on.
     ''' </summary>
     Private LoginResult As Boolean
     ''' <summary>
@@ -41,7 +42,7 @@ Partial Public Class frmMain
         ' The left menu's designer colour, and the colour ActiveImage marks the current entry with.
         menuColor = Color.FromArgb(220, 239, 246)
         menuActColor = Color.FromArgb(168, 208, 238)
-        SearFlag = 1
+        b_Sear_Click(b_Sear_1, EventArgs.Empty) ' 搜云货源 (SearFlag 1) and its panel p_YunSear1
         ' The couriers of the track search ("code/letter name"), as the supplier list names them.
         arrComTrack = frmSupplier.arrComTrack
         ' The version the program runs, from version.txt beside it (BF_Code.ReadVersion).
@@ -328,7 +329,7 @@ Partial Public Class frmMain
         Next
         p_YunSear1.Visible = (SearFlag = 1 OrElse SearFlag = 2)
         p_YunSear3.Visible = (SearFlag = 9 OrElse SearFlag = 10)
-        p_YunSear2.Visible = Not (p_YunSear1.Visible OrElse p_YunSear3.Visible)
+        p_YunSear2.Visible = Not (SearFlag = 1 OrElse SearFlag = 2 OrElse SearFlag = 9 OrElse SearFlag = 10)
     End Sub
 
     ''' <summary>

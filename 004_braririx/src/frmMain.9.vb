@@ -135,10 +135,7 @@ Partial Public Class frmMain
         showtitle()
     End Sub
 
-    ''' <summary>
-    ''' 免费试用开通: after the agreement the member's 云跟踪 runs on trial for the configured days
-    ''' (DA_Proc.GetUseDay); a member without a company gets one as frmBuy's trial does.
-    ''' </summary>
+    ''' <summary>免费试用开通: after the agreement, 云跟踪's trial (YunManage.TryTrack).</summary>
     Private Sub b_trackTry_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles b_trackTry.Click
         If Not YunManage.NeedLogin() Then Return
         showtitle()
@@ -148,13 +145,7 @@ Partial Public Class frmMain
             Return
         End If
         If (New frmTryAgreeMent).ShowDialog() <> DialogResult.Yes Then Return
-        If PublicInfo.CompanyNo = "" Then
-            PublicInfo.CompanyName = "试用用户" & PublicInfo.UserName
-            PublicInfo.CompanyNo = proc.SaveCompanyInfo(PublicInfo.UserName, PublicInfo.CompanyName)
-        End If
-        Dim days As Integer = Math.Max(proc.GetUseDay(PublicInfo.UserName, "track"), 0)
-        YunManage.Query("update [braririx].dbo.UserInfo set trackPower = 2, trackTryTime = @p0 where isdel = 0 and userno = @p1", Now.Date.AddDays(days).ToString("yyyy-MM-dd"), PublicInfo.UserNo)
-        PublicInfo.TrackPower = 2
+        Dim days As Integer = YunManage.TryTrack()
         BindTrackPower()
         MsgBox("56云跟踪服务已开通，免费试用" & days & "天！", 64, "56云提示")
     End Sub

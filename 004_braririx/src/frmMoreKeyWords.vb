@@ -1,8 +1,8 @@
 Imports _lanteFen
 ''' <summary>
 ''' The keyword picker of the searches (更多 in frmSearchYunInfo; 地区导航, 分类导航 and
-''' 更多分类和地区 in frmMain): frmSelectKeyWords' tag list for the info type InitType (-1, the
-''' followed info, takes types 1 and 2). After Yes the ticked keywords are in SearKey, separated
+''' 更多分类和地区 in frmMain): frmSelectKeyWords' tag list for the info type InitType (-1, 地区导航,
+''' lists the stations). After Yes the ticked keywords are in SearKey, separated
 ''' by spaces, and SearType is the type to search them in.
 ''' </summary>
 Public Class frmMoreKeyWords

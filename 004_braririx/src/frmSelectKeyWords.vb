@@ -8,8 +8,7 @@ Public Class frmSelectKeyWords
         g1.Controls.Clear()
         ' Doubling single quotes keeps a type containing an apostrophe from breaking the Select
         ' filter expression.
-        ' Type -1 (the followed info) takes the tags of its two types, 云货源 and 云车源.
-        Dim drs() As DataRow = PublicInfo.KeyWordsDT.Select(IIf(typestr = "-1", "type in ('1','2')", "type='" & Replace(typestr, "'", "''") & "'"), "orderbyno asc")
+        Dim drs() As DataRow = PublicInfo.KeyWordsDT.Select("type='" & Replace(typestr, "'", "''") & "'", "orderbyno asc")
         Dim i As Short = 0
         Dim cb_one, cb As CheckBox
         For i = 0 To drs.Length - 1

@@ -20,8 +20,11 @@ Public Class frmViewInfo
         End If
         Dim dr As DataRow = dt.Rows(0)
         yuninfono = Convert.ToString(dr("infono"))
+        ' The info's station, else the stations it is shown in, as frmViewMyInfo reads them.
+        Dim station As String = Convert.ToString(dr("Station"))
+        If station = "" Then station = String.Join(",", proc.Get_InfoStationRel(yuninfono).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("station"))))
         L_InfoTitle.Text = IIf(isTop = 1, "【推广】", "") & (New _56BusinessFacade.BF_YunInfo).GetYunType(Convert.ToString(dr("type"))) _
-            & "  " & Convert.ToString(dr("Station")) & "站"
+            & "  " & station & "站"
         Me.Text = L_InfoTitle.Text
         l_inpttime.Text = "发布时间：" & Convert.ToString(dr("inpttime"))
         t_content.Text = Convert.ToString(dr("contents"))
