@@ -798,7 +798,7 @@ CREATE PROCEDURE Get_YunInfoDt(IN P0 VARCHAR(20))
 BEGIN
   UPDATE yuninfo y SET y.isdot = y.isdot + 1 WHERE y.id = P0 AND y.isdel = 0;
   SELECT y.id, y.infono, y.isdot, y.jsdot, y.collectnum, y.replynum, y.contents, y.contenthead, y.name, y.inpttime,
-         y.type, y.typename, y.station AS Station, y.UserNo AS userno, y.mob, y.tel, y.qq, y.area, y.ishide,
+         y.type, y.typename, y.viewarea AS Station, y.UserNo AS userno, y.mob, y.tel, y.qq, y.area, y.ishide,
          y.MobArea, y.pid, y.keywords, y.isstate
   FROM yuninfo y WHERE y.id = P0 AND y.isdel = 0;
 END//

@@ -121,9 +121,9 @@ Public Class FormsTests
 
     <Fact>
     Public Sub AnInfosWindowNamesItsStations()
-        ' One info of 上海 also shown in 广东, one with no station of its own shown in 北京.
+        ' One info of 上海 with no stations picked (its stations are read), one shown in 北京.
         Dim mob As String = NewMob()
-        Assert.Equal(1S, Publish("1", "上海", "货源 " & mob, mob, "", "广东"))
+        Assert.Equal(1S, Publish("1", "上海", "货源 " & mob, mob, ""))
         Assert.Equal(1S, Publish("2", "", "车源 " & mob, mob, "", "北京"))
         Dim ids = New DA_Info().Info("id", " and mob = '" & mob & "'", " order by id").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("id"))).ToList()
         Dim titles As New List(Of String)
