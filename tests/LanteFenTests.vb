@@ -57,6 +57,48 @@ Public Class LanteFenTests
     End Sub
 
     <Fact>
+    Public Sub BorderlessFormsIgnoreAPressWhereUser32IsMissing()
+        ' A press on frmLogin2 (a FormCss) or frmSetPhoto starts their window drag through user32.
+        For Each f As Form In {New _braririx.frmLogin2, New _braririx.frmSetPhoto}
+            Using f
+                GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+            End Using
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub ADialogThatDisposesItselfGivesItsOwnerBack()
+        ' The station picker's 退出 disposes the dialog; the timer closes it if that fails.
+        Using owner As New Form, picker As New _braririx.frmAreaBoxList, t As New Timer With {.Interval = 500}
+            AddHandler t.Tick, Sub()
+                                   t.Stop()
+                                   CType(picker.Controls.Find("b_exit", True)(0), Button).PerformClick()
+                                   If Not picker.IsDisposed Then picker.Close()
+                               End Sub
+            owner.Show()
+            t.Start()
+            picker.ShowDialog(owner)
+            Assert.True(picker.IsDisposed)
+            Assert.True(owner.Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EmptyListGridsTakeTheFocus()
+        ' 我的订单 and 我的购物车 of a member with no orders or cart rows.
+        For Each f As Form In {New _braririx.frmMyOrder, New _braririx.frmCarList}
+            Using f
+                f.Show()
+                Dim grid As myDataGrid = CType(f.Controls.Find("DG", True)(0), myDataGrid)
+                Assert.Equal(0, CType(grid.DataSource, DataTable).Rows.Count)
+                grid.Focus()
+                f.SelectNextControl(grid, True, True, True, True)
+                Assert.False(grid.Focused)
+            End Using
+        Next
+    End Sub
+
+    <Fact>
     Public Sub GetCodeRaisesItsCounter()
         ' frmBuy's order numbers: the prefix and the raised counter.
         Dim a As String = PublicClass.GetCode("YunOrder"), b As String = PublicClass.GetCode("YunOrder")

@@ -48,4 +48,26 @@ Public Class StartTests
             PublicInfo.CompanyNo = "" : PublicInfo.CompanyName = "" : PublicInfo.TrackPower = 0 : PublicInfo.IsYunTrackUse = 0
         End Try
     End Sub
+
+    <Fact>
+    Public Sub TheTrayIconGoesWithTheMainWindow()
+        ' Closing the main window to exit disposes it (frmMain_Closing, b_exit_Click).
+        Dim main As New _braririx.frmMain, disposed As Boolean
+        Dim tray = CType(GetType(_braririx.frmMain).GetProperty("NotifyIcon1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(main), NotifyIcon)
+        AddHandler tray.Disposed, Sub() disposed = True
+        main.Dispose()
+        Assert.True(disposed)
+    End Sub
+
+    <Fact>
+    Public Sub ExportedTrackingRecordsReadInChinese()
+        ' frmTrackSearDetail's export writes in Encoding.Default, which LANG=zh_CN.UTF-8 gives where that
+        ' locale exists (tests/run and ./start make it).
+        Dim file As String = Path.GetTempFileName
+        Using sw As New StreamWriter(file, False, System.Text.Encoding.Default)
+            sw.WriteLine("SF1000000001  已签收")
+        End Using
+        Assert.Equal("SF1000000001  已签收", IO.File.ReadAllText(file, System.Text.Encoding.Default).TrimEnd)
+        IO.File.Delete(file)
+    End Sub
 End Class

@@ -5,6 +5,8 @@ Partial Class FormCss
 
     '窗体重写 dispose 以清理组件列表。
     Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        ' A dialog that disposes itself is closed first: Mono gives its owner back only on a close.
+        If disposing AndAlso Me.Modal Then Me.Close()
         If disposing Then
             If Not (components Is Nothing) Then
                 components.Dispose()

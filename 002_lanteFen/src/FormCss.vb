@@ -39,6 +39,17 @@ Public Class FormCss
         End If
     End Sub
 
+    ''' <summary>
+    ''' The borderless forms drag their window through user32 in their MouseDown handlers; where user32
+    ''' is missing (Mono: EntryPointNotFoundException or DllNotFoundException) the press does nothing.
+    ''' </summary>
+    Protected Overrides Sub OnMouseDown(ByVal e As System.Windows.Forms.MouseEventArgs)
+        Try
+            MyBase.OnMouseDown(e)
+        Catch ex As TypeLoadException
+        End Try
+    End Sub
+
     Public Sub ClearControl(ByVal w As Control)
         Dim t As Control
         For Each t In w.Controls

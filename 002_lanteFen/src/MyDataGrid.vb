@@ -133,6 +133,18 @@ Partial Public Class myDataGrid
     End Function
 
     ''' <summary>
+    ''' Mono's DataGrid edits the current cell once it has raised Enter: an empty grid has no row to edit,
+    ''' so it is left not editing (its Leave would end the edit of that row).
+    ''' </summary>
+    Protected Overrides Sub OnEnter(ByVal e As System.EventArgs)
+        Try
+            MyBase.OnEnter(e)
+        Catch ex As IndexOutOfRangeException
+            CancelEditing()
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Any current-cell move reduces the highlight to one row; m is left as it is.
     ''' </summary>
     Private Sub CurrentCellChanged1(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.CurrentCellChanged

@@ -68,6 +68,9 @@ Partial Public Class frmMain
 
     Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
         If disposing AndAlso components IsNot Nothing Then components.Dispose()
+        ' Mono's NotifyIcon joins no container: every exit disposes it here, as menu_exit_Click does first,
+        ' or its finalizer fails at the end (ObjectDisposedException).
+        If disposing Then NotifyIcon1.Dispose()
         MyBase.Dispose(disposing)
     End Sub
 

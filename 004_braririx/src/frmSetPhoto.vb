@@ -19,11 +19,15 @@ Public Class frmSetPhoto
     Const HTCAPTION As Int32 = 2
     '注意注释声明，重覆的鼠标事件只需要添加一句就可，只要name不相同，其它可原样COPY
     Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
-        Call ReleaseCapture()
-        ' ReleaseCapture drops the mouse capture the form took on the press. Sending
-        ' WM_NCLBUTTONDOWN with HTCAPTION then makes Windows treat the press as a title-bar press,
-        ' so the borderless window can be dragged by its background.
-        Call SendMessage(CInt(Me.Handle.ToInt64), WM_NCLBUTTONDOWN, HTCAPTION, 0)
+        ' Where user32 is missing (Mono) the press does nothing.
+        Try
+            Call ReleaseCapture()
+            ' ReleaseCapture drops the mouse capture the form took on the press. Sending
+            ' WM_NCLBUTTONDOWN with HTCAPTION then makes Windows treat the press as a title-bar press,
+            ' so the borderless window can be dragged by its background.
+            Call SendMessage(CInt(Me.Handle.ToInt64), WM_NCLBUTTONDOWN, HTCAPTION, 0)
+        Catch ex As TypeLoadException
+        End Try
     End Sub
 
 #End Region
