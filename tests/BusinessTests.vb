@@ -158,25 +158,4 @@ Public Class BusinessTests
             ResetPublicInfo()
         End Try
     End Sub
-
-    Private Shared Sub ResetPublicInfo()
-        PublicInfo.IsUsed = 0 : PublicInfo.UserNo = "" : PublicInfo.UserName = "" : PublicInfo.Name = ""
-        PublicInfo.CompanyNo = "" : PublicInfo.CompanyName = "" : PublicInfo.Account = 0
-        PublicInfo.MemberLevel = 0 : PublicInfo.MemberExp = 0 : PublicInfo.MemberScore = 0
-        PublicInfo.IsYunTrackUse = 0 : PublicInfo.TrackPower = 0 : PublicInfo.IsOur = 0 : PublicInfo.Photo = 0
-        PublicInfo.SysMsgState = 0 : PublicInfo.SysMsgContext = ""
-    End Sub
-
-    ' Runs body with a new temporary directory as the current one (BF_Code's files are relative).
-    Private Shared Sub InTempDirectory(ByVal body As Action)
-        Dim old As String = Directory.GetCurrentDirectory, dir As String = Path.Combine(Path.GetTempPath, Guid.NewGuid.ToString("N"))
-        Directory.CreateDirectory(dir)
-        Directory.SetCurrentDirectory(dir)
-        Try
-            body()
-        Finally
-            Directory.SetCurrentDirectory(old)
-            Directory.Delete(dir, True)
-        End Try
-    End Sub
 End Class

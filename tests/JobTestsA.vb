@@ -227,24 +227,4 @@ Public Class JobTestsA
         If TypeOf c Is AxSHDocVw.AxWebBrowser Then Return c.Controls(0).Text
         Return String.Concat(c.Controls.Cast(Of Control).Select(Function(x) PageText(x)))
     End Function
-
-    Private Shared Sub ResetPublicInfo()
-        PublicInfo.IsUsed = 0 : PublicInfo.UserNo = "" : PublicInfo.UserName = "" : PublicInfo.Name = ""
-        PublicInfo.CompanyNo = "" : PublicInfo.CompanyName = "" : PublicInfo.Account = 0
-        PublicInfo.MemberLevel = 0 : PublicInfo.MemberExp = 0 : PublicInfo.MemberScore = 0
-        PublicInfo.TrackPower = 0 : PublicInfo.IsYunTrackUse = 0 : PublicInfo.myAdd = 0 : PublicInfo.myCollect = 0
-    End Sub
-
-    ' Runs body in a new temporary directory (the INI files of BF_Code are relative).
-    Private Shared Sub InTempDirectory(ByVal body As Action)
-        Dim old As String = Directory.GetCurrentDirectory, dir As String = Path.Combine(Path.GetTempPath, Guid.NewGuid.ToString("N"))
-        Directory.CreateDirectory(dir)
-        Directory.SetCurrentDirectory(dir)
-        Try
-            body()
-        Finally
-            Directory.SetCurrentDirectory(old)
-            Directory.Delete(dir, True)
-        End Try
-    End Sub
 End Class

@@ -1,3 +1,5 @@
+Imports System.IO
+Imports _lanteFen
 Imports _tortaRel
 Imports Xunit
 
@@ -163,4 +165,25 @@ Friend Module Fixtures
         Assert.Equal(1S, Publish("1", "上海", "货源 " & Guid.NewGuid.ToString("N"), mob, userno))
         Return New DA_Info().Info("id,infono", " and UserNo='" & userno & "'", " order by id desc").Rows(0)
     End Function
+
+    Sub ResetPublicInfo()
+        PublicInfo.IsUsed = 0 : PublicInfo.UserNo = "" : PublicInfo.UserName = "" : PublicInfo.Name = ""
+        PublicInfo.CompanyNo = "" : PublicInfo.CompanyName = "" : PublicInfo.Account = 0
+        PublicInfo.MemberLevel = 0 : PublicInfo.MemberExp = 0 : PublicInfo.MemberScore = 0
+        PublicInfo.IsYunTrackUse = 0 : PublicInfo.TrackPower = 0 : PublicInfo.IsOur = 0 : PublicInfo.Photo = 0
+        PublicInfo.SysMsgState = 0 : PublicInfo.SysMsgContext = "" : PublicInfo.myAdd = 0 : PublicInfo.myCollect = 0
+    End Sub
+
+    ' Runs body with a new temporary directory as the current one (BF_Code's files are relative).
+    Sub InTempDirectory(ByVal body As Action)
+        Dim old As String = Directory.GetCurrentDirectory, dir As String = Path.Combine(Path.GetTempPath, Guid.NewGuid.ToString("N"))
+        Directory.CreateDirectory(dir)
+        Directory.SetCurrentDirectory(dir)
+        Try
+            body()
+        Finally
+            Directory.SetCurrentDirectory(old)
+            Directory.Delete(dir, True)
+        End Try
+    End Sub
 End Module
