@@ -43,13 +43,13 @@ Public Class YunManage
                 .Tag = i
                 AddHandler .Click, AddressOf Info_Click
             End With
-            AddLabel("l_count_" & i, 16, y + 26, 560, 16, "").ForeColor = Color.Gray
-            AddLabel("l_desc_" & i, 16, y + 48, 560, 16, "").ForeColor = Color.FromArgb(68, 68, 68)
-            AddLabel("l_stateMemo_" & i, 600, y + 2, 260, 16, "").ForeColor = Color.OrangeRed
+            AddLabel("l_count_" & i, 16, y + 26, 560, 20, "").ForeColor = Color.Gray
+            AddLabel("l_desc_" & i, 16, y + 48, 560, 20, "").ForeColor = Color.FromArgb(68, 68, 68)
+            AddLabel("l_stateMemo_" & i, 600, y + 2, 260, 20, "").ForeColor = Color.OrangeRed
             ' The bar is added before its background so that it lies in front of it.
             AddLabel("l_progress_" & i, 602, y + 5, 0, 10, "").BackColor = Color.SteelBlue
             AddLabel("l_progressbg_" & i, 600, y + 3, 124, 14, "").BackColor = Color.LightSteelBlue
-            AddLabel("l_percent_" & i, 728, y + 2, 48, 16, "0%")
+            AddLabel("l_percent_" & i, 728, y + 2, 48, 20, "0%")
             For Each n As String In New String() {"l_progress_", "l_progressbg_", "l_percent_"}
                 GetMyCtlByName(p_pro, n & i).Visible = False
             Next

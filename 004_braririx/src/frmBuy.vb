@@ -71,8 +71,8 @@ Public Class frmBuy
         l_price2.Text = "元/月"
         t_producttime1.Visible = True
         t_producttime2.Visible = False
-        ' Both duration combos share this point, and only the one for the chosen term is visible.
-        t_producttime1.Location = New System.Drawing.Point(96, 168)
+        ' Both duration combos share the monthly one's point, where the form's scaling placed it
+        ' (the yearly one moves there when chosen), and only the one for the chosen term is visible.
 
         l_total.Text = "待定"
         l_description.Text = stateStr
@@ -296,14 +296,13 @@ Public Class frmBuy
             l_price2.Text = "元/月"
             t_producttime1.Visible = True
             t_producttime2.Visible = False
-            t_producttime1.Location = New System.Drawing.Point(96, 168)
 
         Else
             l_price.Text = "500"
             l_price2.Text = "元/年"
             t_producttime1.Visible = False
             t_producttime2.Visible = True
-            t_producttime2.Location = New System.Drawing.Point(96, 168)
+            t_producttime2.Location = t_producttime1.Location
         End If
         BindTotalPrice()
     End Sub

@@ -27,6 +27,10 @@ Partial Public Class frmMain
     Public Sub New()
         MyBase.New()
         InitializeComponent()
+        ' The online-service toggle and its panel lie past the designer's right edge: both move in
+        ' until the panel ends at the edge, and their right anchors keep them there.
+        Dim csIn As Integer = ClientSize.Width - p_CsOnline.Right
+        b_displayCs.Left += csIn : p_CsOnline.Left += csIn
         PI = New PublicInfo
         PC = New PublicClass
         StrOp = New _lanteFen.StrOp

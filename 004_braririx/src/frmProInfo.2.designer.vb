@@ -1079,6 +1079,7 @@ Partial Class frmProInfo
         Me.b_close.Cursor = System.Windows.Forms.Cursors.Hand
         Me.b_close.Font = New System.Drawing.Font("宋体", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
         Me.b_close.ForeColor = System.Drawing.Color.White
+        Me.b_close.Image = CType(resources.GetObject("b_close.Image"), System.Drawing.Image)
         Me.b_close.Location = New System.Drawing.Point(608, 0)
         Me.b_close.Name = "b_close"
         Me.b_close.Size = New System.Drawing.Size(40, 16)

@@ -91,6 +91,11 @@ Partial Public Class frmYunTrackAdm
     ''' </summary>
     Public Sub New()
         InitializeComponent()
+        ' The pages' location titles keep to the top of their pages, above the toolbars, when the
+        ' form's scaling makes the pages taller.
+        For Each title As Label In New Label() {Label7, Label8, Label9, Label4}
+            title.Anchor = title.Anchor Or AnchorStyles.Top
+        Next
     End Sub
 
     'Form 重写 Dispose，以清理组件列表。

@@ -353,13 +353,15 @@ Namespace DevExpress.XtraEditors
         End Class
     End Class
 
-    ''' <summary>A ComboBox whose list is Properties.Items; DisableTextEditor stops typing.</summary>
+    ''' <summary>A ComboBox whose list is Properties.Items; DisableTextEditor stops typing. A value set before the items
+    ''' came selects its item once it is there.</summary>
     Public Class ComboBoxEdit
         Inherits ComboBox
         Public ReadOnly Property Properties As New RepositoryItemComboBox
         Public Sub New()
             Properties.Items.Mirror = Items
             AddHandler Properties.Changed, Sub(s, e) Properties.Appearance.ApplyTo(Me)
+            AddHandler Properties.Items.Changed, Sub(s, e) If SelectedIndex < 0 AndAlso FindStringExact(Text) >= 0 Then SelectedIndex = FindStringExact(Text)
         End Sub
         ''' <summary>An index outside the list selects nothing instead of failing.</summary>
         Public Overrides Property SelectedIndex As Integer
@@ -387,7 +389,8 @@ Namespace DevExpress.XtraEditors
         End Sub
     End Class
 
-    ''' <summary>A DateTimePicker that can be empty (Text "", EditValue Nothing) and shows yyyy-MM-dd.</summary>
+    ''' <summary>A DateTimePicker that can be empty (Text "", EditValue Nothing) and shows yyyy-MM-dd. Empty, it holds a
+    ''' date alone, so that a date picked from its calendar has no time of day; dropping the calendar down shows the date.</summary>
     Public Class DateEdit
         Inherits DateTimePicker
         Protected ReadOnly Repo As RepositoryItemDateEdit
@@ -399,6 +402,7 @@ Namespace DevExpress.XtraEditors
                                          If Not _empty Then CustomFormat = Pattern
                                          Repo.Appearance.ApplyTo(Me)
                                      End Sub
+            AddHandler DropDown, Sub(s, e) If _empty Then _empty = False : CustomFormat = Pattern : Invalidate()
             Clear()
         End Sub
         Protected Overridable Function NewRepo() As RepositoryItemDateEdit
@@ -453,6 +457,7 @@ Namespace DevExpress.XtraEditors
         End Property
         Private Sub Clear()
             _empty = True : CustomFormat = " "
+            _busy = True : Value = Value.Date : _busy = False
         End Sub
         Protected Overrides Sub OnValueChanged(e As EventArgs)
             If Not _busy AndAlso _empty Then _empty = False : CustomFormat = Pattern

@@ -391,7 +391,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
             FocusedRowHandle = 0
         End Sub
 
-        ''' <summary>Builds the grid's columns from the visible ones, in VisibleIndex order.</summary>
+        ''' <summary>Builds the grid's columns from the visible ones, in VisibleIndex order; those not FixedWidth share the
+        ''' grid's free width in proportion to their widths (the view's ColumnAutoWidth).</summary>
         Friend Sub LayoutColumns()
             Dim g = GridControl
             If g Is Nothing OrElse _init OrElse _painting Then Return
@@ -400,7 +401,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
             For Each c In Columns.Where(Function(x) x.Visible).OrderBy(Function(x) x.VisibleIndex)
                 Dim dc As New DataGridViewTextBoxColumn With {.DataPropertyName = c.FieldName, .Name = c.Name,
                     .HeaderText = If(c.OptionsColumn.ShowCaption, If(c.Caption <> "", c.Caption, c.FieldName), ""),
-                    .Width = Math.Max(c.Width, 5), .Tag = c, .ReadOnly = True,
+                    .Width = Math.Max(c.Width, 5), .Tag = c, .ReadOnly = True, .FillWeight = Math.Max(c.Width, 5),
+                    .AutoSizeMode = If(c.OptionsColumn.FixedWidth, DataGridViewAutoSizeColumnMode.None, DataGridViewAutoSizeColumnMode.Fill),
                     .SortMode = If(OptionsCustomization.AllowSort AndAlso c.OptionsColumn.AllowSort <> DefaultBoolean.False, DataGridViewColumnSortMode.Automatic, DataGridViewColumnSortMode.NotSortable),
                     .Resizable = If(OptionsCustomization.AllowColumnResizing AndAlso c.OptionsColumn.AllowSize, DataGridViewTriState.True, DataGridViewTriState.False)}
                 dc.HeaderCell.Style.Alignment = Align(c.AppearanceHeader.TextOptions.HAlignment)
