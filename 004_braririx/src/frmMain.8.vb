@@ -28,10 +28,9 @@ Partial Public Class frmMain
     Public Sub New()
         MyBase.New()
         InitializeComponent()
-        ' The online-service toggle and its panel lie past the designer's right edge: both move in
-        ' until the panel ends at the edge, and their right anchors keep them there.
-        Dim csIn As Integer = ClientSize.Width - p_CsOnline.Right
-        b_displayCs.Left += csIn : p_CsOnline.Left += csIn
+        ' The online-service toggle and its panel lie past the designer's right edge: the toggle moves in
+        ' to the edge and the panel opens beside it, over the content; their right anchors keep them there.
+        b_displayCs.Left = ClientSize.Width - b_displayCs.Width : p_CsOnline.Left = b_displayCs.Left - p_CsOnline.Width
         PI = New PublicInfo
         PC = New PublicClass
         StrOp = New _lanteFen.StrOp
