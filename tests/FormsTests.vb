@@ -95,7 +95,7 @@ Public Class FormsTests
                 Assert.False(store.Controls.Find("l_try_" & i, True)(0).Enabled)
             End Using
         Finally
-            PublicInfo.UserNo = "" : PublicInfo.UserName = "" : PublicInfo.CompanyNo = ""
+            ResetPublicInfo()
         End Try
     End Sub
 
@@ -115,7 +115,7 @@ Public Class FormsTests
                 Assert.Equal("订单管理", edit.Controls.Find("t_proname", True)(0).Text)
             End Using
         Finally
-            PublicInfo.UserNo = "" : PublicInfo.UserName = "" : PublicInfo.CompanyNo = ""
+            ResetPublicInfo()
         End Try
     End Sub
 
