@@ -196,11 +196,7 @@ Public Class StoreJobTests
             Using f As New frmCarList
                 f.Show()
                 Assert.Equal("￥600元", f.Controls.Find("l_total", True)(0).Text)
-                Try
-                    ClickOn(f, "b_pay")
-                Catch ex As TargetInvocationException When TypeOf ex.InnerException Is ComponentModel.Win32Exception
-                    ' The payment page opens last; a machine without a browser refuses it.
-                End Try
+                ClickOn(f, "b_pay")
                 Assert.Equal("￥0元", f.Controls.Find("l_total", True)(0).Text)
             End Using
             Dim paid = db.Info("orderno,productno,price", ofUser & " and productno in ('P00002','P00003')", " order by id").Rows.Cast(Of DataRow)

@@ -344,4 +344,17 @@ Public Class PublicClass
         Return str
     End Function
     '网站文本转换结束
+
+    ''' <summary>
+    ''' Starts a web address as Process.Start(fileName, arguments) does (the address, or iexplore.exe with
+    ''' it); where that fails (Mono can't shell-open an address: Win32Exception) the address goes to
+    ''' xdg-open, the desktop's way to its browser.
+    ''' </summary>
+    Public Shared Sub OpenUrl(ByVal fileName As String, Optional ByVal arguments As String = Nothing)
+        Try
+            System.Diagnostics.Process.Start(fileName, arguments)
+        Catch ex As System.ComponentModel.Win32Exception
+            System.Diagnostics.Process.Start("xdg-open", If(arguments, fileName))
+        End Try
+    End Sub
 End Class

@@ -137,7 +137,7 @@ Public Class frmAnswer
     End Sub
 
     Private Sub b_godalmeMex_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_godalmeMex.Click
-        System.Diagnostics.Process.Start("http://www.shop.example")
+        PublicClass.OpenUrl("http://www.shop.example")
     End Sub
     Function UpdateTitle()
 

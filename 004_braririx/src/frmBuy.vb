@@ -256,7 +256,7 @@ Public Class frmBuy
 
             Me.db_order.update(sql)
             If payway = 1 Then
-                System.Diagnostics.Process.Start("http://shop.example/pay/OrderSusess.aspx?orderno=" & Me.orderno)
+                PublicClass.OpenUrl("http://shop.example/pay/OrderSusess.aspx?orderno=" & Me.orderno)
             End If
             ' The submit label is hidden only after the insert succeeds. If the insert throws, the
             ' form stays as it was and can be submitted again.

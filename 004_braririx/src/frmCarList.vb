@@ -90,7 +90,7 @@ Public Class frmCarList
     End Sub
 
     Private Sub b_go560Mall_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_go560Mall.Click
-        System.Diagnostics.Process.Start("http://mall.example")
+        PublicClass.OpenUrl("http://mall.example")
     End Sub
 
     Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
@@ -139,7 +139,7 @@ Public Class frmCarList
 
         search()
 
-        System.Diagnostics.Process.Start("http://pay.example/cloud/pay/OrderSusess.aspx?orderno=" & OrderNo)
+        PublicClass.OpenUrl("http://pay.example/cloud/pay/OrderSusess.aspx?orderno=" & OrderNo)
     End Sub
 
     Private Sub DG_DataSourceChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DG.DataSourceChanged

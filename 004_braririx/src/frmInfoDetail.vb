@@ -141,7 +141,7 @@ Public Class frmInfoDetail
     End Sub
 
     Private Sub b_godalmeMex_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_godalmeMex.Click
-        System.Diagnostics.Process.Start("http://shop.example")
+        PublicClass.OpenUrl("http://shop.example")
     End Sub
 
     Private Sub b_addYun_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_addYun.Click
@@ -163,11 +163,11 @@ Public Class frmInfoDetail
     End Sub
 
     Private Sub Link1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) '查看更多
-        System.Diagnostics.Process.Start("iexplore.exe", "http://portal.example/office/community/communityview-" & ID & ".html")
+        PublicClass.OpenUrl("iexplore.exe", "http://portal.example/office/community/communityview-" & ID & ".html")
     End Sub
 
     Private Sub Link2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
-        System.Diagnostics.Process.Start("iexplore.exe", "http://portal.example/office/community/communityview-" & ID & ".html")
+        PublicClass.OpenUrl("iexplore.exe", "http://portal.example/office/community/communityview-" & ID & ".html")
     End Sub
 
     Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown

@@ -228,13 +228,13 @@ Partial Public Class frmMain
         ' the file name, so a different installer is downloaded.
         Dim url As String = My.Settings.ClientDownloadUrl + CType(IIf(PublicInfo.SpreadMan = "", "/56云平台安装包.exe", "/56云平台安装包_" + PublicInfo.SpreadMan + ".exe"), String)
         If url.Trim.Length > 0 Then
-            System.Diagnostics.Process.Start(url)
+            PublicClass.OpenUrl(url)
         End If
     End Sub
 
     Private Sub m_downEnc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles m_downEnc.Click
         Dim link As String = "http://www.logistics.example/product/productenc.aspx"
-        System.Diagnostics.Process.Start(link)
+        PublicClass.OpenUrl(link)
     End Sub
 
     Private Sub m_logoff_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles m_logoff.Click
@@ -248,7 +248,7 @@ Partial Public Class frmMain
         Dim url As String
         url = cllink.getUrl(2)
         If url.Trim.Length > 0 Then
-            System.Diagnostics.Process.Start(url)
+            PublicClass.OpenUrl(url)
         End If
     End Sub
     Private Sub m_feedback_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles m_feedback.Click, m_feedback1.Click
@@ -257,7 +257,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub m_about_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles m_about.Click
-        System.Diagnostics.Process.Start("http://www.logistics.example/product/productyun.aspx?id=1")
+        PublicClass.OpenUrl("http://www.logistics.example/product/productyun.aspx?id=1")
     End Sub
 
     Private Sub m_editpwd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles m_editpwd.Click
@@ -355,7 +355,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub b_aboutYun_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_aboutYun.Click
-        System.Diagnostics.Process.Start("http://www.logistics.example/product/productyun.aspx?id=1")
+        PublicClass.OpenUrl("http://www.logistics.example/product/productyun.aspx?id=1")
     End Sub
 
     Private Sub frmMain_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -723,6 +723,6 @@ Partial Public Class frmMain
 #End Region
 
     Private Sub b_about56Yun_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        System.Diagnostics.Process.Start("http://www.logistics.example/product/productyun.aspx?id=1")
+        PublicClass.OpenUrl("http://www.logistics.example/product/productyun.aspx?id=1")
     End Sub
 End Class

@@ -129,7 +129,7 @@ Public Class frmMyOrder
     End Sub
 
     Private Sub b_godalmeMex_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Diagnostics.Process.Start("http://www.mall.example")
+        _lanteFen.PublicClass.OpenUrl("http://www.mall.example")
     End Sub
 
     Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
@@ -159,7 +159,7 @@ Public Class frmMyOrder
             If rstmp.Rows(0).Item(0) = 0 Then
                 ' Marks the order as online payment (payway 1) before the browser opens.
                 db_order.update(" payway = 1 ", " isdel = 0 and orderno = '" & orderno.Replace("'", "''") & "'")
-                Diagnostics.Process.Start("http://orders.example/pay/OrderSusess.aspx?orderno=" & orderno)
+                _lanteFen.PublicClass.OpenUrl("http://orders.example/pay/OrderSusess.aspx?orderno=" & orderno)
                 MsgBox("请您在完成支付后，点击确认")
             Else
                 MsgBox("您选定的订单已支付或已取消，无需再支付！")

@@ -19,7 +19,7 @@ Public Class frmVersion
 
     Private Sub l_Url_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles l_Url.LinkClicked
         ' Opens this hard-coded address rather than l_Url.Text, so change both together.
-        System.Diagnostics.Process.Start("http://www.freightcloud.example/product/platform.html")
+        PublicClass.OpenUrl("http://www.freightcloud.example/product/platform.html")
     End Sub
 
 End Class

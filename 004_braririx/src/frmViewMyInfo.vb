@@ -178,7 +178,7 @@ Public Class frmViewMyInfo
     End Sub
 
     Private Sub b_godalmeMex_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_godalmeMex.Click
-        System.Diagnostics.Process.Start("http://www.shop.example")
+        _lanteFen.PublicClass.OpenUrl("http://www.shop.example")
     End Sub
 
     Private Sub b_add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_add.Click
