@@ -55,7 +55,19 @@ DELIMITER //
 CREATE FUNCTION search_tab(t VARCHAR(200)) RETURNS VARCHAR(210) DETERMINISTIC
   RETURN CONCAT('`', SUBSTRING_INDEX(REPLACE(REPLACE(REPLACE(IFNULL(t, ''), '[', ''), ']', ''), '`', ''), '.', -1), '`')//
 
--- searchYun: posts of type p1 (empty, 0 or -1 = all) shown in station p2 whose text holds p3.
+-- search_words: 1 when txt holds every space-separated word of words, in any order (as a search
+-- engine takes a keyword), else 0.
+CREATE FUNCTION search_words(txt TEXT, words VARCHAR(200)) RETURNS INT DETERMINISTIC
+BEGIN
+  DECLARE w VARCHAR(200) DEFAULT TRIM(words);
+  WHILE w <> '' DO
+    IF LOCATE(SUBSTRING_INDEX(w, ' ', 1), txt) = 0 THEN RETURN 0; END IF;
+    SET w = TRIM(SUBSTRING(w, CHAR_LENGTH(SUBSTRING_INDEX(w, ' ', 1)) + 1));
+  END WHILE;
+  RETURN 1;
+END//
+
+-- searchYun: posts of type p1 (empty, 0 or -1 = all) shown in station p2 whose text holds each word of p3.
 -- Result: id, searchid, tablename, dep (ordinal 3: the type as text), drawStr, inpttime, des,
 -- DisplayContent. p1 9 / 10 searches members instead (member-grid columns).
 -- PageCurrent < 1 returns every match (at most 1000), else that page of pageSize.
@@ -71,14 +83,14 @@ BEGIN
   DECLARE o INT DEFAULT IF(IFNULL(PageCurrent, -1) < 1, 0, (PageCurrent - 1) * n);
   -- Empty filters become NULL, so the statement only tests them with IS NULL.
   SET @sy1 = IF(TRIM(IFNULL(p1, '')) IN ('', '0', '-1'), NULL, TRIM(p1));
-  SET @sy2 = CONCAT('%', NULLIF(TRIM(IFNULL(p2, '')), ''), '%'), @sy3 = CONCAT('%', NULLIF(TRIM(IFNULL(p3, '')), ''), '%');
+  SET @sy2 = CONCAT('%', NULLIF(TRIM(IFNULL(p2, '')), ''), '%'), @sy3 = NULLIF(TRIM(IFNULL(p3, '')), '');
   SET @syn = n, @syo = o;
   IF TRIM(IFNULL(p1, '')) IN ('9', '10') THEN
     -- 9 云货主 / 10 云车主: members (braririx.yunmember, MemberType 1 / 0) of province p2 matching p3,
     -- as rows of the member grid.
     SET @syc = (SELECT COUNT(*) FROM braririx.yunmember m WHERE m.isdel = 0 AND m.MemberType = IF(TRIM(p1) = '9', 1, 0)
       AND (@sy2 IS NULL OR m.province LIKE @sy2)
-      AND (@sy3 IS NULL OR CONCAT_WS(' ', m.Company, m.LinkMan, m.mainop, m.province, m.prefecture, m.county) LIKE @sy3));
+      AND (@sy3 IS NULL OR search_words(CONCAT_WS(' ', m.Company, m.LinkMan, m.mainop, m.province, m.prefecture, m.county), @sy3)));
     SELECT m.id, IF(m.Company <> '', m.Company, IF(m.LinkMan <> '', m.LinkMan, m.mob)) AS drawName, '' AS `会员来源`,
            CONCAT(m.province, m.prefecture, m.county) AS `所在地区`, m.mainop,
            (SELECT COUNT(*) FROM braririx.yuninfo y WHERE y.isdel = 0 AND m.userno <> '' AND y.UserNo = m.userno) AS addyunnum,
@@ -86,21 +98,21 @@ BEGIN
            m.MemberType AS membertype, m.mob
     FROM braririx.yunmember m WHERE m.isdel = 0 AND m.MemberType = IF(TRIM(p1) = '9', 1, 0)
       AND (@sy2 IS NULL OR m.province LIKE @sy2)
-      AND (@sy3 IS NULL OR CONCAT_WS(' ', m.Company, m.LinkMan, m.mainop, m.province, m.prefecture, m.county) LIKE @sy3)
+      AND (@sy3 IS NULL OR search_words(CONCAT_WS(' ', m.Company, m.LinkMan, m.mainop, m.province, m.prefecture, m.county), @sy3))
     ORDER BY m.id DESC LIMIT o, n;
   ELSE
   SET w = CONCAT(' FROM ', search_tab(IFNULL(NULLIF(SearchTab, ''), 'YunSearchTab')),
     ' WHERE isdel = 0 AND isstate IN (0,1) AND (? IS NULL OR type = ?) AND (? IS NULL OR station LIKE ?)',
-    ' AND (? IS NULL OR contents LIKE ? OR keywords LIKE ?)');
+    ' AND (? IS NULL OR search_words(CONCAT_WS('' '', contents, keywords), ?))');
   SET @sq = CONCAT('SELECT COUNT(*) INTO @syc', w);
   PREPARE st FROM @sq;
-  EXECUTE st USING @sy1, @sy1, @sy2, @sy2, @sy3, @sy3, @sy3;
+  EXECUTE st USING @sy1, @sy1, @sy2, @sy2, @sy3, @sy3;
   DEALLOCATE PREPARE st;
   SET @sq = CONCAT('SELECT searchid AS id, searchid, ''YunSearchTab'' AS tablename, CAST(type AS CHAR) AS dep,',
     ' contents AS drawStr, inpttime, station AS des, contents AS DisplayContent', w,
     ' ORDER BY inpttime DESC, searchid DESC LIMIT ?, ?');
   PREPARE st FROM @sq;
-  EXECUTE st USING @sy1, @sy1, @sy2, @sy2, @sy3, @sy3, @sy3, @syo, @syn;
+  EXECUTE st USING @sy1, @sy1, @sy2, @sy2, @sy3, @sy3, @syo, @syn;
   DEALLOCATE PREPARE st;
   END IF;
   SET returnRecord = CAST(@syc AS CHAR);

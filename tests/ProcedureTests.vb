@@ -49,6 +49,16 @@ Public Class ProcedureTests
     End Sub
 
     <Fact>
+    Public Sub ASearchOfTickedTagsFindsTheInfosCarryingEach()
+        ' 更多 joins the ticked tags with spaces: each word counts, in any order (issue 20).
+        Dim token As String = "K" & Guid.NewGuid.ToString("N").Substring(0, 10), mob As String = NewMob(), took As String = ""
+        Assert.Equal(1S, Publish("1", "上海", "上海到北京 整车 急运 " & token, mob, ""))
+        Assert.Equal(1S, Publish("1", "上海", "急运 上海回北京 " & token & " 整车", mob, ""))
+        Assert.Equal(1S, Publish("1", "上海", "上海到天津 整车 " & token, mob, ""))
+        Assert.Equal(2, New DA_Info().searchYun("1", "上海", token & " 整车 急运", "", "", 20, -1, 0, took).Rows.Count)
+    End Sub
+
+    <Fact>
     Public Sub CollectAPost()
         Dim mob As String = Nothing, userno As String = NewUser(mob)
         Dim post As DataRow = PublishOne(mob, userno)
