@@ -374,11 +374,13 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' 搜索>云搜索: the search window for the current category.
+    ''' 搜索>云搜索: the search window for the current category, showing that category's panel.
     ''' </summary>
     Private Sub displaySearch()
         Dim frm As New frmSearchYunInfo
         frm.SearFlag = SearFlag
+        frm.ClearSearState()
+        frm.ActiveState()
         frm.ShowDialog()
         showtitle()
     End Sub
