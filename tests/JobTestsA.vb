@@ -18,7 +18,7 @@ Public Class JobTestsA
         PublicInfo.UserNo = userno : PublicInfo.UserName = mob
         Try
             ' frmAccount.b_reg as a 货主 of 上海: the user row, then the member row.
-            da.Update(" name = '李四',sex = '先生', tel = '021-55550100', qq = '10001', email  = '', province = '上海', prefecture = '上海' ,county  = '浦东新区' ,membertype  = '1' ,mainop  = '钢材' ", ofUser)
+            da.Update(" name = '李四',sex = '女士', tel = '021-55550100', qq = '10001', email  = '', province = '上海', prefecture = '上海' ,county  = '浦东新区' ,membertype  = '1' ,mainop  = '钢材' ", ofUser)
             da.UpdateYunMember("Company = '上海货主李四',LinkMan = '李四', tel = '021-55550100', qq = '10001', email  = '', province = '上海', prefecture = '上海' ,county  = '浦东新区' ,membertype  = '1' ,mainop  = '钢材' ", ofUser)
             Assert.Equal(1, PublicClass.GetCountCache(6, "yunmember", ofUser & " and Company='上海货主李四' and MemberType=1"))
             ' b_SaveCompany without a company: a new one, then its name on it, its orders and the user.
@@ -36,6 +36,7 @@ Public Class JobTestsA
                              {"t_name", "t_tel", "t_company", "t_companytel"}.Select(Function(n) Ctl(Of myTextBox)(f, n).GetText))
                 Assert.Equal("上海", Ctl(Of Control)(f, "c_DeptProvince").Text)
                 Assert.True(Ctl(Of RadioButton)(f, "r_membertype2").Checked)
+                Assert.True(Ctl(Of RadioButton)(f, "r_woman").Checked)
             End Using
             Assert.Equal("四海物流", da.Info("company", " and userno='" & userno & "'", "").Rows(0)(0))
         Finally

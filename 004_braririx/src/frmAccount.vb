@@ -42,6 +42,7 @@ Public Class frmAccount
                 r_membertype2.Checked = True
             End If
             r_man.Checked = IIf(drInfo("sex") = "先生", True, False)
+            r_woman.Checked = IIf(drInfo("sex") = "女士", True, False)
             c_DeptProvince.Text = drInfo("province")
             c_DeptPrefecture.Text = drInfo("prefecture")
             c_DeptCounty.Text = drInfo("county")

@@ -51,6 +51,7 @@ Public Class frmCompanyInfo
         da.Update("  companyName='" & company & "', companyaddr='" & companyaddr & "', linktel='" & tel & "', weburl='" & web & "', fax='" & fax & "', email='" & mail & "' ", " isdel=0 and companyno='" & PublicInfo.CompanyNo & "'")
         db_user.Update("  company = '" & company & "' ", " isdel = 0 and mob = '" & PublicInfo.UserName & "'")
         db_track.Update_Order(" companyname='" & company & "'", " isdel=0 and companyno='" & PublicInfo.CompanyNo & "'")
+        PublicInfo.CompanyName = company
         Me.Cursor = Cursors.Default
         MsgBox("保存成功！", 0 + 0, "56云提示")
         Me.DialogResult = DialogResult.Yes

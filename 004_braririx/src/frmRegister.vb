@@ -132,6 +132,7 @@ Partial Public Class frmRegister
                 If MsgBox("该手机号码已经被注册，如忘记密码找回请选择【是】，否则选择【否】取消注册", MsgBoxStyle.YesNo, "56云提示") = MsgBoxResult.Yes Then
                     Dim frm As New frmFindPwd
                     frm.t_mob.Text = usrid
+                    frm.t_mob.SetText(usrid)
                     frm.ShowDialog()
                 End If
                 ' The method returns False even after the find-password dialog, so registration
@@ -168,6 +169,7 @@ Partial Public Class frmRegister
                             If MsgBox("您输入的手机号已经被注册，如忘记密码找回请选择【是】，否则选择【否】取消注册", MsgBoxStyle.YesNo, "56云提示") = MsgBoxResult.Yes Then
                                 Dim frm As New frmFindPwd
                                 frm.t_mob.Text = st
+                                frm.t_mob.SetText(st)
                                 frm.ShowDialog()
                             End If
                             Me.t_mob.Focus() : Exit Sub
