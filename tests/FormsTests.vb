@@ -121,20 +121,20 @@ Public Class FormsTests
 
     <Fact>
     Public Sub AnInfosWindowNamesItsStations()
-        ' One info of 上海 with no stations picked (its stations are read), one shown in 北京.
+        ' One info of 上海 with no stations picked (its stations are read), a 云配送 posted in 北京 for 吉林.
         Dim mob As String = NewMob()
         Assert.Equal(1S, Publish("1", "上海", "货源 " & mob, mob, ""))
-        Assert.Equal(1S, Publish("2", "", "车源 " & mob, mob, "", "北京"))
+        Assert.Equal(1S, Publish("8", "北京", "配送 " & mob, mob, "", "吉林"))
         Dim ids = New DA_Info().Info("id", " and mob = '" & mob & "'", " order by id").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("id"))).ToList()
         Dim titles As New List(Of String)
         For Each id As String In ids
             Using view As New _braririx.frmViewInfo
                 view.ID = id
                 view.Show()
-                titles.Add(view.Text)
+                titles.Add(view.Text & " " & view.Controls.Find("l_area", True)(0).Text)
             End Using
         Next
-        Assert.Equal({"云货源  上海站", "云车源  北京站"}, titles)
+        Assert.Equal({"云货源  上海站 有效地区：上海", "云配送  吉林站 有效地区：吉林"}, titles)
     End Sub
 
     ' A message box that a form's Load raises is answered after a moment, so that no test waits on it.

@@ -23,7 +23,7 @@ Public Class frmViewInfo
         ' The info's station, else the stations it is shown in, as frmViewMyInfo reads them.
         Dim station As String = Convert.ToString(dr("Station"))
         If station = "" Then station = String.Join(",", proc.Get_InfoStationRel(yuninfono).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("station"))))
-        L_InfoTitle.Text = IIf(isTop = 1, "【推广】", "") & (New _56BusinessFacade.BF_YunInfo).GetYunType(Convert.ToString(dr("type"))) _
+        L_InfoTitle.Text = IIf(isTop = 1, "【推广】", "") & Convert.ToString(dr("typename")) _
             & "  " & station & "站"
         Me.Text = L_InfoTitle.Text
         l_inpttime.Text = "发布时间：" & Convert.ToString(dr("inpttime"))
@@ -38,7 +38,7 @@ Public Class frmViewInfo
         End If
         l_tel.Text = "电话：" & Convert.ToString(dr("tel"))
         l_qq.Text = "QQ：" & Convert.ToString(dr("qq"))
-        l_area.Text = "有效地区：" & Convert.ToString(dr("area"))
+        l_area.Text = "有效地区：" & station
         l_isdot.Text = "浏览次数：" & (Val(Convert.ToString(dr("isdot"))) + Val(Convert.ToString(dr("jsdot"))))
         l_colnum.Text = "收藏次数：" & Val(Convert.ToString(dr("collectnum")))
     End Sub
