@@ -248,7 +248,11 @@ Public Class YunManage
         Dim agree As New frmTryAgreeMent
         If agree.ShowDialog() <> DialogResult.Yes Then Return False
         If Txt(pro, "proNo") = "P00006" Then
-            MsgBox("56云跟踪服务已开通，免费试用" & TryTrack() & "天！", 64, "温馨提示")
+            Dim days As Integer = TryTrack()
+            ' The store's bookkeeping of a trial, as BF_MemberInfo.tryUse keeps it for the other products.
+            Query("update [braririx].dbo.YunStorePro set tryNum = tryNum + 1 where isdel = 0 and proNo = @p0", Txt(pro, "proNo"))
+            Query("insert into [braririx].dbo.YunStoreLog (typeNo,ProNo,proName,Mob,Remark,inptMan) values ('3',@p0,@p1,@p2,'成功',@p3)", Txt(pro, "proNo"), Txt(pro, "proName"), PublicInfo.UserName, PublicInfo.Name)
+            MsgBox("56云跟踪服务已开通，免费试用" & days & "天！", 64, "温馨提示")
             Return True
         End If
         Dim bf As New BF_MemberInfo
