@@ -52,4 +52,18 @@ Public Class ScreenTests
             f.Dispose()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub WithNoPromotedRowAllFourSlotsAreFree()
+        ' The table Load reads (Get_YunAdvInfoDt_All) as a database with no promoted row gives it.
+        Dim f As New _braririx.frmExchangeIndexInfo
+        Try
+            Dim empty As DataTable = New _tortaRel.DA_Proc().Get_YunAdvInfoDt_All().Clone()
+            GetType(_braririx.frmExchangeIndexInfo).GetField("indexDT", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(f, empty)
+            CType(f.Controls.Find("t_type", True)(0), ComboBox).SelectedIndex = 2
+            Assert.Equal("4", f.Controls.Find("l_storenum", True)(0).Text)
+        Finally
+            f.Dispose()
+        End Try
+    End Sub
 End Class

@@ -194,9 +194,10 @@ Public Class frmExchangeIndexInfo
     Public Function DisplayStoreNum()
         l_storenum.Text = 0
 
-        ' With no table or no rows, the count stays 0, which IsValid then reads as no stock.
+        ' With no table (a failed read gives one without columns), the count stays 0, which IsValid
+        ' then reads as no stock. A table with no rows leaves all 4 slots free.
         If indexDT Is Nothing Then Exit Function
-        If indexDT.Rows.Count = 0 Then Exit Function
+        If indexDT.Columns.Count = 0 Then Exit Function
 
         Dim indexes() As DataRow
         Dim intstype As Integer = t_type.SelectedIndex + 1
