@@ -52,4 +52,16 @@ Public Class ScreenTests
             f.Dispose()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub TheCommentTypesAreNotWhiteLikeTheProductPage()
+        Dim f As New _braririx.frmProInfo
+        Try
+            ' p_in, which holds them, is drawn in white (issue 20).
+            Dim choice = f.Controls.Find("rg_type", True)(0).Controls(0)
+            Assert.NotEqual(Color.White.ToArgb, choice.ForeColor.ToArgb)
+        Finally
+            f.Dispose()
+        End Try
+    End Sub
 End Class

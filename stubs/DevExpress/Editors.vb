@@ -517,13 +517,15 @@ Namespace DevExpress.XtraEditors
         End Property
     End Class
 
-    ''' <summary>A panel of radio buttons, one per Properties.Items entry, laid out in Properties.Columns columns.</summary>
+    ''' <summary>A panel of radio buttons, one per Properties.Items entry, laid out in Properties.Columns columns. Its
+    ''' text is drawn in the editor's own colour, not its parent's.</summary>
     Public Class RadioGroup
         Inherits Panel
         Private _value As Object, _busy As Boolean
         Public ReadOnly Property Properties As New RepositoryItemRadioGroup
         Public Event SelectedIndexChanged As EventHandler
         Public Sub New()
+            ForeColor = SystemColors.ControlText
             AddHandler Properties.Changed, Sub(s, e) Build()
         End Sub
         Public Property EditValue As Object
