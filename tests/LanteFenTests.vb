@@ -84,8 +84,8 @@ Public Class LanteFenTests
     End Sub
 
     <Fact>
-    Public Sub EmptyListGridsTakeTheFocus()
-        ' 我的订单 and 我的购物车 of a member with no orders or cart rows.
+    Public Sub EmptyListGridsTakeNeitherTheFocusNorADoubleClick()
+        ' 我的订单 and 我的购物车 of a member with no orders or cart rows; a double-click opens no row.
         For Each f As Form In {New _braririx.frmMyOrder, New _braririx.frmCarList}
             Using f
                 f.Show()
@@ -94,6 +94,7 @@ Public Class LanteFenTests
                 grid.Focus()
                 f.SelectNextControl(grid, True, True, True, True)
                 Assert.False(grid.Focused)
+                GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {EventArgs.Empty})
             End Using
         Next
     End Sub

@@ -13,6 +13,16 @@ Partial Public Class myDataGrid
         End Get
     End Property
 
+    ''' <summary>
+    ''' -1 while the grid has no row, as the forms check (Mono's DataGrid gives 0 then).
+    ''' </summary>
+    Public Shadows ReadOnly Property CurrentRowIndex() As Integer
+        Get
+            If ListManager Is Nothing OrElse ListManager.Count = 0 Then Return -1
+            Return MyBase.CurrentRowIndex
+        End Get
+    End Property
+
     Public Sub New()
 
         MyBase.New()
