@@ -113,6 +113,10 @@ Public Class FormsTests
                 edit.Show()
                 Assert.False(edit.IsDisposed)
                 Assert.Equal("订单管理", edit.Controls.Find("t_proname", True)(0).Text)
+                ' 按年支付 shows its drop-down where the monthly one is.
+                Dim at As Point = edit.Controls.Find("t_producttime1", True)(0).Location
+                CType(edit.Controls.Find("c_paytype1", True)(0), RadioButton).Checked = True
+                Assert.Equal(at, edit.Controls.Find("t_producttime2", True)(0).Location)
             End Using
         Finally
             ResetPublicInfo()

@@ -98,14 +98,13 @@ Public Class frmBuyEdit
             l_price.Text = "￥50元/月"
             t_producttime1.Visible = True
             t_producttime2.Visible = False
-            ' Both boxes are moved to the same spot, and only the one for the chosen pay type is
-            ' shown.
-            t_producttime1.Location = New Point(80, 90)
+            ' Both boxes share the monthly one's spot, where the form's scaling placed it (the
+            ' yearly one moves there when chosen), and only the one for the chosen pay type is shown.
         Else
             l_price.Text = "￥500元/年"
             t_producttime1.Visible = False
             t_producttime2.Visible = True
-            t_producttime2.Location = New Point(80, 90)
+            t_producttime2.Location = t_producttime1.Location
         End If
         BindTotalPrice()
     End Sub
