@@ -156,6 +156,18 @@ Public Class StoreJobTests
     End Sub
 
     <Fact>
+    Public Sub ViewAScreenshotThreeTimes()
+        ' frmProInfo's screenshot opens frmViewImg, whose Load reads the thumbnail and then the picture.
+        Dim img As DataRow = New DA_YunStoreImg().Info(" imgsrc,imgsrc2 ", " and proNo = 'P00005'", " order by id ").Rows(0)
+        For i As Integer = 1 To 3
+            Using f As New frmViewImg With {.imgSrc = img("imgsrc"), .imgSrc2 = img("imgsrc2")}
+                f.Show()
+                Assert.NotNull(CType(f.Controls.Find("PictureBox1", True)(0), PictureBox).Image)
+            End Using
+        Next
+    End Sub
+
+    <Fact>
     Public Sub TryAProduct()
         Dim mob As String = LogIn()
         Try

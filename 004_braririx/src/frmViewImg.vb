@@ -49,6 +49,7 @@ Public Class frmViewImg
                 Dim img1 As Image = Image.FromStream(myStream)
                 width1 = img1.Width
                 height1 = img1.Height
+                myStream.Close()
                 '从Internet接收资源
                 myRequest = DirectCast(WebRequest.Create(imgSrc2), HttpWebRequest)
                 myStream = myRequest.GetResponse().GetResponseStream()
