@@ -18,6 +18,24 @@ Public Class TrackJobTests
         Assert.Contains("很抱歉，您的快递单号暂时没有查询结果！", Tracking("yuantong", "YT2999999999"))
     End Sub
 
+    <Fact>
+    Public Sub AClosedOrderDetailIsDisposed()
+        ' 看明细 of frmTrackSearResult; a closed dialog left undisposed is finalized later, where Mono fails.
+        Dim mob As String = NewMob(), companyno As String = New DA_Proc().SaveCompanyInfo(mob, "测试物流"), tr As New DA_TrackInfo
+        Assert.Equal("1", tr.SaveTrackOrder(companyno, "测试物流", "钢材", "", "", "", "", "李四", "13900000000", "", mob))
+        Dim detail As Form = Nothing
+        Using f As New frmTrackSearResult With {.keystr = tr.Info_Order("transno", " and companyno='" & companyno & "'", "").Rows(0)(0)}, t As New Timer With {.Interval = 200}
+            AddHandler t.Tick, Sub()
+                                   detail = Application.OpenForms.OfType(Of frmTrackSearDetail).FirstOrDefault()
+                                   If detail IsNot Nothing Then t.Stop() : detail.Close()
+                               End Sub
+            f.Show()
+            t.Start()
+            f.viewdetail()
+        End Using
+        Assert.True(detail.IsDisposed)
+    End Sub
+
     Private Shared Function Tracking(ByVal com As String, ByVal no As String) As String
         Using f As New frmTrackSearOtherExpress With {.cpyno = com, .cpyname = com, .cpytel = New BF_Express().GetTel(com), .orderno = no}
             f.Show()

@@ -455,6 +455,7 @@ Partial Public Class frmMain
             other.cpytel = (New BF_Express).GetTel(other.cpyno)
             other.orderno = key
             other.ShowDialog()
+            other.Dispose()
             Return
         End If
         Dim frm As New frmTrackSearResult
@@ -474,6 +475,7 @@ Partial Public Class frmMain
             If PublicInfo.UserNo <> "" Then proc.SaveTrackCustomer(PublicInfo.UserNo, PublicInfo.UserName, key, pwd)
         End If
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 #End Region
 

@@ -141,6 +141,7 @@ Public Class frmTrackSearDetail
             sw.Close()
             MsgBox("已成功保存订单信息！", 0, "货运通提示")
         End If
+        SaveFileDialog1.Dispose()
     End Sub
 
     Private Sub b_back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_back.Click

@@ -107,6 +107,7 @@ Public Class frmTrackSearOtherExpress
                     s.Close()
                     MsgBox("已成功保存订单信息！", MsgBoxStyle.OkOnly, "56云提示")
                 End If
+                SaveFileDialog1.Dispose()
             Catch ex As Exception
                 MsgBox(Err.Description)
             End Try

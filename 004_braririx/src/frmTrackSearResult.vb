@@ -120,6 +120,7 @@ Partial Public Class frmTrackSearResult
         frm.px = Me.Location.X + 100
         frm.py = Me.Location.Y + 63
         frm.ShowDialog()
+        frm.Dispose()
     End Function
 
     Private Sub b_exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
