@@ -15,6 +15,14 @@ Public Class AdvanceDG
 	Private dgWidth As Integer
 	Private DevNum As Double
 
+	Private Shared ReadOnly stripeBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(248, Byte), CType(248, Byte), CType(248, Byte)))
+	Private Shared ReadOnly selectedBackBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(121, Byte), CType(226, Byte), CType(255, Byte)))
+	Private Shared ReadOnly selectedForeBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(201, Byte), CType(5, Byte), CType(5, Byte)))
+	Private Shared ReadOnly tradeBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(153, Byte), CType(153, Byte), CType(0, Byte)))
+	Private Shared ReadOnly cooperateBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(102, Byte), CType(115, Byte), CType(72, Byte)))
+	Private Shared ReadOnly talentBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(68, Byte), CType(161, Byte), CType(67, Byte)))
+	Private Shared ReadOnly exposureBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(63, Byte), CType(3, Byte), CType(89, Byte)))
+
 	Public Sub New(ByVal dg As DataGrid)
 		MyBase.New(dg)
 
@@ -30,26 +38,26 @@ Public Class AdvanceDG
 		If e.Row Mod 2 = 0 Then
 			e.BackBrush = System.Drawing.Brushes.White
 		Else	 ' 表示浅灰色
-			e.BackBrush = New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(248, Byte), CType(248, Byte), CType(248, Byte)))
+			e.BackBrush = stripeBrush
 		End If
 		' This comes after the stripe, so a current or selected row always overrides it.
 		If e.Row = grid.CurrentRowIndex Or grid.IsSelected(e.Row) Then
-			e.BackBrush = New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(121, Byte), CType(226, Byte), CType(255, Byte)))
+			e.BackBrush = selectedBackBrush
 		End If
 
 		' 列-资讯类别用颜色区分
 		If e.Column = 3 Then	' 第四列
 			If e.Row = grid.CurrentRowIndex Or grid.IsSelected(e.Row) Then
-				e.ForeBrush = New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(201, Byte), CType(5, Byte), CType(5, Byte)))
+				e.ForeBrush = selectedForeBrush
 			Else ' 非选中行，用颜色显示
 				' Values not listed keep the default text colour.
 				Select Case grid(e.Row, 3)
 					Case "云货源" : e.ForeBrush = Brushes.OrangeRed
 					Case "云车源" : e.ForeBrush = Brushes.DarkOrange
-					Case "云交易" : e.ForeBrush = New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(153, Byte), CType(153, Byte), CType(0, Byte)))	' 暗黄
-					Case "云协作" : e.ForeBrush = New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(102, Byte), CType(115, Byte), CType(72, Byte)))	' 暗绿
-					Case "云人才" : e.ForeBrush = New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(68, Byte), CType(161, Byte), CType(67, Byte)))
-					Case "云曝光" : e.ForeBrush = New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(63, Byte), CType(3, Byte), CType(89, Byte)))
+					Case "云交易" : e.ForeBrush = tradeBrush	' 暗黄
+					Case "云协作" : e.ForeBrush = cooperateBrush	' 暗绿
+					Case "云人才" : e.ForeBrush = talentBrush
+					Case "云曝光" : e.ForeBrush = exposureBrush
 					Case "云知道" : e.ForeBrush = Brushes.Indigo  ' 茄色
 				End Select
 

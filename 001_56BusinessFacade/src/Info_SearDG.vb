@@ -14,6 +14,11 @@ Public Class Info_SearDG
 	Private dgWidth As Integer
 	Private DevNum As Double
 
+	Private Shared ReadOnly StripeBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(248, Byte), CType(248, Byte), CType(248, Byte)))
+	Private Shared ReadOnly SelectedBackBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(121, Byte), CType(226, Byte), CType(255, Byte)))
+	Private Shared ReadOnly SelectedForeBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(201, Byte), CType(5, Byte), CType(5, Byte)))
+	Private Shared ReadOnly SkyBlueBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(102, Byte), CType(175, Byte), CType(236, Byte)))
+
 	' 主状态栏多余空间自适应
 	Public Sub New(ByVal dg As DataGrid)
 		MyBase.New(dg)
@@ -29,19 +34,19 @@ Public Class Info_SearDG
 		If e.Row Mod 2 = 0 Then
 			e.BackBrush = System.Drawing.Brushes.White
 		Else	 ' 表示浅灰色
-			e.BackBrush = New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(248, Byte), CType(248, Byte), CType(248, Byte)))
+			e.BackBrush = StripeBrush
 		End If
 
 		If e.Row = grid.CurrentRowIndex Or grid.IsSelected(e.Row) Then
-			e.BackBrush = New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(121, Byte), CType(226, Byte), CType(255, Byte)))
+			e.BackBrush = SelectedBackBrush
 		End If
 
 		' Selected rows show column 1 in dark red, and all other rows show it in light blue.
 		If e.Column = 1 Then	' 第二列
 			If e.Row = grid.CurrentRowIndex Or grid.IsSelected(e.Row) Then
-				e.ForeBrush = New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(201, Byte), CType(5, Byte), CType(5, Byte)))
+				e.ForeBrush = SelectedForeBrush
 			Else
-				e.ForeBrush = New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(102, Byte), CType(175, Byte), CType(236, Byte)))
+				e.ForeBrush = SkyBlueBrush
 			End If
 		End If
 	End Sub
