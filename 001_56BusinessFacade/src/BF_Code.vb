@@ -399,8 +399,8 @@ Public Class BF_Code
             Dim row As DataRow
             For i As Integer = 0 To dt.Rows.Count - 1
                 row = dt.Rows(i)
-                val = "<li><a>" & row("nick") & "</a> 于 " & PublicClass.ShowDate(row("optime"))
-                val += "发布了一条<span class='c_color1'>" & row("content") & "</span></li>"
+                val = "<li><a>" & System.Net.WebUtility.HtmlEncode(Convert.ToString(row("nick"))) & "</a> 于 " & PublicClass.ShowDate(row("optime"))
+                val += "发布了一条<span class='c_color1'>" & System.Net.WebUtility.HtmlEncode(Convert.ToString(row("content"))) & "</span></li>"
                 sw.WriteLine(val)
                 row = Nothing
             Next
@@ -616,6 +616,7 @@ Public Class BF_Code
                 bll.Insert(" UserNo,typeno,typename,typeno2,typename2,contents,inptman ", " '" & SqlEscape(UserNo) & "','1','基础设置','" & SqlEscape(segmentName) & "','" & SqlEscape(segmentDesc) & "','" & SqlEscape(contents) & "','" & SqlEscape(UserNo) & "'")
             End If
             SaveBasicSetINI(segmentName, contents)
+            Return True
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
