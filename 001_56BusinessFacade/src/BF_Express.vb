@@ -98,12 +98,12 @@ Public Class BF_Express
         Dim writer As XmlTextWriter = Nothing
         Try
             stream = New MemoryStream()
-            writer = New XmlTextWriter(stream, System.Text.Encoding.Default)
+            writer = New XmlTextWriter(stream, New System.Text.UTF8Encoding(False))
             xmlDs.WriteXml(writer)
             Dim len As Integer
             len = CInt(stream.Length)
             Dim bytes As Byte()
-            bytes = New Byte(len) {}
+            bytes = New Byte(len - 1) {}
             stream.Seek(0, SeekOrigin.Begin)
             stream.Read(bytes, 0, len)
             Dim encoding As New System.Text.UTF8Encoding
@@ -119,10 +119,11 @@ Public Class BF_Express
     End Function
 
     Public Sub SaveTrackExpressInfo(ByVal filename As String, ByVal content As String)
+        Dim fs As StreamWriter = Nothing
         Try
             ' False means an existing file at this path is overwritten. The UTF-8 writer
             ' matches the charset declared in the meta tag below.
-            Dim fs As New StreamWriter(filename, False, System.Text.Encoding.UTF8)
+            fs = New StreamWriter(filename, False, System.Text.Encoding.UTF8)
             fs.WriteLine("<!DOCTYPE html PUBLIC ""-//W3C//DTD XHTML 1.0 Transitional//EN"" ""http://www.w3.org/TR/xhtml1/DTD/xhtml1-transitional.dtd"">")
             fs.WriteLine("<html xmlns=""http://www.w3.org/1999/xhtml"">")
             fs.WriteLine("<head><meta http-equiv=""x-ua-compatible"" content=""ie=7"" />")
@@ -167,6 +168,10 @@ Public Class BF_Express
             ' Errors are shown in a message box and not rethrown, so callers cannot tell
             ' whether the file was written.
             MsgBox(Err.Description)
+        Finally
+            If Not fs Is Nothing Then
+                fs.Close()
+            End If
         End Try
     End Sub
 
