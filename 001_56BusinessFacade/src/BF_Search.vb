@@ -14,13 +14,28 @@ Public Class BF_Search
     Public Function FilterSearDT(ByVal dt As DataTable, ByVal keywords As String) As DataTable
         Dim ndt As DataTable = New DataTable
         ndt = dt.Clone
-        Dim dr() As DataRow = dt.Select(" DisplayContent like '%" & keywords & "%' ")
+        Dim dr() As DataRow = dt.Select(" DisplayContent like '%" & EscapeLikeValue(keywords) & "%' ")
         If dr.Length > 0 Then
             For Each r As DataRow In dr
                 ndt.ImportRow(r)
             Next
         End If
         Return ndt
+    End Function
+    Public Function EscapeLikeValue(ByVal value As String) As String
+        If String.IsNullOrEmpty(value) Then Return value
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In value
+            Select Case c
+                Case "["c, "]"c, "%"c, "*"c
+                    sb.Append("[").Append(c).Append("]")
+                Case "'"c
+                    sb.Append("''")
+                Case Else
+                    sb.Append(c)
+            End Select
+        Next
+        Return sb.ToString()
     End Function
     '转换数据实体
     Public Function TransYunDT(ByVal dt As DataTable)
