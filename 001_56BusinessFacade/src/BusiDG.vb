@@ -12,6 +12,15 @@ Public Class BusiDG
 	Private dgWidth As Integer
 	Private DevNum As Double
 
+	' 单元格画刷只创建一次，各次重绘共用
+	Private Shared ReadOnly StripeBackBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(248, Byte), CType(248, Byte), CType(248, Byte)))
+	Private Shared ReadOnly SelectedBackBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(121, Byte), CType(226, Byte), CType(255, Byte)))
+	Private Shared ReadOnly SelectedForeBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(201, Byte), CType(5, Byte), CType(5, Byte)))
+	Private Shared ReadOnly TradeForeBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(153, Byte), CType(153, Byte), CType(0, Byte)))
+	Private Shared ReadOnly CoopForeBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(102, Byte), CType(115, Byte), CType(72, Byte)))
+	Private Shared ReadOnly TalentForeBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(68, Byte), CType(161, Byte), CType(67, Byte)))
+	Private Shared ReadOnly ExposeForeBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(63, Byte), CType(3, Byte), CType(89, Byte)))
+
 	Public Sub New(ByVal dg As DataGrid)
 		MyBase.New(dg)
 
@@ -30,16 +39,16 @@ Public Class BusiDG
 		If e.Row Mod 2 = 0 Then
 			e.BackBrush = System.Drawing.Brushes.White
 		Else	 ' 表示浅灰色
-			e.BackBrush = New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(248, Byte), CType(248, Byte), CType(248, Byte)))
+			e.BackBrush = StripeBackBrush
 		End If
 		If e.Row = grid.CurrentRowIndex Or grid.IsSelected(e.Row) Then
-			e.BackBrush = New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(121, Byte), CType(226, Byte), CType(255, Byte)))
+			e.BackBrush = SelectedBackBrush
 		End If
 
 		' 列-资讯类别用颜色区分
 		If e.Column = 1 Then	' 第二列
 			If e.Row = grid.CurrentRowIndex Or grid.IsSelected(e.Row) Then
-				e.ForeBrush = New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(201, Byte), CType(5, Byte), CType(5, Byte)))
+				e.ForeBrush = SelectedForeBrush
 			Else	 ' 非选中行，用颜色显示
 				' Unlike the other category grids, this list also colours 云资讯. Unknown values
 				' keep the default colour.
@@ -47,10 +56,10 @@ Public Class BusiDG
 					Case "云资讯" : e.ForeBrush = Brushes.Blue
 					Case "云货源" : e.ForeBrush = Brushes.OrangeRed
 					Case "云车源" : e.ForeBrush = Brushes.DarkOrange
-					Case "云交易" : e.ForeBrush = New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(153, Byte), CType(153, Byte), CType(0, Byte)))	' 暗黄
-					Case "云协作" : e.ForeBrush = New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(102, Byte), CType(115, Byte), CType(72, Byte)))	' 暗绿
-					Case "云人才" : e.ForeBrush = New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(68, Byte), CType(161, Byte), CType(67, Byte)))
-					Case "云曝光" : e.ForeBrush = New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(63, Byte), CType(3, Byte), CType(89, Byte)))
+					Case "云交易" : e.ForeBrush = TradeForeBrush	' 暗黄
+					Case "云协作" : e.ForeBrush = CoopForeBrush	' 暗绿
+					Case "云人才" : e.ForeBrush = TalentForeBrush
+					Case "云曝光" : e.ForeBrush = ExposeForeBrush
 					Case "云知道" : e.ForeBrush = Brushes.Indigo  ' 茄色
 				End Select
 			End If
