@@ -3,53 +3,76 @@ Public Class DA_MemberInfo
     Function InfoUser(ByVal viewStr As String, ByVal selectStr As String, ByVal orderStr As String) As DataTable
         Dim SQLStr As String = "select " & viewStr & " from [211].ENC.dbo.MemberUserInfo where isdel=0 " & selectStr & " " & orderStr
         Dim DO56 = New DBOPYun
-        Dim DT As DataTable = DO56.search(SQLStr).Tables(0)
-        DO56.close()
-        DO56.Dispose()
+        Dim DT As DataTable = Nothing
+        Try
+            DT = DO56.search(SQLStr).Tables(0)
+        Finally
+            DO56.close()
+            DO56.Dispose()
+        End Try
         Return DT
     End Function
 
     Function search(ByVal viewStr As String, ByVal selectStr As String, ByVal orderStr As String) As DataTable
         Dim SQLStr As String = "select " & viewStr & " from [211].ENC.dbo.MemberInfo where isdel=0 " & selectStr & " " & orderStr
         Dim DO56 = New DBOPYun
-        Dim DT As DataTable = DO56.search(SQLStr).Tables(0)
-        DO56.close()
-        DO56.Dispose()
+        Dim DT As DataTable = Nothing
+        Try
+            DT = DO56.search(SQLStr).Tables(0)
+        Finally
+            DO56.close()
+            DO56.Dispose()
+        End Try
         Return DT
     End Function
 
     Sub update(ByVal valueStr As String, ByVal whereStr As String)
         Dim SQLStr As String = "update [211].ENC.dbo.MemberInfo set " & valueStr & " where isdel=0 " & whereStr
         Dim DO56 = New DBOPYun
-        DO56.Update(SQLStr)
-        DO56.close()
-        DO56.Dispose()
+        Try
+            DO56.Update(SQLStr)
+        Finally
+            DO56.close()
+            DO56.Dispose()
+        End Try
     End Sub
     Sub updateUser(ByVal valueStr As String, ByVal whereStr As String)
         Dim SQLStr As String = "update [211].ENC.dbo.MemberUserInfo set " & valueStr & " where isdel=0 " & whereStr
         Dim DO56 = New DBOPYun
-        DO56.Update(SQLStr)
-        DO56.close()
-        DO56.Dispose()
+        Try
+            DO56.Update(SQLStr)
+        Finally
+            DO56.close()
+            DO56.Dispose()
+        End Try
     End Sub
     Sub update(ByVal sql As String)
         Dim DO56 = New DBOPYun
-        DO56.Update(sql)
-        DO56.close()
-        DO56.Dispose()
+        Try
+            DO56.Update(sql)
+        Finally
+            DO56.close()
+            DO56.Dispose()
+        End Try
     End Sub
     Sub insert(ByVal viewStr As String, ByVal valueStr As String)
         Dim SQLStr As String = "insert into [211].ENC.dbo.MemberInfo (" & viewStr & ") values (" & valueStr & ")"
         Dim DO56 = New DBOPYun
-        DO56.Update(SQLStr)
-        DO56.close()
-        DO56.Dispose()
+        Try
+            DO56.Update(SQLStr)
+        Finally
+            DO56.close()
+            DO56.Dispose()
+        End Try
     End Sub
     Sub insertUser(ByVal viewStr As String, ByVal valueStr As String)
         Dim SQLStr As String = "insert into [211].ENC.dbo.MemberUserInfo (" & viewStr & ") values (" & valueStr & ")"
         Dim DO56 = New DBOPYun
-        DO56.Update(SQLStr)
-        DO56.close()
-        DO56.Dispose()
+        Try
+            DO56.Update(SQLStr)
+        Finally
+            DO56.close()
+            DO56.Dispose()
+        End Try
     End Sub
 End Class
