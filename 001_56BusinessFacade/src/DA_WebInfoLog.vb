@@ -3,24 +3,33 @@ Public Class DA_WebInfoLog
     Function search(ByVal viewStr As String, ByVal selectStr As String, ByVal orderStr As String) As DataTable
         Dim SQLStr As String = "select " & viewStr & " from WebInfoLog where isdel=0 " & selectStr & " " & orderStr
         Dim DO56 = New DBOP56135
-        Dim DT As DataTable = DO56.search(SQLStr).Tables(0)
-        DO56.close()
-        DO56.Dispose()
-        Return DT
+        Try
+            Dim DT As DataTable = DO56.search(SQLStr).Tables(0)
+            Return DT
+        Finally
+            DO56.close()
+            DO56.Dispose()
+        End Try
     End Function
 
     Sub update(ByVal valueStr As String, ByVal whereStr As String)
         Dim SQLStr As String = "update WebInfoLog set " & valueStr & " where isdel=0 " & whereStr
         Dim DO56 = New DBOP56135
-        DO56.Update(SQLStr)
-        DO56.close()
-        DO56.Dispose()
+        Try
+            DO56.Update(SQLStr)
+        Finally
+            DO56.close()
+            DO56.Dispose()
+        End Try
     End Sub
     Sub insert(ByVal viewStr As String, ByVal valueStr As String)
         Dim SQLStr As String = "insert into WebInfoLog (" & viewStr & ") values (" & valueStr & ")"
         Dim DO56 = New DBOP56135
-        DO56.Update(SQLStr)
-        DO56.close()
-        DO56.Dispose()
+        Try
+            DO56.Update(SQLStr)
+        Finally
+            DO56.close()
+            DO56.Dispose()
+        End Try
     End Sub
 End Class
