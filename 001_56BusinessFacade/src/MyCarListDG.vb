@@ -10,6 +10,8 @@ Public Class MyCarListDG
 
 	Public DGID As String   ' datagrid 类别  30--
 	Public ColumnCount As Integer ' datagrid 栏位数
+	Private Shared ReadOnly StripeBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(248, Byte), CType(248, Byte), CType(248, Byte)))
+	Private Shared ReadOnly SelectedBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(121, Byte), CType(226, Byte), CType(255, Byte)))
 
 	Public Sub New(ByVal dg As DataGrid)
 		MyBase.New(dg)
@@ -20,10 +22,10 @@ Public Class MyCarListDG
 		If e.Row Mod 2 = 0 Then
 			e.BackBrush = System.Drawing.Brushes.White
 		Else	 ' 表示浅灰色 
-			e.BackBrush = New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(248, Byte), CType(248, Byte), CType(248, Byte)))
+			e.BackBrush = StripeBrush
 		End If
 		If e.Row = grid.CurrentRowIndex Or grid.IsSelected(e.Row) Then
-			e.BackBrush = New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(121, Byte), CType(226, Byte), CType(255, Byte)))
+			e.BackBrush = SelectedBrush
 		End If
 
 	End Sub
