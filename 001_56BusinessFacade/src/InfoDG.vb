@@ -14,6 +14,11 @@ Public Class InfoDG
 	Private dgWidth As Integer
 	Private DevNum As Double
 
+	Private Shared ReadOnly StripeBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(248, Byte), CType(248, Byte), CType(248, Byte)))
+	Private Shared ReadOnly SelectedBackBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(121, Byte), CType(226, Byte), CType(255, Byte)))
+	Private Shared ReadOnly SelectedForeBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(201, Byte), CType(5, Byte), CType(5, Byte)))
+	Private Shared ReadOnly SkyBlueBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(102, Byte), CType(175, Byte), CType(236, Byte)))
+
 	Public Sub New(ByVal dg As DataGrid)
 		MyBase.New(dg)
 
@@ -28,19 +33,19 @@ Public Class InfoDG
 		If e.Row Mod 2 = 0 Then
 			e.BackBrush = System.Drawing.Brushes.White
 		Else	 ' 表示浅灰色
-			e.BackBrush = New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(248, Byte), CType(248, Byte), CType(248, Byte)))
+			e.BackBrush = StripeBrush
 		End If
 		If e.Row = grid.CurrentRowIndex Or grid.IsSelected(e.Row) Then
-			e.BackBrush = New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(121, Byte), CType(226, Byte), CType(255, Byte)))
+			e.BackBrush = SelectedBackBrush
 		End If
 
 		' 列-资讯类别用颜色区分
 		If e.Column = 1 Then	' 第二列
 			' Dark red on selected rows and sky blue on all others.
 			If e.Row = grid.CurrentRowIndex Or grid.IsSelected(e.Row) Then
-				e.ForeBrush = New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(201, Byte), CType(5, Byte), CType(5, Byte)))
+				e.ForeBrush = SelectedForeBrush
 			Else	 ' 非选中行，用颜色显示
-				e.ForeBrush = New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(102, Byte), CType(175, Byte), CType(236, Byte)))  ' 天蓝
+				e.ForeBrush = SkyBlueBrush  ' 天蓝
 			End If
 		End If
 	End Sub

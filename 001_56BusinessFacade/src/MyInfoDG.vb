@@ -12,6 +12,14 @@ Public Class MyInfoDG
 	Public DGID As String   ' datagrid 类别  30--
 	Public ColumnCount As Integer ' datagrid 栏位数
 
+	Private Shared ReadOnly StripeBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(248, Byte), CType(248, Byte), CType(248, Byte)))
+	Private Shared ReadOnly SelectedBackBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(121, Byte), CType(226, Byte), CType(255, Byte)))
+	Private Shared ReadOnly SelectedForeBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(201, Byte), CType(5, Byte), CType(5, Byte)))
+	Private Shared ReadOnly DarkYellowBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(153, Byte), CType(153, Byte), CType(0, Byte)))
+	Private Shared ReadOnly DarkGreenBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(102, Byte), CType(115, Byte), CType(72, Byte)))
+	Private Shared ReadOnly GreenBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(68, Byte), CType(161, Byte), CType(67, Byte)))
+	Private Shared ReadOnly PurpleBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(63, Byte), CType(3, Byte), CType(89, Byte)))
+
 	Public Sub New(ByVal dg As DataGrid)
 		MyBase.New(dg)
 	End Sub
@@ -21,27 +29,27 @@ Public Class MyInfoDG
 		If e.Row Mod 2 = 0 Then
 			e.BackBrush = System.Drawing.Brushes.White
 		Else	 ' 表示浅灰色 
-			e.BackBrush = New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(248, Byte), CType(248, Byte), CType(248, Byte)))
+			e.BackBrush = StripeBrush
 		End If
 		' Placed after the stripe, so selection always wins.
 		If e.Row = grid.CurrentRowIndex Or grid.IsSelected(e.Row) Then
-			e.BackBrush = New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(121, Byte), CType(226, Byte), CType(255, Byte)))
+			e.BackBrush = SelectedBackBrush
 		End If
 
 		' 列-资讯类别用颜色区分
 		If e.Column = 1 Then	' 第二列
 			If e.Row = grid.CurrentRowIndex Or grid.IsSelected(e.Row) Then
-				e.ForeBrush = New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(201, Byte), CType(5, Byte), CType(5, Byte)))
+				e.ForeBrush = SelectedForeBrush
 			Else	 ' 非选中行，用颜色显示
 				' Unmatched categories keep the default colour, and selected rows show dark
 				' red instead.
 				Select Case grid(e.Row, 1)
 					Case "云货源" : e.ForeBrush = Brushes.OrangeRed
 					Case "云车源" : e.ForeBrush = Brushes.DarkOrange
-					Case "云交易" : e.ForeBrush = New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(153, Byte), CType(153, Byte), CType(0, Byte)))	' 暗黄
-					Case "云协作" : e.ForeBrush = New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(102, Byte), CType(115, Byte), CType(72, Byte)))	' 暗绿
-					Case "云人才" : e.ForeBrush = New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(68, Byte), CType(161, Byte), CType(67, Byte)))
-					Case "云曝光" : e.ForeBrush = New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(63, Byte), CType(3, Byte), CType(89, Byte)))
+					Case "云交易" : e.ForeBrush = DarkYellowBrush	' 暗黄
+					Case "云协作" : e.ForeBrush = DarkGreenBrush	' 暗绿
+					Case "云人才" : e.ForeBrush = GreenBrush
+					Case "云曝光" : e.ForeBrush = PurpleBrush
 					Case "云知道" : e.ForeBrush = Brushes.Indigo  ' 茄色
 				End Select
 			End If
