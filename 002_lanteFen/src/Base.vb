@@ -55,7 +55,7 @@ Public Class Base
     '******************查询内容改变时处理******************
     Private Sub T_Content_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_Content.TextChanged
         Try
-            If GridView1.RowCount < 1 Then Exit Sub
+            If GridView1.RowCount < 1 And T_Content.Text <> "" Then Exit Sub
             Dim Dt1 As DataTable
             Dt1 = Grid.DataSource
             Dim i As Integer = 0
@@ -95,6 +95,7 @@ Public Class Base
             Grid.DataSource = Nothing
             Grid.DataSource = DT1
         Catch ex As Exception
+            MsgBox(Err.Description)
         Finally
             DBGrid.close()
             DBGrid.Dispose()
