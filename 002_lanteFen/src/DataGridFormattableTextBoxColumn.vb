@@ -111,7 +111,9 @@ Public Class DataGridFormattableTextBoxColumn
         End If
         If myHead <> "" Then
             ' A relative file name is resolved against the process's current directory.
-            g.DrawImage(Image.FromFile(myHead), x1, x2)
+            Using headImage As Image = Image.FromFile(myHead)
+                g.DrawImage(headImage, x1, x2)
+            End Using
         End If
         g.DrawString(myString, _
             Me.TextBox.Font, args.ForeBrush, textx, myY)

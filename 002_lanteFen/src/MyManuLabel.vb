@@ -134,7 +134,9 @@ Partial Public Class MyManuLabel
             '后缀
             x_ = x_
             y_ = (Me.Height - how2) / 2
-            e.Graphics.DrawImage(Image.FromFile(img1), x_, y_)
+            Using img As Image = Image.FromFile(img1)
+                e.Graphics.DrawImage(img, x_, y_)
+            End Using
             x_ += how
             '信息数
             x_ = x_ + 2
