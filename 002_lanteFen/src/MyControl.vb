@@ -163,10 +163,12 @@ Public Class MyTransparent
         SetStyle(ControlStyles.Opaque, True)
         Me.CreateControl()
         Dim bmp As Bitmap = BackgroundImage
-        Dim gp As Drawing2D.GraphicsPath = Me.GetNoneTransparentRegion(bmp)
-        Me.Region = New Region(gp)
-        Me.Width = bmp.Width
-        Me.Height = bmp.Height
+        If bmp IsNot Nothing Then
+            Dim gp As Drawing2D.GraphicsPath = Me.GetNoneTransparentRegion(bmp)
+            Me.Region = New Region(gp)
+            Me.Width = bmp.Width
+            Me.Height = bmp.Height
+        End If
     End Sub
 
 
@@ -292,12 +294,16 @@ Public Class myTextBox
         Me.Text = Me.t_textbox.Text
         ' The focus images are loaded from files beside the executable. Image.FromFile throws if a
         ' file is missing.
+        Dim oldImg As Image = l_lable.Image
         l_lable.Image = Image.FromFile(Application.StartupPath + "\log_input_h2.png")
+        If oldImg IsNot Nothing Then oldImg.Dispose()
 
     End Sub
     Private Sub t_textbox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles t_textbox.LostFocus
         Me.Text = Me.t_textbox.Text
+        Dim oldImg As Image = l_lable.Image
         l_lable.Image = Image.FromFile(Application.StartupPath + "\log_input_n.png")
+        If oldImg IsNot Nothing Then oldImg.Dispose()
     End Sub
 
     Private Sub myTextBox_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
