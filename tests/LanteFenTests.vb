@@ -105,6 +105,10 @@ Public Class LanteFenTests
         Dim a As String = PublicClass.GetCode("YunOrder"), b As String = PublicClass.GetCode("YunOrder")
         Assert.Matches("^D\d+$", a)
         Assert.True(CLng(b.Substring(1)) > CLng(a.Substring(1)))
+        ' Clients taking numbers at once each get their own.
+        Dim codes As New Concurrent.ConcurrentBag(Of String)
+        Threading.Tasks.Parallel.For(0, 40, New Threading.Tasks.ParallelOptions With {.MaxDegreeOfParallelism = 8}, Sub(i) codes.Add(PublicClass.GetCode("YunOrder")))
+        Assert.Equal(40, codes.Distinct.Count)
         Assert.Equal("", PublicClass.GetCode("NoSuchCode"))
         Assert.Equal("", PublicClass.GetCode("x' or '1'='1"))
     End Sub

@@ -289,9 +289,7 @@ Public Class PublicClass
         Try
             ' The counter is raised before it is read, so the caller gets the new value. An
             ' unknown CodeType updates nothing and yields "".
-            Dim sql As String = "update [braririx].dbo.codeadm set codeid= codeid+1 where  CodeType ='" + Replace(Str, "'", "''") + "'"
-            Db.Update(sql)
-            sql = "select * from [braririx].dbo.codeadm where  CodeType ='" + Replace(Str, "'", "''") + "' "
+            Dim sql As String = "update [braririx].dbo.codeadm set codeid= codeid+1 output inserted.* where  CodeType ='" + Replace(Str, "'", "''") + "'"
             dt = Db.search(sql).Tables(0)
             If dt.Rows.Count > 0 Then
 

@@ -2,7 +2,8 @@
 ' dialect, token by token outside string literals: [x] -> `x`, [srv].db.dbo.X / db.dbo.X / dbo.X ->
 ' db.X / X, TOP n -> LIMIT n (inside IN (...) wrapped in a derived table), getdate() -> now(),
 ' newid() -> uuid() (rand() in ORDER BY), convert(varchar(n), x, 23) -> date_format(x,'%Y-%m-%d'),
-' dateadd(unit, n, x) -> date_add(x, interval (n) unit), EXEC p 'a','b' -> a procedure call.
+' dateadd(unit, n, x) -> date_add(x, interval (n) unit), EXEC p 'a','b' -> a procedure call,
+' UPDATE t SET ... OUTPUT inserted.* WHERE w -> the update, then SELECT * FROM t WHERE w, in one transaction.
 ' A batch is split into statements at ';' and before UPDATE/INSERT/DELETE/EXEC at bracket depth 0.
 Imports System.Text.RegularExpressions
 
@@ -82,6 +83,18 @@ Module TSql
 
     Sub Add(res As List(Of Stmt), t As List(Of String))
         If Word(t) = "" Then Return
+        Dim o = t.FindIndex(Function(x) x.ToLowerInvariant() = "output")
+        If Word(t) = "update" AndAlso o > 0 Then
+            Dim u = t.FindIndex(Function(x) x.ToLowerInvariant() = "update"), s = t.FindIndex(Function(x) x.ToLowerInvariant() = "set")
+            Dim w = t.FindIndex(o, Function(x) x.ToLowerInvariant() = "where")
+            Dim sel As New List(Of String) From {"select * from "}
+            sel.AddRange(t.GetRange(u + 1, s - u - 1)) : sel.AddRange(t.GetRange(w, t.Count - w))
+            t.RemoveRange(o, w - o)
+            res.Add(New Stmt With {.Text = "start transaction"})
+            Add(res, t) : Add(res, sel)
+            res.Add(New Stmt With {.Text = "commit"})
+            Return
+        End If
         Rewrite(t)
         Dim k = Word(t)
         If k <> "exec" AndAlso k <> "execute" Then
