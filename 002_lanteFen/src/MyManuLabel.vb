@@ -127,7 +127,9 @@ Partial Public Class MyManuLabel
             x_ = x_
             ' The +3 nudges the text slightly below true centre.
             y_ = (Me.Height - h_) / 2 + 3
-            e.Graphics.DrawString(littext, Me.Font, New SolidBrush(Me.ForeColor), x_, y_)
+            Using br As New SolidBrush(Me.ForeColor)
+                e.Graphics.DrawString(littext, Me.Font, br, x_, y_)
+            End Using
             x_ += w_
         End If
         If littext2 <> "" Then
@@ -141,7 +143,9 @@ Partial Public Class MyManuLabel
             '信息数
             x_ = x_ + 2
             y_ = (Me.Height - h2_) / 2 + 1
-            e.Graphics.DrawString(littext2, Font2Font, New SolidBrush(Color.FromArgb(255, 40, 0)), x_, y_)
+            Using br As New SolidBrush(Color.FromArgb(255, 40, 0))
+                e.Graphics.DrawString(littext2, Font2Font, br, x_, y_)
+            End Using
         End If
         ' Two one-pixel lines form the bottom separator, darker above lighter.
         e.Graphics.DrawLine(New Pen(Color.FromArgb(199, 214, 223)), 0, Me.Height - 2, Me.Width, Me.Height - 2)
