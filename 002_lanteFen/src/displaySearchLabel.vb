@@ -111,7 +111,7 @@ Public Class displaySearchLabel
         ' With all three keywords empty, the prompt is drawn over the normal background and the
         ' method returns before the grey clear, so SearType is not used.
         If SearKey1 = "" And SearKey2 = "" And SearKey3 = "" Then
-            e.Graphics.DrawString("暂无搜索信息，您可以输入要查询的关键字来快速获取您想要的信息", myfont, New SolidBrush(System.Drawing.Color.Navy), 20, 10)
+            e.Graphics.DrawString("暂无搜索信息，您可以输入要查询的关键字来快速获取您想要的信息", myfont, System.Drawing.Brushes.Navy, 20, 10)
             Return
         End If
 
@@ -136,10 +136,10 @@ Public Class displaySearchLabel
             ' Reached only when some keyword is set, so the prompt appears on grey here.
             Case 0
                 s = "暂无搜索信息，您可以输入要查询的关键字来快速获取您想要的信息"
-                e.Graphics.DrawString(s, myfont, New SolidBrush(System.Drawing.Color.Navy), 20, 10)
+                e.Graphics.DrawString(s, myfont, System.Drawing.Brushes.Navy, 20, 10)
             Case 1, 2
                 s = "您所查询的是 【"
-                e.Graphics.DrawString(s, myfont, New SolidBrush(System.Drawing.Color.Navy), 10, 10)
+                e.Graphics.DrawString(s, myfont, System.Drawing.Brushes.Navy, 10, 10)
                 ' The Single width is rounded to whole pixels when stored in y, so positions can
                 ' drift slightly over many segments.
                 y = e.Graphics.MeasureString(s, myfont).Width
@@ -150,7 +150,7 @@ Public Class displaySearchLabel
                 ' This one shows SearKey3 alone, with no place suffix.
                 If SearKey1.Length = 0 And SearKey2.Length = 0 And SearKey3.Length > 0 Then
                     s = SearKey3
-                    e.Graphics.DrawString(s, myfont, New SolidBrush(System.Drawing.Color.Red), 10 + x, 10)
+                    e.Graphics.DrawString(s, myfont, System.Drawing.Brushes.Red, 10 + x, 10)
                     y = e.Graphics.MeasureString(s, myfont).Width
                     x = x + y
                 End If
@@ -159,11 +159,11 @@ Public Class displaySearchLabel
                 ' is ignored.
                 If SearKey1.Length > 0 And SearKey2.Length = 0 Then
                     s = SearKey1
-                    e.Graphics.DrawString(s, myfont, New SolidBrush(System.Drawing.Color.Red), 10 + x, 10)
+                    e.Graphics.DrawString(s, myfont, System.Drawing.Brushes.Red, 10 + x, 10)
                     y = e.Graphics.MeasureString(s, myfont).Width
                     x = x + y
                     s = "地区的" & IIf(SearType = 1, "云货源", "云车源")
-                    e.Graphics.DrawString(s, myfont, New SolidBrush(System.Drawing.Color.Navy), 10 + x, 10)
+                    e.Graphics.DrawString(s, myfont, System.Drawing.Brushes.Navy, 10 + x, 10)
                     y = e.Graphics.MeasureString(s, myfont).Width
                     x = x + y
                 End If
@@ -171,11 +171,11 @@ Public Class displaySearchLabel
                 ' Only SearKey2 is set, so it uses the same layout as SearKey1 alone.
                 If SearKey1.Length = 0 And SearKey2.Length > 0 Then
                     s = SearKey2
-                    e.Graphics.DrawString(s, myfont, New SolidBrush(System.Drawing.Color.Red), 10 + x, 10)
+                    e.Graphics.DrawString(s, myfont, System.Drawing.Brushes.Red, 10 + x, 10)
                     y = e.Graphics.MeasureString(s, myfont).Width
                     x = x + y
                     s = "地区的" & IIf(SearType = 1, "云货源", "云车源")
-                    e.Graphics.DrawString(s, myfont, New SolidBrush(System.Drawing.Color.Navy), 10 + x, 10)
+                    e.Graphics.DrawString(s, myfont, System.Drawing.Brushes.Navy, 10 + x, 10)
                     y = e.Graphics.MeasureString(s, myfont).Width
                     x = x + y
                 End If
@@ -183,19 +183,19 @@ Public Class displaySearchLabel
                 ' Both are set, so it renders as a route "<key1>到<key2>" followed by the category.
                 If SearKey1.Length > 0 And SearKey2.Length > 0 Then
                     s = SearKey1
-                    e.Graphics.DrawString(s, myfont, New SolidBrush(System.Drawing.Color.Red), 10 + x, 10)
+                    e.Graphics.DrawString(s, myfont, System.Drawing.Brushes.Red, 10 + x, 10)
                     y = e.Graphics.MeasureString(s, myfont).Width
                     x = x + y
                     s = "到"
-                    e.Graphics.DrawString(s, myfont, New SolidBrush(System.Drawing.Color.Navy), 10 + x, 10)
+                    e.Graphics.DrawString(s, myfont, System.Drawing.Brushes.Navy, 10 + x, 10)
                     y = e.Graphics.MeasureString(s, myfont).Width
                     x = x + y
                     s = SearKey2
-                    e.Graphics.DrawString(s, myfont, New SolidBrush(System.Drawing.Color.Red), 10 + x, 10)
+                    e.Graphics.DrawString(s, myfont, System.Drawing.Brushes.Red, 10 + x, 10)
                     y = e.Graphics.MeasureString(s, myfont).Width
                     x = x + y
                     s = IIf(SearType = 1, "云货源", "云车源")
-                    e.Graphics.DrawString(s, myfont, New SolidBrush(System.Drawing.Color.Navy), 10 + x, 10)
+                    e.Graphics.DrawString(s, myfont, System.Drawing.Brushes.Navy, 10 + x, 10)
                     y = e.Graphics.MeasureString(s, myfont).Width
                     x = x + y
                 End If
@@ -208,34 +208,34 @@ Public Class displaySearchLabel
                         s = "】，找到相关云车源约："
                 End Select
 
-                e.Graphics.DrawString(s, myfont, New SolidBrush(System.Drawing.Color.Navy), 10 + x, 10)
+                e.Graphics.DrawString(s, myfont, System.Drawing.Brushes.Navy, 10 + x, 10)
                 y = e.Graphics.MeasureString(s, myfont).Width
                 x = x + y
                 ' Under Option Strict Off the Integer is converted to text implicitly.
                 s = SearRowCount
-                e.Graphics.DrawString(s, myfont, New SolidBrush(System.Drawing.Color.Red), 10 + x, 10)
+                e.Graphics.DrawString(s, myfont, System.Drawing.Brushes.Red, 10 + x, 10)
                 y = e.Graphics.MeasureString(s, myfont).Width
                 x = x + y
                 s = " 条记录，本次搜索所用时间："
-                e.Graphics.DrawString(s, myfont, New SolidBrush(System.Drawing.Color.Navy), 10 + x, 10)
+                e.Graphics.DrawString(s, myfont, System.Drawing.Brushes.Navy, 10 + x, 10)
                 y = e.Graphics.MeasureString(s, myfont).Width
                 x = x + y
                 ' Parsed with the current culture and rounded to two places. For example, "0.1234"
                 ' shows as 0.12 and "1.5" stays 1.5.
                 s = CStr(Math.Round(Double.Parse(SearTime), 2))
-                e.Graphics.DrawString(s, myfont, New SolidBrush(System.Drawing.Color.Red), 10 + x, 10)
+                e.Graphics.DrawString(s, myfont, System.Drawing.Brushes.Red, 10 + x, 10)
                 y = e.Graphics.MeasureString(s, myfont).Width
                 x = x + y
                 s = "秒"
-                e.Graphics.DrawString(s, myfont, New SolidBrush(System.Drawing.Color.Navy), 10 + x, 10)
+                e.Graphics.DrawString(s, myfont, System.Drawing.Brushes.Navy, 10 + x, 10)
             ' Only SearKey3 is shown here. If it is empty, the brackets enclose nothing.
             Case 3, 4, 5, 6, 7, 8
                 s = "您所查询的是 【关键字为"
-                e.Graphics.DrawString(s, myfont, New SolidBrush(System.Drawing.Color.Navy), 10, 10)
+                e.Graphics.DrawString(s, myfont, System.Drawing.Brushes.Navy, 10, 10)
                 y = e.Graphics.MeasureString(s, myfont).Width
                 x = y
                 s = SearKey3
-                e.Graphics.DrawString(s, myfont, New SolidBrush(System.Drawing.Color.Red), 10 + x, 10)
+                e.Graphics.DrawString(s, myfont, System.Drawing.Brushes.Red, 10 + x, 10)
                 y = e.Graphics.MeasureString(s, myfont).Width
                 x = x + y
                 Select Case SearType
@@ -252,28 +252,28 @@ Public Class displaySearchLabel
                     Case 8
                         s = "】的云资讯信息 找到约："
                 End Select
-                e.Graphics.DrawString(s, myfont, New SolidBrush(System.Drawing.Color.Navy), 10 + x, 10)
+                e.Graphics.DrawString(s, myfont, System.Drawing.Brushes.Navy, 10 + x, 10)
                 y = e.Graphics.MeasureString(s, myfont).Width
                 x = x + y
                 s = SearRowCount
-                e.Graphics.DrawString(s, myfont, New SolidBrush(System.Drawing.Color.Red), 10 + x, 10)
+                e.Graphics.DrawString(s, myfont, System.Drawing.Brushes.Red, 10 + x, 10)
                 y = e.Graphics.MeasureString(s, myfont).Width
                 x = x + y
                 s = " 条记录，本次搜索所用时间："
-                e.Graphics.DrawString(s, myfont, New SolidBrush(System.Drawing.Color.Navy), 10 + x, 10)
+                e.Graphics.DrawString(s, myfont, System.Drawing.Brushes.Navy, 10 + x, 10)
                 y = e.Graphics.MeasureString(s, myfont).Width
                 x = x + y
                 s = CStr(Math.Round(Double.Parse(SearTime), 2))
-                e.Graphics.DrawString(s, myfont, New SolidBrush(System.Drawing.Color.Red), 10 + x, 10)
+                e.Graphics.DrawString(s, myfont, System.Drawing.Brushes.Red, 10 + x, 10)
                 y = e.Graphics.MeasureString(s, myfont).Width
                 x = x + y
                 s = "秒"
-                e.Graphics.DrawString(s, myfont, New SolidBrush(System.Drawing.Color.Navy), 10 + x, 10)
+                e.Graphics.DrawString(s, myfont, System.Drawing.Brushes.Navy, 10 + x, 10)
             ' The non-empty values of SearKey1 and SearKey2 are joined with a comma, e.g. "A,B".
             ' SearKey3 is ignored.
             Case 9, 10
                 s = "您所查询的是 【关键字为"
-                e.Graphics.DrawString(s, myfont, New SolidBrush(System.Drawing.Color.Navy), 10, 10)
+                e.Graphics.DrawString(s, myfont, System.Drawing.Brushes.Navy, 10, 10)
                 y = e.Graphics.MeasureString(s, myfont).Width
                 x = y
                 s = ""
@@ -284,7 +284,7 @@ Public Class displaySearchLabel
                 If SearKey2 <> "" Then
                     s = IIf(s = "", SearKey2, s & "," & SearKey2)
                 End If
-                e.Graphics.DrawString(s, myfont, New SolidBrush(System.Drawing.Color.Red), 10 + x, 10)
+                e.Graphics.DrawString(s, myfont, System.Drawing.Brushes.Red, 10 + x, 10)
                 y = e.Graphics.MeasureString(s, myfont).Width
                 x = x + y
                 Select Case SearType
@@ -293,23 +293,23 @@ Public Class displaySearchLabel
                     Case 10
                         s = "】的云车主信息 找到约："
                 End Select
-                e.Graphics.DrawString(s, myfont, New SolidBrush(System.Drawing.Color.Navy), 10 + x, 10)
+                e.Graphics.DrawString(s, myfont, System.Drawing.Brushes.Navy, 10 + x, 10)
                 y = e.Graphics.MeasureString(s, myfont).Width
                 x = x + y
                 s = SearRowCount
-                e.Graphics.DrawString(s, myfont, New SolidBrush(System.Drawing.Color.Red), 10 + x, 10)
+                e.Graphics.DrawString(s, myfont, System.Drawing.Brushes.Red, 10 + x, 10)
                 y = e.Graphics.MeasureString(s, myfont).Width
                 x = x + y
                 s = " 条记录，本次搜索所用时间："
-                e.Graphics.DrawString(s, myfont, New SolidBrush(System.Drawing.Color.Navy), 10 + x, 10)
+                e.Graphics.DrawString(s, myfont, System.Drawing.Brushes.Navy, 10 + x, 10)
                 y = e.Graphics.MeasureString(s, myfont).Width
                 x = x + y
                 s = CStr(Math.Round(Double.Parse(SearTime), 2))
-                e.Graphics.DrawString(s, myfont, New SolidBrush(System.Drawing.Color.Red), 10 + x, 10)
+                e.Graphics.DrawString(s, myfont, System.Drawing.Brushes.Red, 10 + x, 10)
                 y = e.Graphics.MeasureString(s, myfont).Width
                 x = x + y
                 s = "秒"
-                e.Graphics.DrawString(s, myfont, New SolidBrush(System.Drawing.Color.Navy), 10 + x, 10)
+                e.Graphics.DrawString(s, myfont, System.Drawing.Brushes.Navy, 10 + x, 10)
         End Select
     End Sub
 End Class
