@@ -20,9 +20,12 @@ Partial Public Class myShowInfo
         SetStyle(ControlStyles.SupportsTransparentBackColor, True)
         CreateControl()
 
+        Dim oldRegion As Region = Me.Region
         Dim regGP As GraphicsPath
         regGP = GetNoneTransparentRegion()
         Me.Region = New Region(regGP)
+        regGP.Dispose()
+        If oldRegion IsNot Nothing Then oldRegion.Dispose()
 
     End Sub
     Private Sub myShowInfo_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
