@@ -15,7 +15,7 @@ Public Class Area
             dtBase = opBase.search(sqlString).Tables(0)
 
         Catch ex As Exception
-
+            Throw
         Finally
             search = dtBase
             opBase.close()
@@ -35,7 +35,7 @@ Public Class Area
             dtBase = opBase.search(sqlString).Tables(0)
 
         Catch ex As Exception
-
+            Throw
         Finally
             searchDB = dtBase
             opBase.close()
@@ -53,6 +53,7 @@ Public Class Area
         Try
             opBase.Update(updateSql)
         Catch ex As Exception
+            Throw
         Finally
             opBase.close()
             opBase.Dispose()
