@@ -14,6 +14,7 @@ Public Class BaseDB
         Try
             dtBase = opBase.search(selectSql).Tables(0)
         Catch ex As Exception
+            Throw
         Finally
             View_Company = dtBase
             opBase.close()
@@ -31,6 +32,7 @@ Public Class BaseDB
         Try
             dtBase = opBase.search(selectSql).Tables(0)
         Catch ex As Exception
+            Throw
         Finally
             Info_TrackType = dtBase
             opBase.close()
