@@ -17,6 +17,7 @@ Public Class DA_Collect
             dtResult = opYun.search(selectSql).Tables(0)
 
         Catch ex As Exception
+            Throw
 
         Finally
             Info = dtResult
@@ -50,6 +51,7 @@ Public Class DA_Collect
         Try
             opYun.Update(updateSql)
         Catch ex As Exception
+            Throw
         Finally
             opYun.close()
             opYun.Dispose()
@@ -65,6 +67,7 @@ Public Class DA_Collect
         Try
             opYun.Update(strSql)
         Catch ex As Exception
+            Throw
         Finally
             opYun.close()
             opYun.Dispose()
@@ -120,6 +123,7 @@ Public Class DA_BBS
             opYun.Update(updateSql)
 
         Catch ex As Exception
+            Throw
 
         Finally
             opYun.close()
@@ -141,6 +145,7 @@ Public Class DA_BBS
             opYun.Update(sqlString)
 
         Catch ex As Exception
+            Throw
 
         Finally
             opYun.close()
@@ -164,6 +169,7 @@ Public Class DA_BBS
             dtResult = opYun.search(selectSql).Tables(0)
 
         Catch ex As Exception
+            Throw
 
         Finally
             opYun.close()
