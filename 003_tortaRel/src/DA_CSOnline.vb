@@ -40,6 +40,11 @@ Public Class DA_CSOnline
         name = Replace(name, "'", "''")
         machineName = Replace(machineName, "'", "''")
         dt = Info(" top 1 id ", " and mob = '" & mob & "' and mac = '" & mac & "' and machineName = '" & machineName & "' and ip = '" & ip & "' and onlinetime > dateadd(minute,-30,getdate()) ", " order by id desc ")
+        If dt.Columns.Count = 0 Then
+            db.close()
+            db.Dispose()
+            Return False
+        End If
         If dt.Rows.Count = 0 Then
             strupdt = " Insert into CSOnline (mob,mac,ip,name,machineName,onlinetime) values ('" & mob & "','" & mac & "','" & ip & "','" & name & "','" & machineName & "',getdate())"
         Else
