@@ -8,6 +8,7 @@ Public Class DA_CompanyInfo
         Try
             ds = db.search(strSearch).Tables(0)
         Catch ex As Exception
+            Throw
 
         Finally
             Info = ds
