@@ -23,6 +23,7 @@ Public Class DA_Customer
         Try
             db.Update(strupdt)
         Catch ex As Exception
+            Throw
         Finally
             db.close()
             db.Dispose()
@@ -49,6 +50,7 @@ Public Class DA_Customer
             return_value = cmd.Parameters.Item("@return").Value.ToString
             iRet = CInt(return_value)
         Catch ex As Exception
+            Throw
         Finally
             db.close()
             db.Dispose()
