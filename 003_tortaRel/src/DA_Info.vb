@@ -271,6 +271,7 @@ Public Class DA_Info
             cmd.Parameters.Add("@returnSearchTime", SqlDbType.VarChar, 200).Direction = ParameterDirection.Output
             dt = db.exeProc(cmd).Tables(0)
             _returnRecord = cmd.Parameters("@returnRecord").Value
+            Me.ReturnRecord = CInt(_returnRecord)
             _searchtime = cmd.Parameters("@returnSearchTime").Value
             searchtime = _searchtime
         Catch ex As Exception
