@@ -11,7 +11,7 @@ Public Class DA_InfoStationRel
         Try
             dt = dbop.search(sqlstr).Tables(0)
         Catch ex As Exception
-
+            Throw
         Finally
             Info = dt
             dbop.close()
