@@ -12,7 +12,7 @@ Public Class DA_InforMation
         Try
             dt = dbop.search(sqlstr).Tables(0)
         Catch ex As Exception
-
+            Throw
         Finally
             ViewInfo = dt
             dbop.close()
@@ -27,7 +27,7 @@ Public Class DA_InforMation
         Try
             dt = dbop.search(sqlstr).Tables(0)
         Catch ex As Exception
-
+            Throw
         Finally
             info = dt
             dbop.close()
@@ -43,7 +43,7 @@ Public Class DA_InforMation
         Try
             dt = dbop.search(sqlstr).Tables(0)
         Catch ex As Exception
-
+            Throw
         Finally
             infoBBS = dt
             dbop.close()
@@ -57,7 +57,7 @@ Public Class DA_InforMation
         Try
             dbop.Update(Sqlstr)
         Catch ex As Exception
-
+            Throw
         Finally
             dbop.close()
             dbop.Dispose()
@@ -70,6 +70,7 @@ Public Class DA_InforMation
         Try
             dbop.Update(Sqlstr)
         Catch ex As Exception
+            Throw
         Finally
             dbop.close()
             dbop.Dispose()
