@@ -12,6 +12,7 @@ Public Class DA_KnowInfo
 
             dt = dbop.search(sqlStr).Tables(0)
         Catch ex As Exception
+            Throw
 
         Finally
             Info = dt
