@@ -11,6 +11,7 @@ Public Class DA_MacRecord
 
             dt = dbop.search(sqlStr).Tables(0)
         Catch ex As Exception
+            Throw
 
         Finally
             Info = dt
