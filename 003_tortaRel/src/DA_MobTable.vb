@@ -11,7 +11,7 @@ Public Class DA_MobTable
         Try
             dt = dbop.search(sqlStr).Tables(0)
         Catch ex As Exception
-
+            Throw
         Finally
             Search = dt
             dbop.close()
