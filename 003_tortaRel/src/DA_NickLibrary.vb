@@ -9,6 +9,7 @@ Public Class DA_NickLibrary
         Try
             dt = dbop.search(sqlStr).Tables(0)
         Catch ex As Exception
+            Throw
         Finally
             search = dt
             dbop.close()
