@@ -48,6 +48,8 @@ Public Class Download
             l_try.Enabled = True
         Catch ex As Exception
             failed = True
+            Dim di4 As New MyInvoke(AddressOf enddown)
+            frm.BeginInvoke(di4)
             l_progress.Visible = False
             l_progressbg.Visible = False
             l_percent.Visible = False
