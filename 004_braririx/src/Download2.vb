@@ -62,6 +62,11 @@ Public Class Download2
             frm.db_ysLog.Insert(" typeNo,ProNo,proName,Mob,Remark,inptMan ", " '2','" & SqlText(prono) & "','" & SqlText(proname) & "','" & SqlText(_lanteFen.PublicInfo.UserName) & "','成功','" & SqlText(_lanteFen.PublicInfo.Name) & "'")
             frm.ReloadState()
         Catch ex As Exception
+            MyInvoke2 = AddressOf enddown
+            Try
+                frm.BeginInvoke(MyInvoke2)
+            Catch ex2 As Exception
+            End Try
             frm.l_progress.Visible = False
             frm.l_progressBg.Visible = False
             frm.l_percent.Visible = False
