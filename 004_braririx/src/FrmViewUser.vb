@@ -224,7 +224,9 @@ Public Class frmViewUser
             ctlShowInfo.t_showtext.Text = ""
 
             ' The help image is read from disk on every mouse enter.
+            Dim oldImage As Image = ctlShowInfo.t_showtext.Image
             ctlShowInfo.t_showtext.Image = Image.FromFile(Application.StartupPath & "\images\level\user_level.gif")
+            If oldImage IsNot Nothing Then oldImage.Dispose()
             ctlShowInfo.BringToFront()
             ' The help panel is placed 100 px left of the level icon and 5 px below it. It is
             ' brought to the front so the grid and labels do not cover it.
