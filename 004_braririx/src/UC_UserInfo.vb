@@ -15,6 +15,7 @@ Public Class UC_UserInfo
         If PublicInfo.UserName = "" Then '未登陆
             p_NotLogin.Visible = True
             p_Login.Visible = False
+            IsMsg = False
             l_Message.Visible = False
             Exit Sub
         End If
@@ -92,9 +93,10 @@ Public Class UC_UserInfo
     End Sub
 
     Private Sub l_Mob_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles l_Mob.Click '账号管理
-        Dim frm As New frmAccount()
-        ' The panel is refreshed only when the dialog returns Yes.
-        If frm.ShowDialog() = Windows.Forms.DialogResult.Yes Then InitInfo()
+        Using frm As New frmAccount()
+            ' The panel is refreshed only when the dialog returns Yes.
+            If frm.ShowDialog() = Windows.Forms.DialogResult.Yes Then InitInfo()
+        End Using
     End Sub
 
     Private Sub l_Pay_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles l_PayAccount.LinkClicked '账户充值
@@ -102,8 +104,9 @@ Public Class UC_UserInfo
     End Sub
 
     Private Sub l_EditInfo_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles l_EditInfo.LinkClicked '修改资料
-        Dim FRM As New frmCompanyInfo
-        If FRM.ShowDialog() = Windows.Forms.DialogResult.Yes Then InitInfo()
+        Using FRM As New frmCompanyInfo
+            If FRM.ShowDialog() = Windows.Forms.DialogResult.Yes Then InitInfo()
+        End Using
     End Sub
 
     Private Sub l_Message_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles l_Message.Click
@@ -111,13 +114,15 @@ Public Class UC_UserInfo
     End Sub
 
     Private Sub l_Login_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles l_Login.LinkClicked
-        Dim frm As New frmLogin2()
-        If frm.ShowDialog() = Windows.Forms.DialogResult.Yes Then InitInfo()
+        Using frm As New frmLogin2()
+            If frm.ShowDialog() = Windows.Forms.DialogResult.Yes Then InitInfo()
+        End Using
     End Sub
 
     Private Sub l_Reg_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles l_Reg.LinkClicked
-        Dim frm As New frmRegister()
-        frm.ShowDialog()
+        Using frm As New frmRegister()
+            frm.ShowDialog()
+        End Using
     End Sub
 
     ''' <summary>
@@ -136,8 +141,9 @@ Public Class UC_UserInfo
     End Sub
 
     Private Sub l_SetPhoto_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles l_SetPhoto.LinkClicked
-        Dim frm As New frmSetPhoto
-        If frm.ShowDialog() = Windows.Forms.DialogResult.Yes Then InitInfo()
+        Using frm As New frmSetPhoto
+            If frm.ShowDialog() = Windows.Forms.DialogResult.Yes Then InitInfo()
+        End Using
     End Sub
 
     Private Sub p_Login_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles p_Login.Paint
