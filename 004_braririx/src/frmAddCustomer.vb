@@ -17,17 +17,19 @@ Public Class frmAddCustomer
                 Dim ds As DataTable = da.Info("*", " and id=" & ID, "")
                 If ds.Rows.Count > 0 Then
                     With ds.Rows(0)
-                        t_userid.Text = .Item("userid")
+                        t_userid.Text = .Item("userid").ToString
                         t_userid.ReadOnly = True
-                        t_userpwd.Text = .Item("userpwd")
-                        t_customername.Text = .Item("username")
-                        t_customertel.Text = .Item("linktel")
-                        t_content.Text = .Item("remark")
+                        t_userpwd.Text = .Item("userpwd").ToString
+                        t_customername.Text = .Item("username").ToString
+                        t_customertel.Text = .Item("linktel").ToString
+                        t_content.Text = .Item("remark").ToString
                     End With
 
                 End If
             End If
         Catch ex As Exception
+            b_save.Enabled = False
+            MsgBox("读取客户信息失败！" & ex.Message, 0, "56云提示")
         End Try
 
     End Sub
@@ -97,7 +99,7 @@ Public Class frmAddCustomer
                 Me.DialogResult = DialogResult.Yes
             End If
         Catch ex As Exception
-
+            MsgBox("保存失败！" & ex.Message, 0, "56云提示")
         Finally
             b_save.Enabled = True
             Me.Cursor = Windows.Forms.Cursors.Default
