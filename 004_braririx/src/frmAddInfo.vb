@@ -224,6 +224,7 @@ Public Class frmAddInfo
                 p_modelControl.Controls.Add(l1)
             End If
         Next
+        g.Dispose()
     End Function
     Public Function CreateModelControl(ByVal num As Integer)
     End Function
@@ -424,6 +425,8 @@ Public Class frmAddInfo
             End If
 
         Catch ex As Exception
+            MsgBox(Err.Description)
+            Me.DialogResult = Windows.Forms.DialogResult.No
         Finally
             Me.b_save.Enabled = True
             Me.Cursor = Cursors.Default
