@@ -72,6 +72,7 @@ Partial Public Class frmAddTrack
                 MsgBox("发布失败，请重新发布！", MsgBoxStyle.OkOnly, "56云提示")
             End If
         Catch ex As Exception
+            MsgBox("发布失败，请重新发布！" & ex.Message, MsgBoxStyle.OkOnly, "56云提示")
 
         Finally
             b_save.Enabled = True
