@@ -36,6 +36,18 @@ Public Class TrackJobTests
         Assert.True(detail.IsDisposed)
     End Sub
 
+    <Fact>
+    Public Sub EditAnOrderThatNeedsItsPassword()
+        ' 编辑订单 (frmYunTrackAdm.b_editOrder) opens frmAddTrackOrder on the order: its 查询需密码 stays ticked.
+        Dim mob As String = NewMob(), companyno As String = New DA_Proc().SaveCompanyInfo(mob, "测试物流"), tr As New DA_TrackInfo
+        Assert.Equal("1", tr.SaveTrackOrder(companyno, "测试物流", "钢材", "", "", "", "", "李四", "13900000000", "", mob))
+        tr.Update_Order("needpwd=1", "companyno='" & companyno & "'")
+        Using f As New frmAddTrackOrder With {.ID = tr.Info_Order("id", " and companyno='" & companyno & "'", "").Rows(0)(0).ToString}
+            f.Show()
+            Assert.True(f.Controls.Find("c_needPwd", True).OfType(Of CheckBox).Single().Checked)
+        End Using
+    End Sub
+
     Private Shared Function Tracking(ByVal com As String, ByVal no As String) As String
         Using f As New frmTrackSearOtherExpress With {.cpyno = com, .cpyname = com, .cpytel = New BF_Express().GetTel(com), .orderno = no}
             f.Show()

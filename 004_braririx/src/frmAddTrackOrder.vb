@@ -32,6 +32,7 @@ Public Class frmAddTrackOrder
                     t_customer.Text = .Item("userid") & "/" & .Item("username")
                     t_customertel.Text = .Item("usertel")
                     t_remark.Text = .Item("remark")
+                    c_needPwd.Checked = (.Item("needpwd").ToString() = "1" OrElse String.Equals(.Item("needpwd").ToString(), "True", StringComparison.OrdinalIgnoreCase))
                 End With
             End If
         End If
@@ -82,7 +83,7 @@ Public Class frmAddTrackOrder
                 Me.DialogResult = DialogResult.Yes
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.DefaultButton1, "货讯提示")
         Finally
             b_save.Enabled = True
             Cursor = Cursors.Default
