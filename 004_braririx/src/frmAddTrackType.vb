@@ -73,6 +73,7 @@ Public Class frmAddTrackType
                 Me.DialogResult = DialogResult.Yes
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, , "56云提示")
         Finally
             b_save.Enabled = True
             Me.Cursor = Cursors.Default
