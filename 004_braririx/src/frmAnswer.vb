@@ -46,6 +46,9 @@ Public Class frmAnswer
             tempstr = tempstr + ("<b>" + "提问人：" + "</b>" & HtmlText(IIf(CStr(dr("name")).Trim() = "", "56云用户", dr("name"))) & "<br/><br/>")
             tempstr = tempstr + ("<b>" + "提问时间：" + "</b>" & dr("inpttime") & "<br/></div>")
             tempstr = tempstr + Me.bindReply()
+            ClearRelPanel(Me.p_relinfo)
+            ClearRelPanel(Me.p_userinfo)
+            ClearRelPanel(Me.p_recommandinfo)
             InitTitle()
             Dim ds As New DataSet
             ds = proc.Get_brariRixRelInfo(dr("type"), dr("Station"), "", dr("userno"))
@@ -218,6 +221,16 @@ Public Class frmAnswer
         Me.p_recommandinfo.Controls.Add(l_recommandinfo_t)
     End Function
 
+    Private Sub ClearRelPanel(ByVal p As Control)
+        For n As Integer = p.Controls.Count - 1 To 0 Step -1
+            Dim c As Control = p.Controls(n)
+            If c.Name.StartsWith("l_relinfo") OrElse c.Name.StartsWith("l_userinfo") OrElse c.Name.StartsWith("l_recommandinfo") OrElse c.Name.StartsWith("l_noinfo") Then
+                p.Controls.RemoveAt(n)
+                c.Dispose()
+            End If
+        Next
+    End Sub
+
     Function BindRelYunInfo(ByVal ds As DataSet)
         ' These are Int16 counters, so a table with more than 32767 rows would overflow them.
         Dim i, j, k As Int16
@@ -307,28 +320,31 @@ Public Class frmAnswer
 
     Private Sub p_relinfo_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles p_relinfo.Paint
         Dim graphics As Graphics = e.Graphics
-        Dim pen As New Pen(Color.FromArgb(194, 213, 217))
+        Using pen As New Pen(Color.FromArgb(194, 213, 217))
         ' Width-1 and Height-1 are used because DrawRectangle covers one pixel more than the size
         ' given. Without them the right and bottom edges fall outside the panel.
         Dim rectangle As New Rectangle(0, 0, p_relinfo.Width - 1, p_relinfo.Height - 1)
         graphics.DrawRectangle(pen, rectangle)
         ' Draws the divider at y=31, just under the 30 px title strip that starts at y=1.
-        e.Graphics.DrawLine(New System.Drawing.Pen(System.Drawing.Color.FromArgb(194, 213, 217)), 1, 31, 267, 31)
+        e.Graphics.DrawLine(pen, 1, 31, 267, 31)
+        End Using
     End Sub
     Private Sub p_userinfo_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles p_userinfo.Paint
         Dim graphics As Graphics = e.Graphics
-        Dim pen As New Pen(Color.FromArgb(194, 213, 217))
+        Using pen As New Pen(Color.FromArgb(194, 213, 217))
         Dim rectangle As New Rectangle(0, 0, p_userinfo.Width - 1, p_userinfo.Height - 1)
         graphics.DrawRectangle(pen, rectangle)
-        e.Graphics.DrawLine(New System.Drawing.Pen(System.Drawing.Color.FromArgb(194, 213, 217)), 1, 31, 267, 31)
+        e.Graphics.DrawLine(pen, 1, 31, 267, 31)
+        End Using
 
     End Sub
     Private Sub p_recommandinfo_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles p_recommandinfo.Paint
         Dim graphics As Graphics = e.Graphics
-        Dim pen As New Pen(Color.FromArgb(194, 213, 217))
+        Using pen As New Pen(Color.FromArgb(194, 213, 217))
         Dim rectangle As New Rectangle(0, 0, p_recommandinfo.Width - 1, p_recommandinfo.Height - 1)
         graphics.DrawRectangle(pen, rectangle)
-        e.Graphics.DrawLine(New System.Drawing.Pen(System.Drawing.Color.FromArgb(194, 213, 217)), 1, 31, 267, 31)
+        e.Graphics.DrawLine(pen, 1, 31, 267, 31)
+        End Using
     End Sub
 
     ''' <summary>
