@@ -32,8 +32,7 @@ Public Class frmCarList
     Function search()
         Try
             Cursor = Cursors.WaitCursor
-            ' Clearing first makes the total show ￥0元 if the query below throws, since the error
-            ' is swallowed.
+            ' Clearing first makes the total show ￥0元 if the query below throws.
             DG.DataSource = Nothing
             Dim dt As DataTable
             Dim sql_pop As String
@@ -50,6 +49,7 @@ Public Class frmCarList
             Dim Grid As New MyCarListDG(DG)
             Grid.getFormatDataGrid()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
         Cursor = Cursors.Default
     End Function
