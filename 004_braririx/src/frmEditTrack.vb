@@ -40,7 +40,8 @@ Public Class frmEditTrack
                 End If
             End If
         Catch ex As Exception
-
+            b_save.Enabled = False
+            MsgBox("加载信息失败：" & ex.Message, 0, "Velmora提示")
         End Try
 
     End Sub
@@ -66,7 +67,7 @@ Public Class frmEditTrack
             MsgBox("编辑成功！", 0, "Velmora提示")
             Me.DialogResult = DialogResult.Yes
         Catch ex As Exception
-
+            MsgBox("编辑失败：" & ex.Message, 0, "Velmora提示")
         End Try
     End Sub
     Private Function IsValid() As Boolean
