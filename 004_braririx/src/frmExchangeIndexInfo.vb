@@ -10,6 +10,7 @@ Public Class frmExchangeIndexInfo
         ' Without a logged-in user number the window is disposed.
         If _lanteFen.PublicInfo.UserNo = "" Then
             Me.Dispose()
+            Exit Sub
         End If
 
         Dim inf As GetArea = New GetArea
