@@ -51,6 +51,7 @@ Public Class frmFindPwd
                     ' Shown modally, so this form closes only after the new-password dialog
                     ' returns.
                     f.ShowDialog()
+                    f.Dispose()
                     Me.Close()
                     Me.Dispose()
             End Select
