@@ -61,7 +61,9 @@ Public Class frmGuideTrack
 
 
         Dim img As Bitmap = Bitmap.FromFile(imginfo(index, 0))
+        Dim oldImg As Image = p_showimg.BackgroundImage
         p_showimg.BackgroundImage = img
+        If Not oldImg Is Nothing Then oldImg.Dispose()
 
         p_showimg.Size = img.Size
         p_showimg.Location = New Point(xx, yy)
@@ -91,6 +93,12 @@ Public Class frmGuideTrack
         Me.Close()
     End Sub
     Private Sub frmGuideTrack_Closing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+    End Sub
+
+    Private Sub frmGuideTrack_ReleaseImage(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Closed
+        Dim oldImg As Image = p_showimg.BackgroundImage
+        p_showimg.BackgroundImage = Nothing
+        If Not oldImg Is Nothing Then oldImg.Dispose()
     End Sub
 
     Private Sub b_next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_next.Click

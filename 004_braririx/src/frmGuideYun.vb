@@ -119,6 +119,12 @@ Public Class frmGuideYun
     Private Sub frmGuideTrack_Closing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
     End Sub
 
+    Private Sub frmGuideYun_ReleaseImage(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Closed
+        Dim oldImg As Image = p_showimg.BackgroundImage
+        p_showimg.BackgroundImage = Nothing
+        If oldImg IsNot Nothing Then oldImg.Dispose()
+    End Sub
+
     Private Sub b_next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_next.Click
         curIndex = curIndex + 1
         ' Next is hidden before the region is rebuilt, so the last tip's region leaves it out.
