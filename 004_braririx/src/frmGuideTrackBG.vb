@@ -35,6 +35,7 @@ Public Class frmGuideTrackBG
         frm.Location = Me.Location
         frm.ShowInTaskbar = False
         frm.ShowDialog()
+        frm.Dispose()
         Me.Close()
     End Sub
 
