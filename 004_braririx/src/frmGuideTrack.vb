@@ -108,7 +108,10 @@ Public Class frmGuideTrack
             b_next.Visible = False
         End If
         Dim mypath As GraphicsPath = GetNoneTransparentRegion(curIndex, 10)
+        Dim oldRegion As Region = Me.Region
         Me.Region = New Region(mypath)
+        mypath.Dispose()
+        If Not oldRegion Is Nothing Then oldRegion.Dispose()
     End Sub
 
 End Class

@@ -66,7 +66,9 @@ Public Class frmGuideYun
 
 
         Dim img As Bitmap = Bitmap.FromFile(imginfo(index, 0))
+        Dim oldImg As Image = p_showimg.BackgroundImage
         p_showimg.BackgroundImage = img
+        If oldImg IsNot Nothing Then oldImg.Dispose()
 
         p_showimg.Size = img.Size
         p_showimg.Location = New Point(xx, yy)
@@ -133,7 +135,10 @@ Public Class frmGuideYun
         End If
         Me.Refresh()
         Dim mypath As GraphicsPath = GetNoneTransparentRegion(curIndex, 10)
+        Dim oldRegion As Region = Me.Region
         Me.Region = New Region(mypath)
+        mypath.Dispose()
+        If oldRegion IsNot Nothing Then oldRegion.Dispose()
     End Sub
 
 End Class
