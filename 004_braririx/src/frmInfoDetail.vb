@@ -31,6 +31,7 @@ Public Class frmInfoDetail
     Private Sub frmViewInfo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If ID Is Nothing OrElse ID.Length = 0 Then
             Me.Close()
+            Exit Sub
         End If
         InitializeData()
     End Sub
@@ -48,6 +49,7 @@ Public Class frmInfoDetail
         If Tname = "NewsInfo" Then
             ds = proc.Get_YunInformation(ID)
             If ds.Tables.Count = 0 Then
+                Me.Cursor = Cursors.Default
                 Exit Function
             End If
             If ds.Tables(0).Rows.Count > 0 Then
@@ -63,6 +65,7 @@ Public Class frmInfoDetail
         Else '按论坛来处理
             ds = proc.Get_YunInfoBBS(ID)
             If ds.Tables.Count = 0 Then
+                Me.Cursor = Cursors.Default
                 Exit Function
             End If
             If ds.Tables(0).Rows.Count > 0 Then
@@ -120,7 +123,7 @@ Public Class frmInfoDetail
 
     '删除网页图片
     Function ReplaceImg(ByVal str) As String
-        While str.indexof("&lt;") > 0
+        While str.indexof("&lt;") >= 0
             Dim monthpos As Integer = InStr(1, str, "&lt;")
             Dim i_subsize As Integer = InStr(monthpos + 1, str, "border=0&gt;")
             If i_subsize = 0 Then '一次没找到、退出
