@@ -332,11 +332,13 @@ Partial Public Class frmMain
 
         Catch ex As Exception
 
-            ' Only this exact message produces a dialog. Every other exception is swallowed
-            ' silently.
+            ' This exact message produces the network dialog. Every other exception shows its
+            ' own message.
             If ex.Message = "SQL Server 不存在或访问被拒绝。" Then
                 MsgBox("使用56云平台需要连接互联网，请检查网络是否正确连接。", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "56云提示")
 
+            Else
+                MsgBox(ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "56云提示")
             End If
         Finally
             Me.Cursor = Cursors.Default
@@ -445,6 +447,8 @@ Partial Public Class frmMain
         Catch ex As Exception
             If ex.Message = "SQL Server 不存在或访问被拒绝。" Then
                 MsgBox("使用56云平台需要连接互联网，请检查网络是否正确连接。", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "56云提示")
+            Else
+                MsgBox(ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "56云提示")
             End If
         Finally
             Me.Cursor = Cursors.Default
@@ -492,6 +496,8 @@ Partial Public Class frmMain
         Catch ex As Exception
             If ex.Message = "SQL Server 不存在或访问被拒绝。" Then
                 MsgBox("使用56云平台需要连接互联网，请检查网络是否正确连接。", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "56云提示")
+            Else
+                MsgBox(ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "56云提示")
             End If
         Finally
             Me.Cursor = Cursors.Default
@@ -545,6 +551,8 @@ Partial Public Class frmMain
         Catch ex As Exception
             If ex.Message = "SQL Server 不存在或访问被拒绝。" Then
                 MsgBox("使用56云平台需要连接互联网，请检查网络是否正确连接。", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "56云提示")
+            Else
+                MsgBox(ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "56云提示")
             End If
         Finally
             Me.Cursor = Cursors.Default
