@@ -70,7 +70,7 @@ Partial Public Class frmMain
                 AdvGrid.DataSource = Nothing
             End If
         Catch ex As Exception
-
+            MsgBox(Err.Description)
         End Try
     End Function
 #End Region
@@ -138,7 +138,7 @@ Partial Public Class frmMain
                 row("所在地区") = CType(row("所在地区"), String).Replace("不限", "")
             Next
         Catch ex As Exception
-
+            MsgBox(Err.Description)
         End Try
     End Function
 #End Region
@@ -167,6 +167,7 @@ Partial Public Class frmMain
         ' the right and bottom edges would fall outside the panel.
         Dim PR As New Rectangle(0, 0, p_dgtitle.Width - 1, p_dgtitle.Height - 1)
         g.DrawRectangle(p, PR)
+        p.Dispose()
     End Sub
     Private Sub menu_v1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles menu_v1.Click
         ' Unlike the left-menu buttons, these handlers search without rebinding the keyword lists
