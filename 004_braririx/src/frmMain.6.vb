@@ -53,8 +53,9 @@ Partial Public Class frmMain
 
     Private Sub b_myinfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_myinfo.Click
         If Not IsLogin() Then Exit Sub
-        Dim ff As New frmViewMyInfo
-        ff.ShowDialog()
+        Using ff As New frmViewMyInfo
+            ff.ShowDialog()
+        End Using
 
     End Sub
 
