@@ -61,6 +61,8 @@ Public Class frmMyOrder
             Dim dgf As New _56BusinessFacade.MyOrderDG(DG)
             dgf.getFormatDataGrid()
         Catch ex As Exception
+            l_num.Text = "我的订单信息 共：0 条记录"
+            MsgBox(ex.Message)
         End Try
 
         ' Outside the Try so the cursor is reset even after an error.
@@ -102,8 +104,10 @@ Public Class frmMyOrder
                     .Item("付款方式") = "现金"
                 End If
 
-                ' A null inpttime makes CDate throw; search's Catch then leaves the grid empty.
-                .Item("订单日期") = CDate(.Item("inpttime")).ToString("yyyy-MM-dd")
+                ' A null inpttime leaves the order date blank instead of making CDate throw.
+                If Not IsDBNull(.Item("inpttime")) Then
+                    .Item("订单日期") = CDate(.Item("inpttime")).ToString("yyyy-MM-dd")
+                End If
             End With
         Next
 
