@@ -143,6 +143,8 @@ Public Class frmNoticeSupplier
                         da.SaveLog(1, mailaddress, "2", PublicInfo.UserName, PublicInfo.UserNo, PublicInfo.IpAddress, PublicInfo.Mac)
                     End If
                 Catch ex As Exception
+                    MsgBox("发送失败！", , "远航提示")
+                    da.SaveLog(1, mailaddress, "2", PublicInfo.UserName, PublicInfo.UserNo, PublicInfo.IpAddress, PublicInfo.Mac)
                 End Try
             End With
         End If
