@@ -76,7 +76,9 @@ Partial Public Class frmProInfo
                     objReq = System.Net.WebRequest.Create(dtImg.Rows(intIndex)("imgsrc"))
 
                     objStream = objReq.GetResponse().GetResponseStream()
-                    Image = System.Drawing.Image.FromStream(objStream)
+                    Using imgTmp As System.Drawing.Image = System.Drawing.Image.FromStream(objStream)
+                        Image = New System.Drawing.Bitmap(imgTmp)
+                    End Using
                     pbox.Image = Image
                     pbox.Cursor = System.Windows.Forms.Cursors.Hand
                     ' For example, with perLong = 200 the third picture (index 2) sits at x = 16 +
@@ -104,6 +106,9 @@ Partial Public Class frmProInfo
     End Sub
 
     Private Sub b_pre_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_pre.Click
+        If (Timer1.Enabled) Then
+            Exit Sub
+        End If
 
         ' The start X is captured before the timer runs, because every tick offsets from it rather
         ' than from the moving position.
@@ -122,6 +127,9 @@ Partial Public Class frmProInfo
     End Sub
 
     Private Sub b_next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_next.Click
+        If (Timer1.Enabled) Then
+            Exit Sub
+        End If
 
         curX = p_imgIn.Location.X
         ' The right end is -(count - 3) * perLong. With 5 pictures and perLong = 200 that is -400,
@@ -273,7 +281,7 @@ Partial Public Class frmProInfo
             ' then its replies, then a 1 px separator.
             Dim intTop As Integer = 0
             If (dtBBS.Rows.Count > 0) Then
-                Dim gp = l_content.CreateGraphics()
+                Using gp As Graphics = l_content.CreateGraphics()
                 Dim intHeight As Integer = 0
                 For intIndex As Integer = 0 To dtBBS.Rows.Count - 1
 
@@ -394,6 +402,7 @@ Partial Public Class frmProInfo
 
                     intTop = intTop + 1
                 Next
+                End Using
             End If
             p_bbs.Height = intTop
             ' The tab is sized to the posts plus the page bar, with 10 px gaps and 36 px for the
