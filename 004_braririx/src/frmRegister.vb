@@ -48,7 +48,7 @@ Partial Public Class frmRegister
                 Exit Sub
             End If
             ' A result not listed here, such as 2, falls through and the account is registered.
-            Select Case proc.Get_CheckCode(Me.t_mob.Text, Me.t_code.Text)
+            Select Case proc.Get_CheckCode(StrOp.ToDBC(Me.t_mob.Text.Trim), Me.t_code.Text)
                 Case 0
                     MsgBox("请点击【发送验证码到手机】按钮，获取手机验证码！" & vbCrLf & _
                                                                         "手机验证码有效期为20分钟。", MsgBoxStyle.OKOnly, "56云提示")
@@ -71,7 +71,7 @@ Partial Public Class frmRegister
             Me.Cursor = Cursors.WaitCursor
             Dim uno, pwd, utype As String
             pwd = Me.t_code.Text    '验证码当密码
-            uno = Me.t_mob.Text     '手机号当用户名
+            uno = StrOp.ToDBC(Me.t_mob.Text.Trim)     '手机号当用户名
 
             '会员类型
             If r_membertype1.Checked = True Then
