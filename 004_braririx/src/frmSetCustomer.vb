@@ -43,9 +43,9 @@ Public Class frmSetCustomer
         f = PublicInfo.CustomerDT.Select("客户编号='" & Replace(userid, "'", "''") & "'")
 
         If f.Length > 0 Then
-            customerno = f(0)("云跟踪专用帐号")
-            userpwd = f(0)("查询密码")
-            usertel = f(0)("联系方式")
+            customerno = f(0)("云跟踪专用帐号").ToString()
+            userpwd = f(0)("查询密码").ToString()
+            usertel = f(0)("联系方式").ToString()
         Else
             MsgBox("客户信息不正确，请重新输入客户信息", , "系统提示")
             Exit Sub
