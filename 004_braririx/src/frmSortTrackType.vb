@@ -51,10 +51,12 @@ Public Class frmSortTrackType
             TransDt(dt)
             TypeGrid.DataSource = dt
         Catch ex As Exception
-            ' Only this exact connection message shows the notice; any other exception ends the
-            ' load with no message.
+            ' Only this exact connection message shows the network notice; any other exception
+            ' shows its own message.
             If ex.Message = "SQL Server 不存在或访问被拒绝。" Then
                 MsgBox("使用56云平台需要连接互联网，请检查网络是否正确连接。", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "56云提示")
+            Else
+                MsgBox(ex.Message)
             End If
         Finally
             Me.Cursor = Cursors.Default
