@@ -69,13 +69,13 @@ Public Class frmTrackSearDetail
         For Each row As DataRow In dt.Rows
             ' TransDt reads columns by position, so it depends on the select list order in Search:
             ' 2 = typename, 3 = infocontent, 6 = optel. Reordering that list breaks it.
-            If row(2) = "" Then
+            If IsDBNull(row(2)) OrElse row(2) = "" Then
                 row(2) = " 普通跟踪"
             Else
                 row(2) = " " & row(2)
             End If
             row(3) = " " & row(3)
-            If row(6) = "" Then
+            If IsDBNull(row(6)) OrElse row(6) = "" Then
                 row(6) = t_companytel.Text
 
             End If
@@ -86,11 +86,11 @@ Public Class frmTrackSearDetail
         dt4 = db_company.Info("companyno,companyname,companyaddr,linktel,fax,email", " and companyno='" + Replace(companyno, "'", "''") + "'", "")
         If dt4.Rows.Count > 0 Then
             With dt4.Rows(0)
-                t_companyname.Text = .Item("companyname")
-                t_companyaddr.Text = .Item("companyaddr")
-                t_companytel.Text = .Item("linktel")
-                t_companyemail.Text = .Item("email")
-                t_companyfax.Text = .Item("fax")
+                t_companyname.Text = .Item("companyname").ToString()
+                t_companyaddr.Text = .Item("companyaddr").ToString()
+                t_companytel.Text = .Item("linktel").ToString()
+                t_companyemail.Text = .Item("email").ToString()
+                t_companyfax.Text = .Item("fax").ToString()
             End With
         End If
     End Function

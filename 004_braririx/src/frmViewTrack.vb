@@ -60,7 +60,7 @@ Public Class frmViewTrack
     Function TransDt(ByVal dt As DataTable)
         Dim dr As DataRow
         For Each dr In dt.Rows
-            If dr(2) = "" Then
+            If IsDBNull(dr(2)) OrElse dr(2) = "" Then
                 dr(2) = " 普通跟踪"
             Else
                 dr(2) = " " & dr(2)
