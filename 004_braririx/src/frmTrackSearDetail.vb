@@ -123,6 +123,7 @@ Public Class frmTrackSearDetail
         If SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             Dim FilePath As String = SaveFileDialog1.FileName
             Dim sw As New System.IO.StreamWriter(FilePath, False, System.Text.Encoding.Default)
+            Try
 
 
             ' Rows are written in the DataTable's own order, not in any sorting applied in the
@@ -138,7 +139,9 @@ Public Class frmTrackSearDetail
 
             Next
             sw.Flush()
-            sw.Close()
+            Finally
+                sw.Close()
+            End Try
             MsgBox("已成功保存订单信息！", 0, "货运通提示")
         End If
         SaveFileDialog1.Dispose()

@@ -95,6 +95,7 @@ Public Class frmTrackSearOtherExpress
                     ' False overwrites an existing file. Encoding.Default writes in the system
                     ' ANSI code page.
                     s = New IO.StreamWriter(filename, False, System.Text.Encoding.Default)
+                    Try
                     Dim dr As DataRow
                     For i As Integer = 0 To dt.Rows.Count - 1
                         dr = dt.Rows(i)
@@ -104,7 +105,9 @@ Public Class frmTrackSearOtherExpress
                         dr = Nothing
                     Next
                     s.Flush()
-                    s.Close()
+                    Finally
+                        s.Close()
+                    End Try
                     MsgBox("已成功保存订单信息！", MsgBoxStyle.OkOnly, "56云提示")
                 End If
                 SaveFileDialog1.Dispose()
