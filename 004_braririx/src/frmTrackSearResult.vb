@@ -69,7 +69,7 @@ Partial Public Class frmTrackSearResult
                 If companystr = "" Then
                     companystr = " and companyno in('" & cno & "'"
                 Else
-                    If companystr.IndexOf(cno) = -1 Then
+                    If companystr.IndexOf("'" & cno & "'") = -1 Then
                         companystr = companystr + ",'" & cno & "'"
                     End If
                 End If
@@ -95,11 +95,11 @@ Partial Public Class frmTrackSearResult
         If companyDT.Rows.Count = 0 Then Exit Function
         Dim dr() As DataRow = companyDT.Select("companyno='" & Replace(companyno, "'", "''") & "'")
         If dr.Length > 0 Then
-            t_companyname.Text = dr(0).Item("companyname")
-            t_companyaddr.Text = dr(0).Item("companyaddr")
-            t_companytel.Text = dr(0).Item("linktel")
-            t_companyemail.Text = dr(0).Item("email")
-            t_companyfax.Text = dr(0).Item("fax")
+            t_companyname.Text = Convert.ToString(dr(0).Item("companyname"))
+            t_companyaddr.Text = Convert.ToString(dr(0).Item("companyaddr"))
+            t_companytel.Text = Convert.ToString(dr(0).Item("linktel"))
+            t_companyemail.Text = Convert.ToString(dr(0).Item("email"))
+            t_companyfax.Text = Convert.ToString(dr(0).Item("fax"))
         End If
     End Function
 
