@@ -33,23 +33,48 @@ Partial Public Class frmUpdateLoading
     End Sub
     Public Sub Down()
         Try
-            Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
+            OnUI(AddressOf BeginDown)
             Dim wc As System.Net.WebClient = New System.Net.WebClient
             wc.DownloadFile(requestFileName, fileName)
             System.Diagnostics.Process.Start(fileName)
-            Me.Cursor = System.Windows.Forms.Cursors.Default
-            Me.DialogResult = DialogResult.Yes
+            OnUI(AddressOf EndDown)
         Catch ex As Exception
-            Me.Timer1.Stop()
-            Me.Cursor = System.Windows.Forms.Cursors.Default
-            Me.Close()
+            OnUI(AddressOf FailDown)
         End Try
 
+    End Sub
+
+    ' Down runs on t1 from Load, or directly on the caller's thread: a form step goes to the form's
+    ' thread when it is another one, and is dropped once the form's window is gone.
+    Private Sub OnUI(ByVal m As System.Windows.Forms.MethodInvoker)
+        If Me.IsDisposed Then
+            Exit Sub
+        ElseIf Not Me.InvokeRequired Then
+            m()
+        ElseIf Me.IsHandleCreated Then
+            Me.BeginInvoke(m)
+        End If
+    End Sub
+
+    Private Sub BeginDown()
+        Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
+    End Sub
+
+    Private Sub EndDown()
+        Me.Cursor = System.Windows.Forms.Cursors.Default
+        Me.DialogResult = DialogResult.Yes
+    End Sub
+
+    Private Sub FailDown()
+        Me.Timer1.Stop()
+        Me.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Close()
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Try
             Dim fl As New System.IO.FileInfo(fileName)
+            If len <= 0 OrElse Not fl.Exists Then Exit Sub
             num = fl.Length / len * 100
             p_Loading.Size = New System.Drawing.Size(4 * num, 20)
             Me.p_Loading.Update()
