@@ -186,6 +186,21 @@ Public Class JobTestsA
             Using f As New frmViewMyInfo
                 f.Show()
                 Assert.Equal("我发布的信息  共：1 条记录", Ctl(Of Label)(f, "l_num").Text)
+                ' The date range: from tomorrow finds nothing; up to today, in a culture that writes
+                ' the day first, finds the post.
+                Dim date1 = Ctl(Of DevExpress.XtraEditors.DateEdit)(f, "t_date1"), date2 = Ctl(Of DevExpress.XtraEditors.DateEdit)(f, "t_date2")
+                date1.DateTime = Date.Today.AddDays(1)
+                f.search()
+                Assert.Equal("我发布的信息  共：0 条记录", Ctl(Of Label)(f, "l_num").Text)
+                date1.Text = "" : date2.DateTime = Date.Today
+                Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+                Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+                Try
+                    f.search()
+                Finally
+                    Threading.Thread.CurrentThread.CurrentCulture = culture
+                End Try
+                Assert.Equal("我发布的信息  共：1 条记录", Ctl(Of Label)(f, "l_num").Text)
                 ' b_readd's calls for the selected row: the post, its stations, the republish: 2, today's.
                 Dim dr As DataRow = proc.Get_YunInfo(id).Rows(0)
                 Dim station As String = String.Join(",", proc.Get_InfoStationRel(dr("infono")).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("station"))))

@@ -23,7 +23,7 @@ Public Class frmCustomerSear
             selstr += " and inpttime >= '" & t_inptDate1.Text.Replace("'", "''") & "'"
         End If
         If Not t_inptDate2.Text = "" Then
-            selstr += " and inpttime < '" & t_inptDate2.DateTime.AddDays(1) & "'"
+            selstr += " and inpttime < '" & t_inptDate2.DateTime.AddDays(1).ToString("yyyyMMdd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'"
         End If
         Me.DialogResult = Windows.Forms.DialogResult.Yes
     End Sub

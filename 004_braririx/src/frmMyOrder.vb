@@ -48,7 +48,7 @@ Public Class frmMyOrder
             If t_date2.Text <> "" Then
                 ' The end date is exclusive and moved forward one day, so picking the 10th keeps
                 ' orders made any time on the 10th (inpttime < the 11th).
-                i_where = i_where & " and inpttime < '" & t_date2.DateTime.AddDays(1) & "' "
+                i_where = i_where & " and inpttime < '" & t_date2.DateTime.AddDays(1).ToString("yyyyMMdd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "' "
             End If
 
             ' The '' columns are blank slots that TransDt fills from the raw code columns selected

@@ -47,7 +47,7 @@ Public Class frmTrackSear
         If t_inptDate2.Text <> "" Then
             ' Strict "<" on the following day includes the whole end day; an end day D gives
             ' inpttime < D+1, whatever time of day is stored.
-            selstr = selstr & " and inpttime < '" & t_inptDate2.DateTime.AddDays(1) & "'"
+            selstr = selstr & " and inpttime < '" & t_inptDate2.DateTime.AddDays(1).ToString("yyyyMMdd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'"
         End If
         Me.DialogResult = DialogResult.Yes
     End Sub

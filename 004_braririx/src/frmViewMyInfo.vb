@@ -45,7 +45,7 @@ Public Class frmViewMyInfo
         whereString += " and inpttime >= '" & t_date1.DateTime.ToString("yyyyMMdd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "' "
       End If
             If t_date2.Text <> "" Then
-              whereString += " and inpttime < '" & t_date2.DateTime.AddDays(1) & "' "
+              whereString += " and inpttime < '" & t_date2.DateTime.AddDays(1).ToString("yyyyMMdd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "' "
             End If
             dt = da.Info(" id,typename,contenthead,replynum,inpttime", whereString, " order by id desc ")
             l_num.Text = "我发布的信息  共：" + CStr(dt.Rows.Count) + " 条记录"
@@ -58,7 +58,7 @@ Public Class frmViewMyInfo
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, , "56云提示")
         Finally
             Me.Cursor = Cursors.Default
         End Try
@@ -208,7 +208,7 @@ Public Class frmViewMyInfo
     s = s + ")"
     da.Update("isdel=1,delman='" & PI.UserName & "',deltime=getdate()", s)
         PC.DeleteSuccess()
-        If PI.myAdd > 0 Then PI.myAdd -= 1
+        If PI.myAdd > 0 Then PI.myAdd = Math.Max(0, PI.myAdd - rows.Length)
             search()
     End Sub
 

@@ -4,6 +4,7 @@
 ' newid() -> uuid() (rand() in ORDER BY), convert(varchar(n), x, 23) -> date_format(x,'%Y-%m-%d'),
 ' dateadd(unit, n, x) -> date_add(x, interval (n) unit), EXEC p 'a','b' -> a procedure call,
 ' UPDATE t SET ... OUTPUT inserted.* WHERE w -> the update, then SELECT * FROM t WHERE w, in one transaction.
+' Of the literals, only the date-time form 'yyyymmdd hh:mm:ss' changes, to 'yyyy-mm-dd hh:mm:ss'.
 ' A batch is split into statements at ';' and before UPDATE/INSERT/DELETE/EXEC at bracket depth 0.
 Imports System.Text.RegularExpressions
 
@@ -126,6 +127,7 @@ Module TSql
                 If i >= 4 AndAlso t(i - 1) = "." AndAlso t(i - 3) = "." AndAlso t(i - 4).Trim() <> "" Then t.RemoveRange(i - 4, 2) : i -= 2
                 Continue While
             End If
+            If Regex.IsMatch(t(i), "^'\d{8} \d\d:\d\d:\d\d'$") Then t(i) = t(i).Insert(5, "-").Insert(8, "-")
             Dim nx = NextAt(t, i)
             If nx < t.Count AndAlso t(nx) = "(" Then
                 If k = "getdate" Then t(i) = "now"
