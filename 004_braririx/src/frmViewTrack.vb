@@ -51,7 +51,8 @@ Public Class frmViewTrack
         Catch ex As Exception
             If ex.Message = "SQL Server 不存在或访问被拒绝。" Then
                 MsgBox("使用56云平台需要连接互联网，请检查网络是否正确连接。", MsgBoxStyle.Information, "56云提示")
-
+            Else
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation, "56云提示")
             End If
         Finally
             Me.Cursor = Cursors.Default
