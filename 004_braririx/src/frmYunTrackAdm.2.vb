@@ -151,6 +151,8 @@ Partial Public Class frmYunTrackAdm
             Me.Cursor = Cursors.Default
             If ex.Message = "SQL Server 不存在或访问被拒绝。" Then
                 MsgBox("使用56云平台需要连接互联网，请检查网络是否正确连接。", MsgBoxStyle.Information, "56云提示")
+            Else
+                MsgBox(ex.Message, MsgBoxStyle.OkOnly, "56云提示")
             End If
         End Try
     End Function
@@ -381,6 +383,8 @@ Partial Public Class frmYunTrackAdm
             Me.Cursor = Cursors.Default
             If ex.Message = "SQL Server 不存在或访问被拒绝。" Then
                 MsgBox("使用56云平台需要连接互联网，请检查网络是否正确连接。", MsgBoxStyle.Information, "56云提示")
+            Else
+                MsgBox(ex.Message, MsgBoxStyle.OkOnly, "56云提示")
             End If
         End Try
     End Function
@@ -408,6 +412,8 @@ Partial Public Class frmYunTrackAdm
             Me.Cursor = Cursors.Default
             If ex.Message = "SQL Server 不存在或访问被拒绝。" Then
                 MsgBox("使用56云平台需要连接互联网，请检查网络是否正确连接。", MsgBoxStyle.Information, "56云提示")
+            Else
+                MsgBox(ex.Message, MsgBoxStyle.OkOnly, "56云提示")
             End If
         End Try
     End Function
