@@ -71,9 +71,11 @@ Partial Public Class frmYunTrackAdm
             End If
         Catch ex As Exception
             ' Only this exact server message produces a network hint. Every other exception is
-            ' caught without notice.
+            ' shown with its own message.
             If ex.Message = "SQL Server 不存在或访问被拒绝。" Then
                 MsgBox("使用56云平台需要连接互联网，请检查网络是否正确连接。", 64, "56云提示")
+            Else
+                MsgBox(ex.Message, MsgBoxStyle.OkOnly, "56云提示")
             End If
         Finally
             ' Runs on every path, so the wait cursor never stays on after an error.
@@ -167,9 +169,9 @@ Partial Public Class frmYunTrackAdm
     End Sub
 
     Private Sub b_preView_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_preView.Click
-        Dim myExcelApp As Excel.Application
-        Dim myWorkBook As Excel.Workbook
-        Dim mySheet As Excel.Worksheet
+        Dim myExcelApp As Excel.Application = Nothing
+        Dim myWorkBook As Excel.Workbook = Nothing
+        Dim mySheet As Excel.Worksheet = Nothing
         Dim filename As String
         Dim dt As DataTable
         Dim i As Integer
@@ -225,7 +227,7 @@ Partial Public Class frmYunTrackAdm
                     End If
                 End If
                 If simport(3).Trim = "" Then
-                    MsgBox("操作日期不能为空！", MsgBoxStyle.OkOnly, "56云提示")
+                    MsgBox("信息显示内容不能为空！", MsgBoxStyle.OkOnly, "56云提示")
                     Exit For
                 End If
                 If simport(1).Length > 100 Then
@@ -251,13 +253,16 @@ Partial Public Class frmYunTrackAdm
 
                 dt.Rows.Add(simport)
             Next
-            myWorkBook.Close()
-            myExcelApp.Quit()
             ImportOrderGrid.DataSource = dt
             ImportGridViewStyle()
         Catch ex As Exception
             MsgBox(Err.Description)
         Finally
+            If myWorkBook IsNot Nothing Then myWorkBook.Close()
+            If myExcelApp IsNot Nothing Then myExcelApp.Quit()
+            If mySheet IsNot Nothing AndAlso System.Runtime.InteropServices.Marshal.IsComObject(mySheet) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(mySheet)
+            If myWorkBook IsNot Nothing AndAlso System.Runtime.InteropServices.Marshal.IsComObject(myWorkBook) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(myWorkBook)
+            If myExcelApp IsNot Nothing AndAlso System.Runtime.InteropServices.Marshal.IsComObject(myExcelApp) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(myExcelApp)
             Me.Cursor = Cursors.Default
         End Try
     End Sub
@@ -357,13 +362,22 @@ Partial Public Class frmYunTrackAdm
         ReleaseCapture()
         SendMessage(Me.Handle.ToInt32, WM_NCLBUTTONDOWN, 2, 0)
     End Sub
+    Private hoverImage As Image
+    Private Function GetHoverImage() As Image
+        If hoverImage Is Nothing Then
+            Using img As Image = Image.FromFile(Application.StartupPath & "\track_dotmn.png")
+                hoverImage = New Bitmap(img)
+            End Using
+        End If
+        Return hoverImage
+    End Function
     Private Sub B_OrderAdm_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles B_OrderAdm.MouseEnter
         ' btnFlag marks the active section button. That button keeps its highlight, so hover
         ' effects are skipped for it.
         If btnFlag = 0 Then Exit Sub
         Try
             ' If the image file is missing or unreadable, the button is left without a background.
-            B_OrderAdm.BackgroundImage = Image.FromFile(Application.StartupPath & "\track_dotmn.png")
+            B_OrderAdm.BackgroundImage = GetHoverImage()
         Catch ex As Exception
             B_OrderAdm.BackgroundImage = Nothing
         End Try
@@ -375,7 +389,7 @@ Partial Public Class frmYunTrackAdm
     Private Sub B_CustomerAdm_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles B_CustomerAdm.MouseEnter
         If btnFlag = 1 Then Exit Sub
         Try
-            B_CustomerAdm.BackgroundImage = Image.FromFile(Application.StartupPath & "\track_dotmn.png")
+            B_CustomerAdm.BackgroundImage = GetHoverImage()
         Catch ex As Exception
             B_CustomerAdm.BackgroundImage = Nothing
         End Try
@@ -387,7 +401,7 @@ Partial Public Class frmYunTrackAdm
     Private Sub B_TrackTypeAdm_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles B_TrackTypeAdm.MouseEnter
         If btnFlag = 2 Then Exit Sub
         Try
-            B_TrackTypeAdm.BackgroundImage = Image.FromFile(Application.StartupPath & "\track_dotmn.png")
+            B_TrackTypeAdm.BackgroundImage = GetHoverImage()
         Catch ex As Exception
             B_TrackTypeAdm.BackgroundImage = Nothing
         End Try
@@ -399,7 +413,7 @@ Partial Public Class frmYunTrackAdm
     Private Sub B_CompanyInfo_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles B_CompanyInfo.MouseEnter
         If btnFlag = 3 Then Exit Sub
         Try
-            B_CompanyInfo.BackgroundImage = Image.FromFile(Application.StartupPath & "\track_dotmn.png")
+            B_CompanyInfo.BackgroundImage = GetHoverImage()
         Catch ex As Exception
             B_CompanyInfo.BackgroundImage = Nothing
         End Try
@@ -410,7 +424,7 @@ Partial Public Class frmYunTrackAdm
     End Sub
     Private Sub B_exitsys_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles B_exitsys.MouseEnter
         Try
-            B_exitsys.BackgroundImage = Image.FromFile(Application.StartupPath & "\track_dotmn.png")
+            B_exitsys.BackgroundImage = GetHoverImage()
         Catch ex As Exception
             B_exitsys.BackgroundImage = Nothing
         End Try
