@@ -20,31 +20,31 @@ Partial Public Class frmYunTrackAdm
     ''' </summary>
     Private Sub B_OrderAdm_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles B_OrderAdm.Paint
         Dim g2 As System.Drawing.Graphics
-        g2 = B_OrderAdm.CreateGraphics()
+        g2 = e.Graphics
         g2.DrawString("订单管理", Me.btnFont, Me.brNick, 20, 48)
     End Sub
 
     Private Sub B_CustomerAdm_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles B_CustomerAdm.Paint
         Dim g2 As System.Drawing.Graphics
-        g2 = B_CustomerAdm.CreateGraphics()
+        g2 = e.Graphics
         g2.DrawString("客户关系管理", Me.btnFont, Me.brNick, 10, 48)
     End Sub
 
     Private Sub B_TrackTypeAdm_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles B_TrackTypeAdm.Paint
         Dim g2 As System.Drawing.Graphics
-        g2 = B_TrackTypeAdm.CreateGraphics()
+        g2 = e.Graphics
         g2.DrawString("跟踪类型管理", Me.btnFont, Me.brNick, 10, 48)
     End Sub
 
     Private Sub B_CompanyInfo_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles B_CompanyInfo.Paint
         Dim g2 As System.Drawing.Graphics
-        g2 = B_CompanyInfo.CreateGraphics()
+        g2 = e.Graphics
         g2.DrawString("关于云跟踪", Me.btnFont, Me.brNick, 17, 48)
     End Sub
 
     Private Sub B_exitsys_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles B_exitsys.Paint
         Dim g2 As System.Drawing.Graphics
-        g2 = B_exitsys.CreateGraphics()
+        g2 = e.Graphics
         g2.DrawString("退    出", Me.btnFont, Me.brNick, 20, 48)
     End Sub
 
@@ -55,17 +55,20 @@ Partial Public Class frmYunTrackAdm
         Dim frmHelp As New frmAboutYunTrack
         frmHelp.htype = 4
         frmHelp.ShowDialog()
+        frmHelp.Dispose()
     End Sub
     Private Sub lnk_help5_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnk_help5.LinkClicked
         Dim frmHelp As New frmAboutYunTrack
         frmHelp.htype = 5
         frmHelp.ShowDialog()
+        frmHelp.Dispose()
     End Sub
 
     Private Sub lnk_help6_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnk_help6.LinkClicked
         Dim frmHelp As New frmAboutYunTrack
         frmHelp.htype = 6
         frmHelp.ShowDialog()
+        frmHelp.Dispose()
     End Sub
 
 End Class
