@@ -14,13 +14,12 @@ Public Class DBOP247
         Try
             If Not conn Is Nothing Then
                 conn.Close()
-                conn = Nothing
                 conn.Dispose()
                 If conn.State = ConnectionState.Open Then
                     conn.Close()
-                    conn = Nothing
                     conn.Dispose()
                 End If
+                conn = Nothing
             End If
             Dispose(True)
             GC.SuppressFinalize(True)
@@ -54,7 +53,7 @@ Public Class DBOP247
     '========================================================================
     '连接库函数
     Public Function getConn() As SqlConnection
-        ' Any failure is swallowed here, and the caller then gets Nothing instead of a connection.
+        ' Any failure is passed on to the caller instead of returning a connection.
         Try
             If conn Is Nothing Then
                 conn = New SqlConnection
@@ -67,6 +66,7 @@ Public Class DBOP247
             End If
             Return conn
         Catch ex As Exception
+            Throw
         End Try
     End Function
 
@@ -89,13 +89,12 @@ Public Class DBOP247
         Try
             If Not conn Is Nothing Then
                 conn.Close()
-                conn = Nothing
                 conn.Dispose()
                 If conn.State = ConnectionState.Open Then
                     conn.Close()
-                    conn = Nothing
                     conn.Dispose()
                 End If
+                conn = Nothing
             End If
         Catch ex As Exception
         End Try
