@@ -11,14 +11,13 @@ Public Class DBOP56135
 		Try
 			If conn IsNot Nothing Then
 				conn.Close()
-				conn = Nothing
 				conn.Dispose()
 
 				If conn.State = ConnectionState.Open Then
 					conn.Close()
-					conn = Nothing
 					conn.Dispose()
 				End If
+				conn = Nothing
 			End If
 
 			Dispose(True)
@@ -29,8 +28,8 @@ Public Class DBOP56135
 		Finally
 			If conn IsNot Nothing Then
 				conn.Close()
-				conn = Nothing
 				conn.Dispose()
+				conn = Nothing
 			End If
 		End Try
 	End Sub
@@ -54,8 +53,8 @@ Public Class DBOP56135
 		Finally
 			If conn IsNot Nothing Then
 				conn.Close()
-				conn = Nothing
 				conn.Dispose()
+				conn = Nothing
 			End If
 		End Try
 	End Sub
@@ -64,22 +63,22 @@ Public Class DBOP56135
 		Try
 			If conn IsNot Nothing Then
 				conn.Close()
-				conn = Nothing
 				conn.Dispose()
 
 				If conn.State = ConnectionState.Open Then
 					conn.Close()
-					conn = Nothing
 					conn.Dispose()
 				End If
+				conn = Nothing
 			End If
+			close = True
 		Catch ex As Exception
 
 		Finally
 			If conn IsNot Nothing Then
 				conn.Close()
-				conn = Nothing
 				conn.Dispose()
+				conn = Nothing
 			End If
 		End Try
 	End Function
@@ -98,6 +97,7 @@ Public Class DBOP56135
 
 			Return conn
 		Catch ex As Exception
+			Throw
 		End Try
 	End Function
 
