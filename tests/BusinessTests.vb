@@ -148,12 +148,13 @@ Public Class BusinessTests
             Assert.Equal(-1, PublicInfo.MemberScore)
             bf.SaveMemberScoreRecord(userno, mob, "3", "搜索物流云信息", 2)
             Assert.Equal(122, PublicInfo.MemberScore)
-            ' The level's name and the experience it lasts to; an unknown level reads as the first.
+            ' The level's name and the experience it lasts to; an unknown level reads as the first, and the
+            ' user's own level stays as it was.
             Dim expmax As Integer
             Assert.Equal("银牌", bf.GetMemberLevelName(PublicInfo.MemberLevel, expmax))
             Assert.Equal(1000, expmax)
             Assert.Equal("铜牌", bf.GetMemberLevelName(0))
-            Assert.Equal(1, PublicInfo.MemberLevel)
+            Assert.Equal(2, PublicInfo.MemberLevel)
         Finally
             ResetPublicInfo()
         End Try

@@ -63,7 +63,6 @@ Public Class BF_User
             Case 9
                 GetMemberLevelName = "五钻" : expmax = 999999
             Case Else
-                PublicInfo.MemberLevel = 1
                 GetMemberLevelName = "铜牌" : expmax = 100
         End Select
     End Function
@@ -88,7 +87,6 @@ Public Class BF_User
             Case 9
                 Return "五钻"
             Case Else
-                PublicInfo.MemberLevel = 1
                 Return "铜牌"
         End Select
     End Function
