@@ -61,7 +61,9 @@ Public Class frmGuideTrack
 
 
         Dim img As Bitmap = Bitmap.FromFile(imginfo(index, 0))
+        Dim oldImg As Image = p_showimg.BackgroundImage
         p_showimg.BackgroundImage = img
+        If Not oldImg Is Nothing Then oldImg.Dispose()
 
         p_showimg.Size = img.Size
         p_showimg.Location = New Point(xx, yy)
@@ -93,6 +95,12 @@ Public Class frmGuideTrack
     Private Sub frmGuideTrack_Closing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
     End Sub
 
+    Private Sub frmGuideTrack_ReleaseImage(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Closed
+        Dim oldImg As Image = p_showimg.BackgroundImage
+        p_showimg.BackgroundImage = Nothing
+        If Not oldImg Is Nothing Then oldImg.Dispose()
+    End Sub
+
     Private Sub b_next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_next.Click
         curIndex = curIndex + 1
         ' With totalNum 2, the first click reaches index 1 and hides next, leaving only done.
@@ -100,7 +108,10 @@ Public Class frmGuideTrack
             b_next.Visible = False
         End If
         Dim mypath As GraphicsPath = GetNoneTransparentRegion(curIndex, 10)
+        Dim oldRegion As Region = Me.Region
         Me.Region = New Region(mypath)
+        mypath.Dispose()
+        If Not oldRegion Is Nothing Then oldRegion.Dispose()
     End Sub
 
 End Class

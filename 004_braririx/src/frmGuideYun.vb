@@ -66,7 +66,9 @@ Public Class frmGuideYun
 
 
         Dim img As Bitmap = Bitmap.FromFile(imginfo(index, 0))
+        Dim oldImg As Image = p_showimg.BackgroundImage
         p_showimg.BackgroundImage = img
+        If oldImg IsNot Nothing Then oldImg.Dispose()
 
         p_showimg.Size = img.Size
         p_showimg.Location = New Point(xx, yy)
@@ -119,6 +121,12 @@ Public Class frmGuideYun
     Private Sub frmGuideTrack_Closing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
     End Sub
 
+    Private Sub frmGuideYun_ReleaseImage(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Closed
+        Dim oldImg As Image = p_showimg.BackgroundImage
+        p_showimg.BackgroundImage = Nothing
+        If oldImg IsNot Nothing Then oldImg.Dispose()
+    End Sub
+
     Private Sub b_next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_next.Click
         curIndex = curIndex + 1
         ' Next is hidden before the region is rebuilt, so the last tip's region leaves it out.
@@ -127,7 +135,10 @@ Public Class frmGuideYun
         End If
         Me.Refresh()
         Dim mypath As GraphicsPath = GetNoneTransparentRegion(curIndex, 10)
+        Dim oldRegion As Region = Me.Region
         Me.Region = New Region(mypath)
+        mypath.Dispose()
+        If oldRegion IsNot Nothing Then oldRegion.Dispose()
     End Sub
 
 End Class

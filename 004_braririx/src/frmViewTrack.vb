@@ -51,7 +51,8 @@ Public Class frmViewTrack
         Catch ex As Exception
             If ex.Message = "SQL Server 不存在或访问被拒绝。" Then
                 MsgBox("使用56云平台需要连接互联网，请检查网络是否正确连接。", MsgBoxStyle.Information, "56云提示")
-
+            Else
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation, "56云提示")
             End If
         Finally
             Me.Cursor = Cursors.Default
@@ -60,7 +61,7 @@ Public Class frmViewTrack
     Function TransDt(ByVal dt As DataTable)
         Dim dr As DataRow
         For Each dr In dt.Rows
-            If dr(2) = "" Then
+            If IsDBNull(dr(2)) OrElse dr(2) = "" Then
                 dr(2) = " 普通跟踪"
             Else
                 dr(2) = " " & dr(2)
