@@ -5,7 +5,7 @@ Imports _lanteFen
 Imports _tortaRel
 Imports Xunit
 
-' The rules of 001_56BusinessFacade and the DA classes of 003 under them (issue 5). PublicInfo and
+' The rules of 56BusinessFacade and the DA classes of tortaRel under them. PublicInfo and
 ' the current directory are shared by the process: the tests that change them run one at a time.
 <Collection("PublicInfo")>
 Public Class BusinessTests

@@ -5,7 +5,7 @@ Imports _lanteFen
 Imports _tortaRel
 Imports Xunit
 
-' One test a job of ref/jobs.md (issue 16, first half: profile, member center, comments, members,
+' One test a job (profile, member center, comments, members,
 ' answers and replies, counts and feed, my infos, version and links). A form's handler is driven
 ' where it shows no message box; otherwise the test makes the DA calls the handler makes, in its
 ' order, and opens the form that shows the result.

@@ -7,7 +7,7 @@ Imports _tortaRel
 Imports _56BusinessFacade
 Imports Xunit
 
-' Jobs 20, 21, 22 and 25 of shared/ref/jobs.md (云跟踪): each through the form the program opens for it, or, where
+' The 云跟踪 jobs: each through the form the program opens for it, or, where
 ' its handler ends in a message box, through the calls that handler makes, in its order.
 <Collection("PublicInfo")>
 Public Class TrackJobTests
@@ -134,7 +134,7 @@ Public Class TrackJobTests
     End Sub
 End Class
 
-' Jobs 30-33 of shared/ref/jobs.md (云系统, the store), in the same way.
+' The 云系统 jobs (the store), in the same way.
 <Collection("PublicInfo")>
 Public Class StoreJobTests
     <Fact>

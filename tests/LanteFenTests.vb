@@ -3,7 +3,7 @@ Imports DevExpress.XtraGrid
 Imports DevExpress.XtraGrid.Views.Grid
 Imports Xunit
 
-' The rules of 002_lanteFen the jobs rest on (issue 4).
+' The rules of lanteFen the jobs rest on.
 Public Class LanteFenTests
     <Fact>
     Public Sub StrOpAcceptsWhatTheFormsCheck()

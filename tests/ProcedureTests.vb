@@ -3,7 +3,7 @@ Imports _lanteFen
 Imports _tortaRel
 Imports Xunit
 
-' One test per family of db/ procedures, through the DA methods the jobs call (issue 8).
+' One test per family of db/ procedures, through the DA methods the jobs call.
 Public Class ProcedureTests
     Private ReadOnly proc As New DA_Proc
 
@@ -50,7 +50,7 @@ Public Class ProcedureTests
 
     <Fact>
     Public Sub ASearchOfTickedTagsFindsTheInfosCarryingEach()
-        ' 更多 joins the ticked tags with spaces: each word counts, in any order (issue 20).
+        ' 更多 joins the ticked tags with spaces: each word counts, in any order.
         Dim token As String = "K" & Guid.NewGuid.ToString("N").Substring(0, 10), mob As String = NewMob(), took As String = ""
         Assert.Equal(1S, Publish("1", "上海", "上海到北京 整车 急运 " & token, mob, ""))
         Assert.Equal(1S, Publish("1", "上海", "急运 上海回北京 " & token & " 整车", mob, ""))

@@ -1,7 +1,7 @@
 Imports _lanteFen
 Imports Xunit
 
-' What the forms show and send through the DevExpress editors they are built of (issue 13).
+' What the forms show and send through the DevExpress editors they are built of.
 <Collection("PublicInfo")>
 Public Class ScreenTests
     <Fact>
@@ -71,7 +71,7 @@ Public Class ScreenTests
     Public Sub TheCommentTypesAreNotWhiteLikeTheProductPage()
         Dim f As New _braririx.frmProInfo
         Try
-            ' p_in, which holds them, is drawn in white (issue 20).
+            ' p_in, which holds them, is drawn in white.
             Dim choice = f.Controls.Find("rg_type", True)(0).Controls(0)
             Assert.NotEqual(Color.White.ToArgb, choice.ForeColor.ToArgb)
         Finally

@@ -3,7 +3,7 @@ Imports _lanteFen
 Imports _tortaRel
 Imports Xunit
 
-' The start (issue 7): frmMain as My.Application creates it, its Load through the login dialog to the
+' The start: frmMain as My.Application creates it, its Load through the login dialog to the
 ' main window. Load's dialogs go through frmMain.ShowModal, which the test drives instead of waiting.
 <Collection("PublicInfo")>
 Public Class StartTests
