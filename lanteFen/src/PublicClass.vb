@@ -284,7 +284,7 @@ Public Class PublicClass
     Public Shared Function GetCode(ByVal Str As String) As String '获取codeid
         Dim dt As New DataTable
         Dim Db As New DBOPYun()
-        Dim sexStr As String
+        Dim code As String
 
         Try
             ' The counter is raised before it is read, so the caller gets the new value. An
@@ -295,17 +295,17 @@ Public Class PublicClass
 
                 ' Columns are read by position: the third column's text followed by the fourth, so
                 ' "A" and 15 give "A15".
-                sexStr = dt.Rows(0).Item(2) + CStr(dt.Rows(0).Item(3))
+                code = dt.Rows(0).Item(2) + CStr(dt.Rows(0).Item(3))
 
             Else
-                sexStr = ""
+                code = ""
             End If
         Catch ex As Exception
-            sexStr = ""
+            code = ""
         End Try
         Db.close()
         Db.Dispose()
-        Return sexStr
+        Return code
     End Function
     '网站文本转换
     Public Shared Function TextTransUrl(ByVal str As String) As String
