@@ -62,7 +62,7 @@ Public Class BF_Code
 
     Public Sub SavePassword(ByVal password As String)
         Try
-            If password <> "" Then password = Decrypt(password, "lanlerel")
+            If password <> "" Then password = Encrypt(password, "lanlerel")
             Dim sw As New System.IO.StreamWriter("loginp.ini", False, System.Text.Encoding.UTF8)
             sw.Write(password)
             sw.Close()
@@ -79,7 +79,7 @@ Public Class BF_Code
             Dim val As String
             Dim sr As New System.IO.StreamReader("loginp.ini", System.Text.Encoding.UTF8)
             val = sr.ReadToEnd()
-            If val <> "" Then val = Encrypt(val, "lanlerel")
+            If val <> "" Then val = Decrypt(val, "lanlerel")
             If val = "" Or val Is Nothing Then
                 sr.Close()
                 Return ""
@@ -295,7 +295,7 @@ Public Class BF_Code
         End Try
     End Function
 
-    Private Function Decrypt(ByVal PassWord As String, ByVal Key As String) As String
+    Private Function Encrypt(ByVal PassWord As String, ByVal Key As String) As String
         '/*
         ' 简单的加密程序～～
         ' 变量说明:
@@ -333,7 +333,7 @@ Public Class BF_Code
         Return Result
     End Function
 
-    Private Function Encrypt(ByVal PlainStr As String, ByVal Key As String)
+    Private Function Decrypt(ByVal PlainStr As String, ByVal Key As String)
         '/*
         ' 简单的解密程序~
         ' PlainStr -- 加密后的密码
