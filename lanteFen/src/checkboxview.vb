@@ -19,7 +19,7 @@ Public Class checkboxview
     ''' Paints a flat fill: pink when checkBol is True, grey otherwise. Skipped at design time so
     ''' the designer shows a plain panel.
     ''' </summary>
-    Private Sub BlackBar_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
+    Private Sub checkboxview_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
         If Me.DesignMode = True Then Exit Sub
         Dim g As Graphics = e.Graphics
         Try
