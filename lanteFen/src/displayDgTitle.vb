@@ -17,8 +17,8 @@ Public Class displayDgTitle
     '信息分类:-2我关注,-1信息总表,0云资讯，1云货源，2云车源，3云交易，4云协作，5云人才，6云诚信，7云知道，8云货主，9云车主
     Private info_type As String = ""
     Private cur_station As String = ""
-    Private num1 As String = ""
-    Private num2 As String = ""
+    Private today_num As String = ""
+    Private total_num As String = ""
     Private num3 As String = ""
     Private num4 As String = ""
     Private font1 As New Font("宋体", 13, FontStyle.Bold, GraphicsUnit.Pixel)
@@ -44,19 +44,19 @@ Public Class displayDgTitle
 
     Public Property todaynum() As String
         Get
-            Return num1
+            Return today_num
         End Get
         Set(ByVal Value As String)
-            num1 = Value
+            today_num = Value
         End Set
     End Property
 
     Public Property totalnum() As String
         Get
-            Return num2
+            Return total_num
         End Get
         Set(ByVal Value As String)
-            num2 = Value
+            total_num = Value
         End Set
     End Property
 
