@@ -115,35 +115,35 @@ Public Class displayDgTitle
         ' Any drawing error is swallowed, which can leave the header partly drawn.
         Try
             e.Graphics.DrawString(s_c, font1, System.Drawing.Brushes.RoyalBlue, 6, 8)
-            Dim myfont As SizeF = e.Graphics.MeasureString(s_c, font1)
-            Dim mywidth As Integer = myfont.Width
+            Dim textSize As SizeF = e.Graphics.MeasureString(s_c, font1)
+            Dim mywidth As Integer = textSize.Width
             x = x + mywidth
 
             e.Graphics.DrawString(s_s, font2, System.Drawing.Brushes.RoyalBlue, 6 + x, 8)
-            myfont = e.Graphics.MeasureString(s_s, font2)
-            mywidth = myfont.Width
+            textSize = e.Graphics.MeasureString(s_s, font2)
+            mywidth = textSize.Width
             x = x + mywidth
 
             ' The counts use the control's Font rather than font2, so their size follows the Font
             ' property. Measuring with the same font keeps the next segment adjacent.
             e.Graphics.DrawString(totalnum, Font, System.Drawing.Brushes.Red, 6 + x, 8)
-            myfont = e.Graphics.MeasureString(totalnum, Font)
-            mywidth = myfont.Width
+            textSize = e.Graphics.MeasureString(totalnum, Font)
+            mywidth = textSize.Width
             x = x + mywidth
 
             e.Graphics.DrawString(s_t, font2, System.Drawing.Brushes.RoyalBlue, 6 + x, 8)
-            myfont = e.Graphics.MeasureString(s_t, font2)
-            mywidth = myfont.Width
+            textSize = e.Graphics.MeasureString(s_t, font2)
+            mywidth = textSize.Width
             x = x + mywidth
 
             e.Graphics.DrawString(todaynum, Font, System.Drawing.Brushes.Red, 6 + x, 8)
-            myfont = e.Graphics.MeasureString(todaynum, Font)
-            mywidth = myfont.Width
+            textSize = e.Graphics.MeasureString(todaynum, Font)
+            mywidth = textSize.Width
             x = x + mywidth
 
             e.Graphics.DrawString(s_xf, font2, System.Drawing.Brushes.RoyalBlue, 6 + x, 8)
-            myfont = e.Graphics.MeasureString(s_xf, font2)
-            mywidth = myfont.Width
+            textSize = e.Graphics.MeasureString(s_xf, font2)
+            mywidth = textSize.Width
             x = x + mywidth + 10
         Catch ex As Exception
 
