@@ -18,12 +18,12 @@ Public Class DA_CompanyInfo
     End Function
     Public Function Update(ByVal updatestr As String, ByVal selectstr As String) As Boolean
         Dim db As New DBOPYun
-        Dim strInsert As String
-        strInsert = "update [braririx].dbo.companyinfo set " & updatestr & " where " & selectstr
+        Dim strUpdate As String
+        strUpdate = "update [braririx].dbo.companyinfo set " & updatestr & " where " & selectstr
         Dim ret As Boolean
         ret = False
         Try
-            ret = db.Update(strInsert)
+            ret = db.Update(strUpdate)
         Catch ex As Exception
         Finally
             db.close()
