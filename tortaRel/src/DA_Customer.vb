@@ -2,16 +2,16 @@ Imports DBOP
 Public Class DA_Customer
     Public Function Info(ByVal viewstr As String, ByVal selectstr As String, ByVal orderstr As String) As DataTable
         Dim db As New DBOPYun
-        Dim ds As New DataTable
+        Dim dt As New DataTable
         Dim strSearch As String
         strSearch = " select " & viewstr & _
                     " from [braririx].dbo.CompanyCustomer where isdel=0 " & selectstr & orderstr
         Try
-            ds = db.search(strSearch).Tables(0)
+            dt = db.search(strSearch).Tables(0)
         Catch ex As Exception
 
         Finally
-            Info = ds
+            Info = dt
             db.close()
             db.Dispose()
         End Try
