@@ -13,12 +13,12 @@ Public Class GetArea
         If Names.Length < 4 Then Return "" '获取失败，返回空
 
         Dim d1, d2, d3, d4 As Decimal
-        d2 = Names(0)
-        d3 = Names(1)
-        d4 = Names(2)
-        d1 = Names(3)
-        Dim Num2 As Decimal = 16777216 * d2 + 65536 * d3 + 256 * d4 + d1
-        Dim DT As DataTable = DAIT.Info("top 1 Country", " and StartIpNum<='" & Num2 & "' and EndIpNum>='" & Num2 & "'", "")
+        d1 = Names(0)
+        d2 = Names(1)
+        d3 = Names(2)
+        d4 = Names(3)
+        Dim ipNum As Decimal = 16777216 * d1 + 65536 * d2 + 256 * d3 + d4
+        Dim DT As DataTable = DAIT.Info("top 1 Country", " and StartIpNum<='" & ipNum & "' and EndIpNum>='" & ipNum & "'", "")
         If DT.Rows.Count = 0 Then Return "" '获取失败，返回空
         Return DT.Rows(0).Item(0)
     End Function
