@@ -136,7 +136,7 @@ Public Class MyTransparent
     Inherits System.Windows.Forms.PictureBox
 
     <Browsable(True), Category("自定义样式"), Description("设置透明度"), DefaultValue("0")> _
-    Public Property TextLeft() As Integer
+    Public Property Transparency() As Integer
         Get
             Return _alpha
         End Get
