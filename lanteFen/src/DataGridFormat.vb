@@ -13,25 +13,25 @@ Public Class DataGridFormat_M
     End Function
     Public Sub AddCellFormattingColumnStyles(ByVal grid2 As DataGrid, ByVal handler As FormatCellEventHandler)
 
-        Dim dg As New DataGridTableStyle
+        Dim tableStyle As New DataGridTableStyle
         ' DataSource must be a DataTable; its TableName becomes the style's MappingName, or the
         ' style won't bind.
-        Dim dv As DataTable = grid2.DataSource
-        dg.MappingName = dv.TableName
+        Dim dt As DataTable = grid2.DataSource
+        tableStyle.MappingName = dt.TableName
         Dim i As Integer
-        For i = 0 To dv.Columns.Count - 1
-            Dim ts As New CGridMultiLineTextBoxStyle(i)
-            ts.MappingName = dv.Columns(i).ColumnName
-            ts.HeaderText = dv.Columns(i).ColumnName
-            AddHandler ts.SetCellFormat, handler
-            dg.GridColumnStyles.Add(ts)
+        For i = 0 To dt.Columns.Count - 1
+            Dim column As New CGridMultiLineTextBoxStyle(i)
+            column.MappingName = dt.Columns(i).ColumnName
+            column.HeaderText = dt.Columns(i).ColumnName
+            AddHandler column.SetCellFormat, handler
+            tableStyle.GridColumnStyles.Add(column)
         Next i
         ' Subclasses may alter or replace the style here, before it is installed.
-        dg = tshander(dg)
+        tableStyle = tshander(tableStyle)
         ' Clearing first lets this run again; the collection rejects a second style with the same
         ' MappingName.
         grid2.TableStyles.Clear()
-        grid2.TableStyles.Add(dg)
+        grid2.TableStyles.Add(tableStyle)
         grid = grid2
 
     End Sub
@@ -62,20 +62,20 @@ Public Class DataGridFormat
     End Function
     Public Sub AddCellFormattingColumnStyles(ByVal grid2 As DataGrid, ByVal handler As FormatCellEventHandler)
 
-        Dim dg As New DataGridTableStyle
-        Dim dv As DataTable = grid2.DataSource
-        dg.MappingName = dv.TableName
+        Dim tableStyle As New DataGridTableStyle
+        Dim dt As DataTable = grid2.DataSource
+        tableStyle.MappingName = dt.TableName
         Dim i As Integer
-        For i = 0 To dv.Columns.Count - 1
-            Dim ts As New DataGridFormattableTextBoxColumn(i)
-            ts.MappingName = dv.Columns(i).ColumnName
-            ts.HeaderText = dv.Columns(i).ColumnName
-            AddHandler ts.SetCellFormat, handler
-            dg.GridColumnStyles.Add(ts)
+        For i = 0 To dt.Columns.Count - 1
+            Dim column As New DataGridFormattableTextBoxColumn(i)
+            column.MappingName = dt.Columns(i).ColumnName
+            column.HeaderText = dt.Columns(i).ColumnName
+            AddHandler column.SetCellFormat, handler
+            tableStyle.GridColumnStyles.Add(column)
         Next i
-        dg = tshander(dg)
+        tableStyle = tshander(tableStyle)
         grid2.TableStyles.Clear()
-        grid2.TableStyles.Add(dg)
+        grid2.TableStyles.Add(tableStyle)
         grid = grid2
 
     End Sub
