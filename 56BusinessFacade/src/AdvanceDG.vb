@@ -67,10 +67,8 @@ Public Class AdvanceDG
 	End Sub
 
 	Public Overrides Function tshander(ByVal ts As Windows.Forms.DataGridTableStyle) As Object
-		Dim returnValue As Object
 		' 得到布局Style			datagrid的列层的属性设置
 		' Width = 0  表示隐藏列
-		returnValue = ts
 		' The table style needs at least seven columns, because indexes 0 to 6 are set
 		' directly.
 		ts.GridColumnStyles(0).Width = 0
@@ -91,6 +89,6 @@ Public Class AdvanceDG
 		ts.AllowSorting = False			'禁用排序
 		' 设置选中行的前景--文字颜色
 		ts.SelectionForeColor = System.Drawing.Color.Black
-		Return returnValue
+		Return ts
 	End Function
 End Class

@@ -67,9 +67,7 @@ Public Class BusiDG
 	End Sub
 
 	Public Overrides Function tshander(ByVal ts As Windows.Forms.DataGridTableStyle) As Object
-		Dim returnValue As Object
 		' 得到布局Style			datagrid的列层的属性设置
-		returnValue = ts
 		' Needs at least four columns, and only column 0 is hidden.
 		ts.GridColumnStyles(0).Width = 0
 		ts.GridColumnStyles(1).Width = 80		' 资讯类别
@@ -89,6 +87,6 @@ Public Class BusiDG
 		ts.AllowSorting = False			'禁用排序
 		' 设置选中行的前景--文字颜色
 		ts.SelectionForeColor = System.Drawing.Color.Black
-		Return returnValue
+		Return ts
 	End Function
 End Class

@@ -58,9 +58,7 @@ Public Class CollectDG
 	End Sub
 
 	Public Overrides Function tshander(ByVal ts As Windows.Forms.DataGridTableStyle) As Object
-		Dim returnValue As Object
 		' 得到布局Style			datagrid的列层的属性设置
-		returnValue = ts
 		' Needs at least six columns. Columns 0, 4 and 5 stay hidden at width 0, but their
 		' values can still be read through the grid.
 		ts.GridColumnStyles(0).Width = 0
@@ -82,6 +80,6 @@ Public Class CollectDG
 		ts.AllowSorting = False			'禁用排序
 		' 设置选中行的前景--文字颜色
 		ts.SelectionForeColor = System.Drawing.Color.Black
-		Return returnValue
+		Return ts
 	End Function
 End Class

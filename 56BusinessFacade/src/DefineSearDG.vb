@@ -21,9 +21,7 @@ Public Class DefineSearDG
 	End Sub
 
 	Public Overrides Function tshander(ByVal ts As Windows.Forms.DataGridTableStyle) As Object
-		Dim returnValue As Object
 		' 得到布局Style			datagrid的列层的属性设置
-		returnValue = ts
 		' Needs at least two columns, and column 0 is hidden.
 		ts.GridColumnStyles(0).Width = 0
 		ts.GridColumnStyles(1).Width = 550		' 第二列
@@ -32,6 +30,6 @@ Public Class DefineSearDG
 		ts.SelectionForeColor = Color.Black '选中文字前景色
 		ts.PreferredRowHeight = 24	  '单元格行高
 		ts.AllowSorting = False			'禁用排序
-		Return returnValue
+		Return ts
 	End Function
 End Class

@@ -51,9 +51,7 @@ Public Class InfoDG
 	End Sub
 
 	Public Overrides Function tshander(ByVal ts As Windows.Forms.DataGridTableStyle) As Object
-		Dim returnValue As Object
 		' 得到布局Style			datagrid的列层的属性设置
-		returnValue = ts
 		' Needs at least five columns. Columns 0 and 4 are hidden.
 		ts.GridColumnStyles(0).Width = 0
 		ts.GridColumnStyles(1).Width = 80		' 帐户类型
@@ -72,6 +70,6 @@ Public Class InfoDG
 		ts.AllowSorting = False			'禁用排序
 		' 设置选中行的前景--文字颜色
 		ts.SelectionForeColor = System.Drawing.Color.Black
-		Return returnValue
+		Return ts
 	End Function
 End Class

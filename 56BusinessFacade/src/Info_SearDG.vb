@@ -52,9 +52,7 @@ Public Class Info_SearDG
 	End Sub
 
 	Public Overrides Function tshander(ByVal ts As Windows.Forms.DataGridTableStyle) As Object
-		Dim returnValue As Object
 		' 得到布局Style			datagrid的列层的属性设置
-		returnValue = ts
 		' Needs at least six columns. Columns 0, 2 and 4 stay hidden at width 0.
 		ts.GridColumnStyles(0).Width = 0
 		ts.GridColumnStyles(1).Width = 80		' 序号
@@ -74,6 +72,6 @@ Public Class Info_SearDG
 		ts.AllowSorting = False			'禁用排序
 		' 设置选中行的前景--文字颜色
 		ts.SelectionForeColor = System.Drawing.Color.Black
-		Return returnValue
+		Return ts
 	End Function
 End Class

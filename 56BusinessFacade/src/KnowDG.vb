@@ -20,15 +20,13 @@ Public Class KnowDG
 	End Sub
 
 	Public Overrides Function tshander(ByVal ts As Windows.Forms.DataGridTableStyle) As Object
-		Dim returnValue As Object
 		' 得到布局Style			datagrid的列层的属性设置
-		returnValue = ts
 		' Needs at least three columns. Row headers stay visible here.
 		ts.GridColumnStyles(0).Width = 0
 		ts.GridColumnStyles(1).Width = 360		'标题
 		ts.GridColumnStyles(2).Width = 110		'到时间  赋值给collectRichText变量
 		ts.PreferredRowHeight = 27	  '单元格行高
 		ts.AllowSorting = False			'禁用排序
-		Return returnValue
+		Return ts
 	End Function
 End Class

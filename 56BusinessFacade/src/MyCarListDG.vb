@@ -31,9 +31,7 @@ Public Class MyCarListDG
 	End Sub
 
 	Public Overrides Function tshander(ByVal ts As Windows.Forms.DataGridTableStyle) As Object
-		Dim returnValue As Object
 		' 得到布局Style			datagrid的列层的属性设置
-		returnValue = ts
 		' Needs at least eight columns. The five visible columns of 150 take 750, and columns
 		' 0, 6 and 7 are hidden.
 		ts.GridColumnStyles(0).Width = 0
@@ -50,6 +48,6 @@ Public Class MyCarListDG
 		ts.AllowSorting = False			'禁用排序
 		' 设置选中行的前景--文字颜色
 		ts.SelectionForeColor = System.Drawing.Color.Black
-		Return returnValue
+		Return ts
 	End Function
 End Class

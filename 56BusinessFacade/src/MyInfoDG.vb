@@ -57,9 +57,7 @@ Public Class MyInfoDG
 	End Sub
 
 	Public Overrides Function tshander(ByVal ts As Windows.Forms.DataGridTableStyle) As Object
-		Dim returnValue As Object
 		' 得到布局Style			datagrid的列层的属性设置
-		returnValue = ts
 		' Needs at least five columns, and only column 0 is hidden. The visible widths add up
 		' to 80 + 500 + 60 + 155 = 795 and do not scale with the grid.
 		ts.GridColumnStyles(0).Width = 0
@@ -79,6 +77,6 @@ Public Class MyInfoDG
 		ts.AllowSorting = False			'禁用排序
 		' 设置选中行的前景--文字颜色
 		ts.SelectionForeColor = System.Drawing.Color.Black
-		Return returnValue
+		Return ts
 	End Function
 End Class

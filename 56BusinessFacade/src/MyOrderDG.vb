@@ -43,9 +43,7 @@ Public Class MyOrderDG
 	End Sub
 
 	Public Overrides Function tshander(ByVal ts As Windows.Forms.DataGridTableStyle) As Object
-		Dim returnValue As Object
 		' 得到布局Style			datagrid的列层的属性设置
-		returnValue = ts
 		' Needs at least fifteen columns. Columns 10 to 14 are hidden at width 0.
 		ts.GridColumnStyles(0).Width = 0
 		ts.GridColumnStyles(1).Width = 90		' 序号
@@ -70,6 +68,6 @@ Public Class MyOrderDG
 		ts.AllowSorting = False			'禁用排序
 		' 设置选中行的前景--文字颜色
 		ts.SelectionForeColor = System.Drawing.Color.Black
-		Return returnValue
+		Return ts
 	End Function
 End Class

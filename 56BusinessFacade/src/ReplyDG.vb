@@ -22,15 +22,13 @@ Public Class ReplyDG
 	End Sub
 
 	Public Overrides Function tshander(ByVal ts As Windows.Forms.DataGridTableStyle) As Object
-		Dim returnValue As Object
 		' 得到布局Style  datagrid的列层的属性设置   
-		returnValue = ts
 		' Needs at least four columns. Column 0 is hidden, and the rest use fixed widths.
 		ts.GridColumnStyles(0).Width = 0
 		ts.GridColumnStyles(1).Width = 80 	 ' 第一列	来自
 		ts.GridColumnStyles(2).Width = 300	' 第二列 	人姓名
 		ts.GridColumnStyles(3).Width = 130		'到时间
 		ts.PreferredRowHeight = 27	  '单元格行高
-		Return returnValue
+		Return ts
 	End Function
 End Class

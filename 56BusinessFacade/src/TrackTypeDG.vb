@@ -18,9 +18,7 @@ Public Class TrackTypeDG
 	End Sub
 
 	Public Overrides Function tshander(ByVal ts As Windows.Forms.DataGridTableStyle) As Object
-		Dim returnValue As Object
 		' 得到布局Style			datagrid的列层的属性设置
-		returnValue = ts
 		' Needs at least three columns. Row height and header colours are not set here.
 		ts.GridColumnStyles(0).Width = 0
 		ts.GridColumnStyles(1).Width = 80		' 帐户类型
@@ -28,6 +26,6 @@ Public Class TrackTypeDG
 		ts.GridColumnStyles(2).Width = 500	' 标题
 		ts.GridColumnStyles(2).Alignment = HorizontalAlignment.Left
 		ts.RowHeadersVisible = False	 ' 不显示选中行的三角形
-		Return returnValue
+		Return ts
 	End Function
 End Class

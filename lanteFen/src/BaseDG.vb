@@ -13,13 +13,12 @@ Public Class BaseDG
     End Sub
 
     Public Overrides Function tshander(ByVal ts As System.Windows.Forms.DataGridTableStyle) As Object
-        Dim result As Object = ts
         ' Width 0 hides the first column but keeps it in the style. The style needs at least two
         ' columns or these indexes throw.
         ts.GridColumnStyles(0).Width = 0
 
         ts.GridColumnStyles(1).Width = 112
-        Return result
+        Return ts
     End Function
 
 End Class
