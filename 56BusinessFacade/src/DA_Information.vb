@@ -4,8 +4,7 @@ Public Class DA_Information
         Dim SQLStr As String = "select " & viewStr & " from [211].ENC.dbo.Information where isdel=0 " & selectStr & " " & orderStr
         Dim DO56 = New DBOPYun
         Try
-            Dim DT As DataTable = DO56.search(SQLStr).Tables(0)
-            Return DT
+            Return DO56.search(SQLStr).Tables(0)
         Finally
             DO56.close()
             DO56.Dispose()

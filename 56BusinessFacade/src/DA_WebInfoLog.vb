@@ -4,8 +4,7 @@ Public Class DA_WebInfoLog
         Dim SQLStr As String = "select " & viewStr & " from WebInfoLog where isdel=0 " & selectStr & " " & orderStr
         Dim DO56 = New DBOP56135
         Try
-            Dim DT As DataTable = DO56.search(SQLStr).Tables(0)
-            Return DT
+            Return DO56.search(SQLStr).Tables(0)
         Finally
             DO56.close()
             DO56.Dispose()
