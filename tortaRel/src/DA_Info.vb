@@ -77,7 +77,6 @@ Public Class DA_Info
         Dim return_value As String
         Dim iRet As Short = -1
         Dim infotypename As String
-        Dim tel4 As String
         Dim infono As String
         Try
             cmd = New SqlCommand
@@ -106,7 +105,6 @@ Public Class DA_Info
             cmd.Parameters.Add("@typename", SqlDbType.NVarChar, 50).Direction = ParameterDirection.Output
             db.exeProc(cmd)
             return_value = cmd.Parameters.Item("@return").Value.ToString
-            tel4 = Microsoft.VisualBasic.Right(mob, 4)
             infono = cmd.Parameters("@infono").Value
             infotypename = cmd.Parameters("@typename").Value
             If CDbl(return_value) = 1 Then
@@ -198,7 +196,6 @@ Public Class DA_Info
         If P3 Is Nothing Then P3 = ""
         Dim db As New DBOP247
         Dim dt As New System.Data.DataTable
-        Dim _searchtime As String
         Dim SearchTab As String = "YunSearchTab"
         Try
             Dim cmd As New SqlCommand
@@ -220,8 +217,7 @@ Public Class DA_Info
             Else
                 Me.ReturnRecord = dt.Rows.Count
             End If
-            _searchtime = cmd.Parameters("@returnSearchTime").Value
-            searchtime = _searchtime
+            searchtime = cmd.Parameters("@returnSearchTime").Value
         Catch ex As Exception
 
         Finally
@@ -254,8 +250,6 @@ Public Class DA_Info
         Dim db As New DBOP247
         Dim cmd As New SqlCommand
         Dim dt As New System.Data.DataTable
-        Dim _returnRecord As String
-        Dim _searchtime As String
         Try
             cmd.CommandText = "SearchEngineDB.dbo.searchAdvanced"
             If P1.Length > 0 Then cmd.Parameters.Add("@p1", P1)
@@ -270,10 +264,8 @@ Public Class DA_Info
             cmd.Parameters.Add("@returnRecord", SqlDbType.VarChar, 50).Direction = ParameterDirection.Output
             cmd.Parameters.Add("@returnSearchTime", SqlDbType.VarChar, 200).Direction = ParameterDirection.Output
             dt = db.exeProc(cmd).Tables(0)
-            _returnRecord = cmd.Parameters("@returnRecord").Value
-            Me.ReturnRecord = CInt(_returnRecord)
-            _searchtime = cmd.Parameters("@returnSearchTime").Value
-            searchtime = _searchtime
+            Me.ReturnRecord = CInt(cmd.Parameters("@returnRecord").Value)
+            searchtime = cmd.Parameters("@returnSearchTime").Value
         Catch ex As Exception
 
         Finally
