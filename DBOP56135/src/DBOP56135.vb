@@ -193,7 +193,6 @@ Public Class DBOP56135
 		Dim SPparam As String
 		Dim i As Integer
 		Dim arrlist As New ArrayList
-		Dim catchex As Exception
 
 		arrlist.Add(S0)
 		arrlist.Add(S1)
@@ -236,8 +235,7 @@ Public Class DBOP56135
 			Catch ex As Exception
 				' Callers receive a plain Exception that carries only the database error's
 				' message.
-				catchex = New Exception(ex.Message())
-				Throw catchex
+				Throw New Exception(ex.Message())
 			Finally
 				If .SelectCommand IsNot Nothing Then
 					If .SelectCommand.Connection IsNot Nothing Then .SelectCommand.Connection.Dispose()
@@ -273,7 +271,6 @@ Public Class DBOP56135
 		Dim SPparam As String
 		Dim i As Integer
 		Dim arrlist As New ArrayList
-		Dim catchex As Exception
 
 		arrlist.Add(S0)
 		arrlist.Add(S1)
@@ -323,8 +320,7 @@ Public Class DBOP56135
 				.Fill(tmyData, "ds1")
 
 			Catch ex As Exception
-				catchex = New Exception(ex.Message())
-				Throw catchex
+				Throw New Exception(ex.Message())
 			Finally
 				If .SelectCommand IsNot Nothing Then
 					If .SelectCommand.Connection IsNot Nothing Then .SelectCommand.Connection.Dispose()
