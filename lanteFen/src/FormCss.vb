@@ -33,7 +33,6 @@ Public Class FormCss
     End Sub
 
     Private Sub keydown1(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        Dim cntl As Control = CType(sender, Control)
         If e.KeyCode = Keys.Enter Then
             SendKeys.Send("{Tab}")
         End If
