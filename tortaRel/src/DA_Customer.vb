@@ -32,7 +32,6 @@ Public Class DA_Customer
     Public Function SaveCustomer(ByVal userid As String, ByVal userpwd As String, ByVal username As String, ByVal linktel As String, ByVal remark As String, ByVal companyno As String, ByVal companyname As String, ByVal InptMan As String) As Integer
         Dim db As DBOPYun
         Dim iRet As Integer = 0
-        Dim return_value As String
         db = New DBOPYun
         Try
             Dim cmd As New SqlClient.SqlCommand
@@ -47,8 +46,7 @@ Public Class DA_Customer
             cmd.Parameters.Add("@InptMan", InptMan)
             cmd.Parameters.Add("@return", "").Direction = ParameterDirection.ReturnValue
             db.exeProc(cmd)
-            return_value = cmd.Parameters.Item("@return").Value.ToString
-            iRet = CInt(return_value)
+            iRet = CInt(cmd.Parameters.Item("@return").Value.ToString)
         Catch ex As Exception
             Throw
         Finally
