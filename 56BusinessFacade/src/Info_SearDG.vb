@@ -14,10 +14,10 @@ Public Class Info_SearDG
 	Private dgWidth As Integer
 	Private DevNum As Double
 
-	Private Shared ReadOnly StripeBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(248, Byte), CType(248, Byte), CType(248, Byte)))
-	Private Shared ReadOnly SelectedBackBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(121, Byte), CType(226, Byte), CType(255, Byte)))
-	Private Shared ReadOnly SelectedForeBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(201, Byte), CType(5, Byte), CType(5, Byte)))
-	Private Shared ReadOnly SkyBlueBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(102, Byte), CType(175, Byte), CType(236, Byte)))
+	Private Shared ReadOnly StripeBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(248, 248, 248))
+	Private Shared ReadOnly SelectedBackBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(121, 226, 255))
+	Private Shared ReadOnly SelectedForeBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(201, 5, 5))
+	Private Shared ReadOnly SkyBlueBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(102, 175, 236))
 
 	' 主状态栏多余空间自适应
 	Public Sub New(ByVal dg As DataGrid)
@@ -67,7 +67,7 @@ Public Class Info_SearDG
 		ts.RowHeadersVisible = False	 ' 不显示选中行的三角形
 		ts.PreferredRowHeight = 30	  '单元格行高
 		' 设置头颜色 windows xp 的主题颜色  6, 174, 228
-		ts.HeaderBackColor = Color.FromArgb(CType(6, Byte), CType(174, Byte), CType(228, Byte))
+		ts.HeaderBackColor = Color.FromArgb(6, 174, 228)
 		ts.HeaderForeColor = Color.White
 		ts.AllowSorting = False			'禁用排序
 		' 设置选中行的前景--文字颜色

@@ -10,8 +10,8 @@ Public Class MyCarListDG
 
 	Public DGID As String   ' datagrid 类别  30--
 	Public ColumnCount As Integer ' datagrid 栏位数
-	Private Shared ReadOnly StripeBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(248, Byte), CType(248, Byte), CType(248, Byte)))
-	Private Shared ReadOnly SelectedBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(121, Byte), CType(226, Byte), CType(255, Byte)))
+	Private Shared ReadOnly StripeBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(248, 248, 248))
+	Private Shared ReadOnly SelectedBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(121, 226, 255))
 
 	Public Sub New(ByVal dg As DataGrid)
 		MyBase.New(dg)

@@ -12,13 +12,13 @@ Public Class MyInfoDG
 	Public DGID As String   ' datagrid 类别  30--
 	Public ColumnCount As Integer ' datagrid 栏位数
 
-	Private Shared ReadOnly StripeBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(248, Byte), CType(248, Byte), CType(248, Byte)))
-	Private Shared ReadOnly SelectedBackBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(121, Byte), CType(226, Byte), CType(255, Byte)))
-	Private Shared ReadOnly SelectedForeBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(201, Byte), CType(5, Byte), CType(5, Byte)))
-	Private Shared ReadOnly DarkYellowBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(153, Byte), CType(153, Byte), CType(0, Byte)))
-	Private Shared ReadOnly DarkGreenBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(102, Byte), CType(115, Byte), CType(72, Byte)))
-	Private Shared ReadOnly GreenBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(68, Byte), CType(161, Byte), CType(67, Byte)))
-	Private Shared ReadOnly PurpleBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(CType(63, Byte), CType(3, Byte), CType(89, Byte)))
+	Private Shared ReadOnly StripeBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(248, 248, 248))
+	Private Shared ReadOnly SelectedBackBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(121, 226, 255))
+	Private Shared ReadOnly SelectedForeBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(201, 5, 5))
+	Private Shared ReadOnly DarkYellowBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(153, 153, 0))
+	Private Shared ReadOnly DarkGreenBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(102, 115, 72))
+	Private Shared ReadOnly GreenBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(68, 161, 67))
+	Private Shared ReadOnly PurpleBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(63, 3, 89))
 
 	Public Sub New(ByVal dg As DataGrid)
 		MyBase.New(dg)
@@ -72,7 +72,7 @@ Public Class MyInfoDG
 		ts.PreferredRowHeight = 30	  '单元格行高
 
 		' 设置头颜色 windows xp 的主题颜色  6, 174, 228
-		ts.HeaderBackColor = Color.FromArgb(CType(6, Byte), CType(174, Byte), CType(228, Byte))
+		ts.HeaderBackColor = Color.FromArgb(6, 174, 228)
 		ts.HeaderForeColor = Color.White
 		ts.AllowSorting = False			'禁用排序
 		' 设置选中行的前景--文字颜色
