@@ -17,7 +17,7 @@ Public Class PublicClass
             DT = DG.DataSource
             DG.UnSelect(DG.CurrentRowIndex)
             Dim i As Integer = 0
-            For i = 0 To CType(DT.Rows.Count - 1, Integer)
+            For i = 0 To DT.Rows.Count - 1
                 ' Row i of the default view is taken as grid row i. The first row whose Type
                 ' column contains Value, ignoring case, gets selected.
                 If CType(DT.DefaultView.Item(i).Item(Type), String).ToLower.IndexOf(Value.ToLower) > -1 Then
@@ -97,8 +97,8 @@ Public Class PublicClass
             Dim StrValue As String
             For Each StrValue In ControlName.Properties.Items
                 DTBs = StrValue.ToString()
-                If DTBs.ToLower.IndexOf(CType(ControlName.Text.ToLower, String)) >= 0 Then
-                    ControlName.SelectedItem = CType(StrValue, String)
+                If DTBs.ToLower.IndexOf(ControlName.Text.ToLower) >= 0 Then
+                    ControlName.SelectedItem = StrValue
                     ControlName.ShowPopup()
                     Exit For
                 Else
