@@ -250,8 +250,7 @@ Public Class BF_Express
     End Function
     Public Function LeftStr(ByVal str As String) As String
         ' InStr is 1-based and returns 0 when the separator is absent or the input is Nothing.
-        Dim ab As String = CStr(InStr(str, "</td><td width='354' style='border:1px solid #DDDDDD;font-size:12px;line-height:22px;padding:3px 5px;'>"))
-        Dim endPoint As Double = CDbl(ab)
+        Dim endPoint As Double = InStr(str, "</td><td width='354' style='border:1px solid #DDDDDD;font-size:12px;line-height:22px;padding:3px 5px;'>")
         If endPoint > 0 Then
             ' A match at position p means p - 1 characters precede it. For example, "AB"
             ' followed by the separator gives p = 3 and keeps "AB".
@@ -267,8 +266,7 @@ Public Class BF_Express
         Return str
     End Function
     Public Function RightStr(ByVal str As String) As String
-        Dim ab As String = CStr(InStr(str, "</td><td width='354' style='border:1px solid #DDDDDD;font-size:12px;line-height:22px;padding:3px 5px;'>"))
-        Dim startPoint As Double = CDbl(ab)
+        Dim startPoint As Double = InStr(str, "</td><td width='354' style='border:1px solid #DDDDDD;font-size:12px;line-height:22px;padding:3px 5px;'>")
         If startPoint > 0 Then
             ' This keeps only the text after the separator. For example, "AB" + separator
             ' (length S) + "CD" has length 4 + S and p = 3, so 4 + S - 3 + 1 - S = 2
