@@ -57,10 +57,10 @@ Public Class DataGridFormattableTextBoxColumn
 
         Dim myHead As String
         Dim myheadlen As Integer
-        Dim x1, x2 As Integer
+        Dim iconX, iconY As Integer
 
-        x1 = 5
-        x2 = bounds.Y + 10
+        iconX = 5
+        iconY = bounds.Y + 10
 
         myHead = ""
         myheadlen = 0
@@ -99,20 +99,20 @@ Public Class DataGridFormattableTextBoxColumn
         Dim textx As Integer
         If Me.DataGridTableStyle.GridColumnStyles(_col).Alignment = HorizontalAlignment.Left Then
             textx = bounds.X + myheadlen + 5
-            x1 = bounds.X + 5 + 3
+            iconX = bounds.X + 5 + 3
         ElseIf Me.DataGridTableStyle.GridColumnStyles(_col).Alignment = HorizontalAlignment.Center Then
             ' For example, width 200, text 60 and icon 15 give (200-60-15)/2 = 62.5, which rounds
             ' to 62 on assignment. The text then goes at X+77 and the icon at X+65.
             textx = bounds.X + (totcolwidth - displaystringlen - myheadlen) / 2 + myheadlen
-            x1 = bounds.X + (totcolwidth - displaystringlen - myheadlen) / 2 + 3
+            iconX = bounds.X + (totcolwidth - displaystringlen - myheadlen) / 2 + 3
         ElseIf Me.DataGridTableStyle.GridColumnStyles(_col).Alignment = HorizontalAlignment.Right Then
             textx = bounds.X + totcolwidth - displaystringlen - 5
-            x1 = bounds.X + totcolwidth - displaystringlen - 5 - myheadlen + 3
+            iconX = bounds.X + totcolwidth - displaystringlen - 5 - myheadlen + 3
         End If
         If myHead <> "" Then
             ' A relative file name is resolved against the process's current directory.
             Using headImage As Image = Image.FromFile(myHead)
-                g.DrawImage(headImage, x1, x2)
+                g.DrawImage(headImage, iconX, iconY)
             End Using
         End If
         g.DrawString(myString, _
