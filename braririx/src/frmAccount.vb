@@ -17,7 +17,7 @@ Public Class frmAccount
     Private idStr As String = ""
 #End Region
     Private yunmsg As New yunmessage1.Message
-    Private Sub frmRegister_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmAccount_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         t_company.SetTextLength(100)
         t_companyaddr.SetTextLength(200)
         t_web.SetTextLength(50)

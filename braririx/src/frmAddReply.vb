@@ -19,7 +19,7 @@ Partial Public Class frmAddReply
     Dim PI As New PublicInfo
     Dim db_know As New DA_KnowInfo
 
-    Private Sub frmAddInfo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmAddReply_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         t_content.Focus()
     End Sub
 

@@ -20,7 +20,7 @@ Public Class frmBuyEdit
     Dim buyTime As DateTime
     Dim tryTime As DateTime
     Dim myNowDate As DateTime
-    Private Sub frmBuy_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmBuyEdit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         l_description.Text = ""
         l_description2.Text = ""
         Dim dt_cart As DataTable = db_cart.Info("*", " and id = '" & Replace(ID, "'", "''") & "'", "")

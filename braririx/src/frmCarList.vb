@@ -26,7 +26,7 @@ Public Class frmCarList
         Return Replace(value, "'", "''")
     End Function
 
-    Private Sub frmViewMyInfo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmCarList_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         search()
     End Sub
     Function search()

@@ -26,7 +26,7 @@ Public Class frmGuideTrack
     Dim imginfo(2, 5) As String
     Dim totalNum As Integer = 2
     Public frmM As frmMain
-    Private Sub frmBuy_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmGuideTrack_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.SetStyle(System.Windows.Forms.ControlStyles.Opaque, True)
         MyBase.CreateControl()

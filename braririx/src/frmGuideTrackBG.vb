@@ -17,7 +17,7 @@ Public Class frmGuideTrackBG
 
     End Sub
 
-    Private Sub frmBuy_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmGuideTrackBG_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' A 50 ms tick lets Load finish and the half-opaque backdrop appear before the modal guide
         ' blocks.
         Me.Timer1.Interval = 50

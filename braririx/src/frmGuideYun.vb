@@ -25,7 +25,7 @@ Public Class frmGuideYun
     Dim imginfo(5, 5) As String
     Dim totalNum As Integer = 5
     Public frmM As frmMain
-    Private Sub frmBuy_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmGuideYun_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Opaque skips background painting, and the region set below limits what shows.
         Me.SetStyle(System.Windows.Forms.ControlStyles.Opaque, True)
@@ -118,7 +118,7 @@ Public Class frmGuideYun
         iscomplete = True
         Me.Close()
     End Sub
-    Private Sub frmGuideTrack_Closing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+    Private Sub frmGuideYun_Closing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
     End Sub
 
     Private Sub frmGuideYun_ReleaseImage(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Closed

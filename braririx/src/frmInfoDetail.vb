@@ -28,7 +28,7 @@ Public Class frmInfoDetail
 
     End Sub
 
-    Private Sub frmViewInfo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmInfoDetail_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If ID Is Nothing OrElse ID.Length = 0 Then
             Me.Close()
             Exit Sub

@@ -21,7 +21,7 @@ Public Class frmInfoReply
         InitializeComponent()
     End Sub
 
-    Private Sub frmAddInfo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmInfoReply_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         BindReply()
     End Sub
     Function BindReply()

@@ -20,7 +20,7 @@ Public Class frmLogin2
     Const WM_NCLBUTTONDOWN As Int32 = &HA1
     Const HTCAPTION As Int32 = 2
 
-    Private Sub frmLogin_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmLogin2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Dim RecentUser As String = code.ReadUsername()
             Dim AryUser() As String = RecentUser.Split("|"c)
