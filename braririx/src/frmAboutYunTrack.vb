@@ -202,7 +202,7 @@ Public Class frmAboutYunTrack
     ''' The form has no border, so a press on its bare background is turned into a title-bar drag.
     ''' Presses on child controls do not reach this handler.
     ''' </summary>
-    Private Sub Form1_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
+    Private Sub frmAboutYunTrack_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
         ' Release the mouse capture the form took on the press; otherwise Windows would not start
         ' the move loop for the message below.
         ReleaseCapture()

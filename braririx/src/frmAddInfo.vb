@@ -457,7 +457,7 @@ Public Class frmAddInfo
         End If
     End Function
 
-    Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
+    Private Sub frmAddInfo_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
         ReleaseCapture()
         ' ReleaseCapture then WM_NCLBUTTONDOWN with HTCAPTION lets Windows drag this borderless
         ' form as if its title bar were grabbed.

@@ -46,7 +46,7 @@ Partial Public Class frmAddReply
         db_info.Update(" replyNum = replyNum + 1 ", " id = '" & Replace(ID, "'", "''") & "' ")
         Me.DialogResult = DialogResult.Yes
     End Sub
-    Private Sub Form1_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub frmAddReply_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         ' The form holds mouse capture after MouseDown, and releasing it lets the system move
         ' start.
         ReleaseCapture()

@@ -429,7 +429,7 @@ Public Class frmBuy
     ''' <summary>
     ''' The designer sets FormBorderStyle to None, so there is no title bar to drag by.
     ''' </summary>
-    Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
+    Private Sub frmBuy_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
         '入力フォームでマウスの左ボタンを押すと呼ばれる
         'タイトルバーでマウスの左ボタンを押したのと同じ動作にする
         ReleaseCapture()

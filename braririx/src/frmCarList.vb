@@ -93,7 +93,7 @@ Public Class frmCarList
         PublicClass.OpenUrl("http://mall.example")
     End Sub
 
-    Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
+    Private Sub frmCarList_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
         ' Releasing the mouse and sending a caption click lets the borderless form be dragged.
         ReleaseCapture()
         SendMessage(Me.Handle.ToInt64, WM_NCLBUTTONDOWN, HTCAPTION, 0)

@@ -68,7 +68,7 @@ Public Class frmInfoBBSReply
         Me.Close()
     End Sub
 
-    Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
+    Private Sub frmInfoBBSReply_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
         ReleaseCapture()
         ' The form has no border, so a press on its background is passed to Windows as a title-bar
         ' press, letting the user drag it. ReleaseCapture must run first.

@@ -173,7 +173,7 @@ Public Class frmInfoDetail
         PublicClass.OpenUrl("iexplore.exe", "http://portal.example/office/community/communityview-" & ID & ".html")
     End Sub
 
-    Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
+    Private Sub frmInfoDetail_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
         ReleaseCapture()
         SendMessage(Me.Handle.ToInt64, WM_NCLBUTTONDOWN, HTCAPTION, 0&)
     End Sub

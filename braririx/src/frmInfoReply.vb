@@ -148,7 +148,7 @@ Public Class frmInfoReply
     End Sub
 
 
-    Private Sub Form1_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
+    Private Sub frmInfoReply_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
         ReleaseCapture()
         ' Release the mouse capture first, then send a caption-area button-down so Windows drags
         ' the borderless form as if its title bar were held.
