@@ -52,6 +52,6 @@ Partial Public Class frmAddReply
         ReleaseCapture()
         ' Posting a non-client click on the caption makes Windows drag this borderless window
         ' as if by its title bar.
-        SendMessage(Me.Handle.ToInt64, WM_NCLBUTTONDOWN, 2, 0)
+        SendMessage(Me.Handle.ToInt64, WM_NCLBUTTONDOWN, HTCAPTION, 0)
     End Sub
 End Class

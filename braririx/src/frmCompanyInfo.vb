@@ -53,19 +53,19 @@ Public Class frmCompanyInfo
         db_track.Update_Order(" companyname='" & company & "'", " isdel=0 and companyno='" & PublicInfo.CompanyNo & "'")
         PublicInfo.CompanyName = company
         Me.Cursor = Cursors.Default
-        MsgBox("保存成功！", 0 + 0, "56云提示")
+        MsgBox("保存成功！", MsgBoxStyle.OkOnly, "56云提示")
         Me.DialogResult = DialogResult.Yes
     End Sub
 
     Private Function IsValid() As Boolean
         If t_company.GetText().Length = 0 Then
             t_company.Focus()
-            MsgBox("公司名称不能为空!", 0 + 0, "56云提示")
+            MsgBox("公司名称不能为空!", MsgBoxStyle.OkOnly, "56云提示")
             Return False
         End If
         If t_tel.GetText().Length = 0 Then
             t_tel.Focus()
-            MsgBox("客服电话不能为空!", 0 + 0, "56云提示")
+            MsgBox("客服电话不能为空!", MsgBoxStyle.OkOnly, "56云提示")
             Return False
         End If
         If t_tel.GetText().Length > 0 Then

@@ -149,9 +149,9 @@ Public Class frmInfoDetail
 
     Private Sub b_addYun_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_addYun.Click
         If pi.UserName = "" Then
-            MsgBox("登录后才可发布云信息！", 0 + 0, "56云提示")
+            MsgBox("登录后才可发布云信息！", MsgBoxStyle.OkOnly, "56云提示")
             Dim login As New frmLogin2
-            If login.ShowDialog() <> 6 Then
+            If login.ShowDialog() <> DialogResult.Yes Then
                 Exit Sub
             End If
             UpdateTitle()
@@ -180,9 +180,9 @@ Public Class frmInfoDetail
 
     Private Sub b_reply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_reply.Click
         If pi.UserName = "" Then
-            MsgBox("登录后才可回复云信息！", 0 + 0, "56云提示")
+            MsgBox("登录后才可回复云信息！", MsgBoxStyle.OkOnly, "56云提示")
             Dim login As New frmLogin2
-            If login.ShowDialog() <> 6 Then
+            If login.ShowDialog() <> DialogResult.Yes Then
                 Exit Sub
             End If
         End If
@@ -190,7 +190,7 @@ Public Class frmInfoDetail
         frm.ID = ID
         frm.Tname = Tname
         frm.L_InfoTitle.Text = "对" + L_InfoTitle.Text + " 评论"
-        If frm.ShowDialog() = 6 Then '如果有更新则刷新
+        If frm.ShowDialog() = DialogResult.Yes Then '如果有更新则刷新
             InitializeData()
         End If
     End Sub

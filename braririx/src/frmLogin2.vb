@@ -174,7 +174,7 @@ Public Class frmLogin2
             End If
 
             If IsEditPwd = 0 Then
-                MsgBox("为了您的账户信息安全、登录更方便，请您重新设置您的密码！", 64, "56云提示")
+                MsgBox("为了您的账户信息安全、登录更方便，请您重新设置您的密码！", MsgBoxStyle.Information, "56云提示")
                 Dim frm As New frmSetPwd()
                 frm.mob = _lanteFen.PublicInfo.UserName
                 frm.ShowDialog()
@@ -191,7 +191,7 @@ Public Class frmLogin2
             env = _lanteFen.StrOp.UrlFilter(env)
             If Len(env) > 200 Then env = Strings.Left(env, 200) & "..."
             da.EnterLog(_lanteFen.PublicInfo.UserNo, _lanteFen.PublicInfo.UserName, _lanteFen.PublicInfo.SpreadMan, _lanteFen.PublicInfo.IpAddress, _lanteFen.PublicInfo.CurVersion, _lanteFen.PublicInfo.Version, _lanteFen.PublicInfo.Mac, env)
-            Me.DialogResult = 6
+            Me.DialogResult = DialogResult.Yes
         Catch ex As Exception
             MsgBox("使用56云平台需要连接互联网，请检查网络是否正确连接，或尝试下载新版本。", MsgBoxStyle.Information, "56云提示")
         End Try
@@ -201,7 +201,7 @@ Public Class frmLogin2
         Dim frm As New frmRegister
         Dim idialog As Int32
         idialog = frm.ShowDialog()
-        If idialog = 6 Then
+        If idialog = DialogResult.Yes Then
             t_UserName.Text = frm.t_mob.Text
             locklogin()
         End If
