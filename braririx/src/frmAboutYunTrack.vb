@@ -208,7 +208,7 @@ Public Class frmAboutYunTrack
         ReleaseCapture()
         ' Posing the press as WM_NCLBUTTONDOWN on HTCAPTION makes Windows move the window until
         ' the button is released.
-        Dim ret As Integer = SendMessage(CInt(Me.Handle.ToInt64), WM_NCLBUTTONDOWN, HTCAPTION, 0)
+        SendMessage(CInt(Me.Handle.ToInt64), WM_NCLBUTTONDOWN, HTCAPTION, 0)
     End Sub
 
 

@@ -90,7 +90,6 @@ Public Class frmAddTrackOrder
         End Try
     End Sub
     Private Function IsValid() As Boolean
-        Dim datatemp As Object
         If t_ordername.Text.Trim = "" Then
             t_ordername.Focus()
             MsgBox("订单名称不能为空", MsgBoxStyle.OKOnly, "货讯提示")
@@ -102,8 +101,7 @@ Public Class frmAddTrackOrder
             Return False
         End If
         If t_customertel.Text <> "" Then
-            datatemp = strop.Vaild(t_customertel.Text, 4, "客户手机")
-            If datatemp = False Then
+            If strop.Vaild(t_customertel.Text, 4, "客户手机") = False Then
                 Return False
             End If
         End If

@@ -199,9 +199,7 @@ Public Class frmLogin2
 
     Private Sub l_register2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles l_register2.Click
         Dim frm As New frmRegister
-        Dim idialog As Int32
-        idialog = frm.ShowDialog()
-        If idialog = DialogResult.Yes Then
+        If frm.ShowDialog() = DialogResult.Yes Then
             t_UserName.Text = frm.t_mob.Text
             locklogin()
         End If
