@@ -28,7 +28,7 @@ Public Class Download
             wReq = System.Net.HttpWebRequest.Create(downfile)
             wReq.Timeout = 20000
             wpRep = wReq.GetResponse
-            totalSize = wpRep.ContentLength.ToString
+            totalSize = wpRep.ContentLength
             Dim di1 As New MyInvoke(AddressOf startdown)
             frm.BeginInvoke(di1)
             wbclient.DownloadFile(downfile, savepath)

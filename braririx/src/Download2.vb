@@ -33,7 +33,7 @@ Public Class Download2
 
             rep = req.GetResponse()
 
-            totalSize = rep.ContentLength.ToString
+            totalSize = rep.ContentLength
 
             MyInvoke = AddressOf startdown
             frm.BeginInvoke(MyInvoke)

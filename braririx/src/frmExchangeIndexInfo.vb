@@ -234,7 +234,7 @@ Public Class frmExchangeIndexInfo
             .Size = New Size(400, 75)
             .t_showtext.TextAlign = ContentAlignment.MiddleLeft
             .t_showtext.Text = "    将您发布的业务范围、联系方式等信息置顶在56云客户端各个频道的最顶端，第一时间与客户接触，吸引所有56云用户的注意力，增加曝光机会，抢占商机。"
-            .t_showtext.ForeColor = Color.FromArgb(CType(133, Byte), CType(113, Byte), CType(13, Byte))
+            .t_showtext.ForeColor = Color.FromArgb(133, 113, 13)
             .BringToFront()
             ' The popup opens 135 px left of the link and 5 px below it.
             .Location = New Point(lnk_help.Location.X - 135, lnk_help.Location.Y + lnk_help.Height + 5)
