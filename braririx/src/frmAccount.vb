@@ -78,20 +78,20 @@ Public Class frmAccount
         Dim tel As String = t_tel.GetText.Replace("'", "''")
         Dim qq As String = t_qq.GetText.Replace("'", "''")
         Dim mail As String = t_mail.GetText.Replace("'", "''")
-        Dim provinceId As String = c_DeptProvince.Text.Replace("'", "''")
-        Dim prefectureId As String = c_DeptPrefecture.Text.Replace("'", "''")
-        Dim countyId As String = c_DeptCounty.Text.Replace("'", "''")
+        Dim province As String = c_DeptProvince.Text.Replace("'", "''")
+        Dim prefecture As String = c_DeptPrefecture.Text.Replace("'", "''")
+        Dim county As String = c_DeptCounty.Text.Replace("'", "''")
         Dim mainop As String = t_opmain.Text.Replace("'", "''")
         name = _lanteFen.StrOp.UrlFilter(name)
         If r_membertype1.Checked Then '车主
             Membertype = 0
-            company = provinceId & "车主" & name.Replace("'", "''")
+            company = province & "车主" & name.Replace("'", "''")
         Else '货主
             Membertype = 1
-            company = provinceId & "货主" & name.Replace("'", "''")
+            company = province & "货主" & name.Replace("'", "''")
         End If
-        da.Update(" name = '" & name.Replace("'", "''") & "',sex = '" & sex & "', tel = '" & tel & "', qq = '" & qq & "', email  = '" & mail & "', province = '" & provinceId & "', prefecture = '" & prefectureId & "' ,county  = '" & countyId & "' ,membertype  = '" & Membertype & "' ,mainop  = '" & mainop & "' ", " isdel = 0 and userno = '" & PI.UserNo & "'")
-        da.UpdateYunMember("Company = '" & company & "',LinkMan = '" & name.Replace("'", "''") & "', tel = '" & tel & "', qq = '" & qq & "', email  = '" & mail & "', province = '" & provinceId & "', prefecture = '" & prefectureId & "' ,county  = '" & countyId & "' ,membertype  = '" & Membertype & "' ,mainop  = '" & mainop & "' ", " isdel=0 and userno='" & PI.UserNo & "'")
+        da.Update(" name = '" & name.Replace("'", "''") & "',sex = '" & sex & "', tel = '" & tel & "', qq = '" & qq & "', email  = '" & mail & "', province = '" & province & "', prefecture = '" & prefecture & "' ,county  = '" & county & "' ,membertype  = '" & Membertype & "' ,mainop  = '" & mainop & "' ", " isdel = 0 and userno = '" & PI.UserNo & "'")
+        da.UpdateYunMember("Company = '" & company & "',LinkMan = '" & name.Replace("'", "''") & "', tel = '" & tel & "', qq = '" & qq & "', email  = '" & mail & "', province = '" & province & "', prefecture = '" & prefecture & "' ,county  = '" & county & "' ,membertype  = '" & Membertype & "' ,mainop  = '" & mainop & "' ", " isdel=0 and userno='" & PI.UserNo & "'")
         Me.Cursor = Cursors.Default
         PI.Name = name
         MsgBox("修改成功！", MsgBoxStyle.OkOnly, "56云提示")
