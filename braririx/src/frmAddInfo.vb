@@ -14,7 +14,7 @@ Public Class frmAddInfo
     ''' <summary>
     ''' Number of controls created for the current template.
     ''' </summary>
-    Dim d As Integer = 0
+    Dim modelControlCount As Integer = 0
 
     Private Const WM_NCLBUTTONDOWN As Integer = &HA1
     Private Const HTCAPTION As Integer = &H2
@@ -105,7 +105,7 @@ Public Class frmAddInfo
     ''' <summary>
     ''' Builds the fill-in editor from the template text. "∽" separates lines, and each 【...】
     ''' becomes a text box while the text around it becomes labels. Every control is named with the
-    ''' running counter d, so reading them in counter order rebuilds the content. Example:
+    ''' running counter modelControlCount, so reading them in counter order rebuilds the content. Example:
     ''' "从【起点】到【终点】" gives lbl 1 "从", txt 2, lbl 3 "到", txt 4.
     ''' </summary>
     Public Function GenerateInfo(ByVal mdlID As String)
@@ -125,9 +125,9 @@ Public Class frmAddInfo
         Dim j, o As Integer
         Dim rowNum As Integer = 0
         ' Maximum row width in pixels, kept under the 712 px panel.
-        Dim y As Integer = 700
+        Dim maxRowWidth As Integer = 700
         Dim tview As SizeF
-        d = 0 '创建新模版的时候清除控件总计数
+        modelControlCount = 0 '创建新模版的时候清除控件总计数
         c = 8
         For i As Integer = 0 To contarr.Length - 1
             strs = contarr(i)
@@ -145,14 +145,14 @@ Public Class frmAddInfo
                 tview = g.MeasureString(Key, fn)
                 x = tview.Width + 3
                 ' A label wraps 20 px earlier than a box does.
-                If x + c + 20 > y Then '超过最大长度
+                If x + c + 20 > maxRowWidth Then '超过最大长度
                     '另起一行
                     rowNum = rowNum + 1
                     c = 8
                 End If
-                d = d + 1
+                modelControlCount = modelControlCount + 1
                 Dim lbl As New Label
-                lbl.Name = "lbl_model_" & d
+                lbl.Name = "lbl_model_" & modelControlCount
                 lbl.Font = fn
                 lbl.ForeColor = Color.Black
                 lbl.Size = New System.Drawing.Size(x, 16)
@@ -165,14 +165,14 @@ Public Class frmAddInfo
                 ' The box is as wide as the bracketed placeholder, brackets included.
                 tview = g.MeasureString(strs.Substring(b, j - b + 1), fn)
                 x = tview.Width
-                If x + c > y Then '超过最大长度
+                If x + c > maxRowWidth Then '超过最大长度
                     '另起一行
                     rowNum = rowNum + 1
                     c = 8
                 End If
-                d = d + 1
+                modelControlCount = modelControlCount + 1
                 Dim t As New TextBox
-                t.Name = "txt_model_" & d
+                t.Name = "txt_model_" & modelControlCount
                 t.BorderStyle = BorderStyle.FixedSingle
                 t.ForeColor = Color.Black
                 t.MaxLength = 60
@@ -194,14 +194,14 @@ Public Class frmAddInfo
             If strs.Length > 0 Then
                 tview = g.MeasureString(strs, fn)
                 x = tview.Width + 3
-                If x + c > y Then '超过最大长度
+                If x + c > maxRowWidth Then '超过最大长度
                     '另起一行
                     rowNum = rowNum + 1
                     c = 8
                 End If
-                d = d + 1
+                modelControlCount = modelControlCount + 1
                 Dim lblKey As New Label
-                lblKey.Name = "lbl_model_" & d
+                lblKey.Name = "lbl_model_" & modelControlCount
                 lblKey.Font = fn
                 lblKey.ForeColor = Color.Black
                 lblKey.Size = New System.Drawing.Size(x, 16)
@@ -213,9 +213,9 @@ Public Class frmAddInfo
             ' A 1 px transparent label holding vbNewLine goes between segments, so the rebuilt
             ' content keeps the template's line breaks. None follows the last segment.
             If i <> contarr.Length - 1 Then
-                d = d + 1
+                modelControlCount = modelControlCount + 1
                 Dim l1 As New Label
-                l1.Name = "lbl_model_" & d
+                l1.Name = "lbl_model_" & modelControlCount
                 l1.Font = fn
                 l1.ForeColor = Color.Transparent
                 l1.Size = New System.Drawing.Size(1, 16)
@@ -247,9 +247,9 @@ Public Class frmAddInfo
     Public Function DisplayModelContent()
         Dim str As String = ""
 
-        ' Walks the controls in creation order, 1 to d. A number with no matching control adds "",
-        ' so d must equal the number of controls created.
-        For j As Integer = 1 To d
+        ' Walks the controls in creation order, 1 to modelControlCount. A number with no matching control adds "",
+        ' so modelControlCount must equal the number of controls created.
+        For j As Integer = 1 To modelControlCount
             str += Get_myControlText(p_modelControl, j)
         Next
         t_content.Text = str
@@ -397,15 +397,15 @@ Public Class frmAddInfo
         ' it.
         Me.b_save.Enabled = False
         Try
-            Dim area1 As String
+            Dim mobArea As String
             '获取会员手机号码的地区
             Dim objGetArea As New _56BusinessFacade.GetArea
-            area1 = objGetArea.GetMobArea(mob)
+            mobArea = objGetArea.GetMobArea(mob)
             ' The stored content always starts with four spaces.
             Info = "    " & Info.Trim
             ' 1 means saved, 0 means the same content was already posted today, and any other
             ' value means failure.
-            Dim r As Int16 = da.SaveInfo(Me.yunType, PI.YunArea, Info, linkName, mob, area1, tel, qq, area, PI.IpAddress, PI.IpArea, ishide, PI.UserName, PI.SpreadMan, PI.Mac, PI.UserNo, keylabel)
+            Dim r As Int16 = da.SaveInfo(Me.yunType, PI.YunArea, Info, linkName, mob, mobArea, tel, qq, area, PI.IpAddress, PI.IpArea, ishide, PI.UserName, PI.SpreadMan, PI.Mac, PI.UserNo, keylabel)
             If r = 1 Then
                 MsgBox("发布成功！", , "56云提示")
                 '保存成功保存联系方式为默认联系方式
