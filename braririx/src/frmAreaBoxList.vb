@@ -8,13 +8,13 @@ Public Class frmAreaBoxList
     Public StaStr As String = ""
     Private Sub frmAreaBoxList_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         CheckedListBox1.Items.Clear()
-        Dim DataRowaa As DataRow
+        Dim areaRow As DataRow
         Dim StrList() As String
-        Dim dc As New DataTable
-        dc.Columns.Add("id")
-        dc.Columns.Add("站点名称")
+        Dim dtArea As New DataTable
+        dtArea.Columns.Add("id")
+        dtArea.Columns.Add("站点名称")
         '添加具体数据行
-        With dc
+        With dtArea
             .Rows.Add(New String() {"1", "安徽"})
             .Rows.Add(New String() {"2", "澳门"})
             .Rows.Add(New String() {"3", "北京"})
@@ -50,21 +50,21 @@ Public Class frmAreaBoxList
             .Rows.Add(New String() {"33", "云南"})
             .Rows.Add(New String() {"34", "浙江"})
         End With
-        dc.AcceptChanges()
+        dtArea.AcceptChanges()
 
         If StaStr <> "" Then
             StrList = StaStr.Split(","c)
         End If
 
-        For j As Integer = 0 To dc.Rows.Count - 1
-            DataRowaa = dc.Rows(j)
-            CheckedListBox1.Items.Add(DataRowaa(1))
+        For j As Integer = 0 To dtArea.Rows.Count - 1
+            areaRow = dtArea.Rows(j)
+            CheckedListBox1.Items.Add(areaRow(1))
 
             If StaStr <> "" Then
-                For as1 As Integer = 0 To StrList.Length - 1
+                For k As Integer = 0 To StrList.Length - 1
                     ' Matches on the name column, not the id, and needs an exact match, so "北京,
                     ' 上海" would not tick 上海 because of the space.
-                    If StrList(as1) = DataRowaa(1) Then
+                    If StrList(k) = areaRow(1) Then
                         ' Index j is valid because the list was cleared and each item was added in
                         ' row order just above.
                         CheckedListBox1.SetItemChecked(j, True)
@@ -72,7 +72,7 @@ Public Class frmAreaBoxList
                     End If
                 Next
             End If
-            DataRowaa = Nothing
+            areaRow = Nothing
         Next
         CheckedListBox1.Update()
     End Sub
