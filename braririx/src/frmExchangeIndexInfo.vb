@@ -31,7 +31,7 @@ Public Class frmExchangeIndexInfo
         ' The type number is the list index plus one. Reordering the t_type items changes which
         ' type is sent and which infotypeno rows are counted.
         Dim top_type As String = (t_type.SelectedIndex + 1).ToString()
-        Dim c_areaname As String = BFIO.GetYunType(top_type)
+        Dim top_typename As String = BFIO.GetYunType(top_type)
 
         Dim top_station As String = c_station.Text
         ' Only types 1 and 2 keep the chosen station. Every other type is stored under a fixed
@@ -52,14 +52,14 @@ Public Class frmExchangeIndexInfo
         Dim top_telphone As String = t_tel.Text
         Dim top_qq As String = t_qq.Text
 
-        Dim returncode As Integer = 0
+        Dim storenum As Integer = 0
         ' If ExchangeTopAdv throws, this stays 0, and the failure message is shown.
         Dim returnvalue As Int16 = 0
         Dim scoreProc As _tortaRel.DA_ExchangeMemberScore = New _tortaRel.DA_ExchangeMemberScore
         Me.Cursor = Cursors.WaitCursor
         Try
-            returnvalue = scoreProc.ExchangeTopAdv(top_type, c_areaname, top_station, c_in_area, top_content_Head, top_content, top_person, top_mobphone, top_telphone, top_qq, _
-                                              _lanteFen.PublicInfo.UserNo, _lanteFen.PublicInfo.UserName, returncode)
+            returnvalue = scoreProc.ExchangeTopAdv(top_type, top_typename, top_station, c_in_area, top_content_Head, top_content, top_person, top_mobphone, top_telphone, top_qq, _
+                                              _lanteFen.PublicInfo.UserNo, _lanteFen.PublicInfo.UserName, storenum)
         Catch ex As Exception
 
         Finally
