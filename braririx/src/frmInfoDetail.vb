@@ -124,12 +124,12 @@ Public Class frmInfoDetail
     '删除网页图片
     Function ReplaceImg(ByVal str) As String
         While str.indexof("&lt;") >= 0
-            Dim monthpos As Integer = InStr(1, str, "&lt;")
-            Dim i_subsize As Integer = InStr(monthpos + 1, str, "border=0&gt;")
-            If i_subsize = 0 Then '一次没找到、退出
+            Dim tagStart As Integer = InStr(1, str, "&lt;")
+            Dim tagEnd As Integer = InStr(tagStart + 1, str, "border=0&gt;")
+            If tagEnd = 0 Then '一次没找到、退出
                 Exit While
             Else
-                Dim str_del As String = Mid(str, monthpos, i_subsize - monthpos + Len("border=0&gt;"))
+                Dim str_del As String = Mid(str, tagStart, tagEnd - tagStart + Len("border=0&gt;"))
                 str = Replace(str, str_del, " ")
             End If
         End While
