@@ -44,9 +44,9 @@ Public Class frmAddCustomer
         customername = _lanteFen.StrOp.UrlFilter(_lanteFen.StrOp.ReplaceYH(customername))
         remark = _lanteFen.StrOp.UrlFilter(_lanteFen.StrOp.ReplaceYH(remark))
 
-        Dim iaauto As Integer
-        iaauto = IIf(c_auto.Checked, "1", "0")
-        If iaauto = 0 Then
+        Dim isAuto As Integer
+        isAuto = IIf(c_auto.Checked, "1", "0")
+        If isAuto = 0 Then
             If userid = "" Then
                 MsgBox("客户编号不能为空！", 0, "56云提示")
                 Exit Sub
