@@ -156,9 +156,9 @@ Public Class frmAnswer
                 UpdateTitle()
             End If
         End If
-        Dim frmaAddYun As New frmAddInfo()
-        frmaAddYun.yunType = PublicInfo.InfoType
-        frmaAddYun.ShowDialog()
+        Dim addForm As New frmAddInfo()
+        addForm.yunType = PublicInfo.InfoType
+        addForm.ShowDialog()
     End Sub
 
     Private Sub b_collect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_collect.Click
