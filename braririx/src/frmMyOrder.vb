@@ -26,7 +26,7 @@ Public Class frmMyOrder
 
     End Sub
 
-    Private Sub frmViewMyInfo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmMyOrder_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         search()
     End Sub
 

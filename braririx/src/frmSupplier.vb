@@ -10,13 +10,13 @@ Public Class frmSupplier
     Public curCom As String = ""
 
     '-----------------------------------------------------------------------
-    ' 函数名: frmNoticeSupplier_Load
-    ' 功  能: 通知物流供应商窗口载入事件
+    ' 函数名: frmSupplier_Load
+    ' 功  能: 选择物流公司窗口载入事件
     ' 参  数: sender   事件对象
     '         e        事件参数
     ' 返回值:
     '-----------------------------------------------------------------------
-    Private Sub frmNoticeSupplier_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSupplier_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         BindComTrack()
     End Sub
 

@@ -33,7 +33,7 @@ Public Class frmViewImg
     Dim startY As Integer
     Dim img2 As Image
 
-    Private Sub frmBuy_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmViewImg_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim myRequest As HttpWebRequest
         Dim myStream As Stream
         Try
