@@ -210,7 +210,7 @@ Public Class frmViewUser
     ''' title-bar press to let the user drag the window. Mouse capture is released first, or the
     ''' system will not start the move.
     ''' </summary>
-    Private Sub Form1_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
+    Private Sub frmViewUser_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
         ReleaseCapture()
         SendMessage(CInt(Me.Handle.ToInt64), WM_NCLBUTTONDOWN, HTCAPTION, 0)
     End Sub

@@ -136,7 +136,7 @@ Public Class frmMyOrder
         _lanteFen.PublicClass.OpenUrl("http://www.mall.example")
     End Sub
 
-    Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
+    Private Sub frmMyOrder_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
         ReleaseCapture()
         ' The form has no border, so a mouse-down anywhere is passed on as a caption click to let
         ' the user drag the window.

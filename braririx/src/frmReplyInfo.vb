@@ -56,7 +56,7 @@ Public Class frmReplyInfo
         Me.Close()
         Me.Dispose()
     End Sub
-    Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
+    Private Sub frmReplyInfo_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
         ReleaseCapture()
         ' Releasing capture, then sending a title-bar press, lets Windows drag this borderless
         ' form as if its caption were clicked.

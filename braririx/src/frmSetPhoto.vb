@@ -18,7 +18,7 @@ Public Class frmSetPhoto
     Const WM_NCLBUTTONDOWN As Int32 = &HA1
     Const HTCAPTION As Int32 = 2
     '注意注释声明，重覆的鼠标事件只需要添加一句就可，只要name不相同，其它可原样COPY
-    Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
+    Private Sub frmSetPhoto_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
         ' Where user32 is missing (Mono) the press does nothing.
         Try
             Call ReleaseCapture()

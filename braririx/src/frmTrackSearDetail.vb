@@ -151,7 +151,7 @@ Public Class frmTrackSearDetail
         Me.Close()
     End Sub
 
-    Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
+    Private Sub frmTrackSearDetail_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
         ' Releasing the mouse capture and sending WM_NCLBUTTONDOWN with HTCAPTION makes Windows
         ' treat the press as a title-bar drag. This moves the borderless form.
         ReleaseCapture()

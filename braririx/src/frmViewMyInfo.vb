@@ -276,7 +276,7 @@ Public Class frmViewMyInfo
     xx2.Items.AddRange(New Object() {New ImageComboBoxItem("云交易", "云交易", 15)})
     End Function
 
-    Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub frmViewMyInfo_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
     ReleaseCapture()
         SendMessage(Me.Handle.ToInt64, WM_NCLBUTTONDOWN, HTCAPTION, 0)
     End Sub

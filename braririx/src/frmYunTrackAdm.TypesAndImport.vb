@@ -358,7 +358,7 @@ Partial Public Class frmYunTrackAdm
     ''' Releasing capture and posting a non-client button-down with hit code 2 (HTCAPTION) lets the
     ''' user drag the form from any point.
     ''' </summary>
-    Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub frmYunTrackAdm_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         ReleaseCapture()
         SendMessage(Me.Handle.ToInt32, WM_NCLBUTTONDOWN, 2, 0)
     End Sub
