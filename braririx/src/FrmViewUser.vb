@@ -215,10 +215,10 @@ Public Class frmViewUser
         SendMessage(CInt(Me.Handle.ToInt64), WM_NCLBUTTONDOWN, HTCAPTION, 0)
     End Sub
 
-    Private Sub lnk_levelhelp_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles l_levelimg.MouseLeave
+    Private Sub l_levelimg_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles l_levelimg.MouseLeave
         ctlShowInfo.Hide()
     End Sub
-    Private Sub lnk_levelhelp_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles l_levelimg.MouseEnter
+    Private Sub l_levelimg_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles l_levelimg.MouseEnter
         With ctlShowInfo
             .Size = New Size(300, 260)
             ctlShowInfo.t_showtext.Text = ""

@@ -109,7 +109,7 @@ Public Class frmTrackSearDetail
         End If
     End Sub
 
-    Private Sub b_exit_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_exit.Click
+    Private Sub b_exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_exit.Click
         Me.Close()
     End Sub
 
