@@ -19,8 +19,8 @@ Public Class frmViewUser
     Dim proc As New DA_Proc
     Dim bf_user As New BF_User
 
-    Dim xx4 As New DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox
-    Dim xx5 As New DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox
+    Dim categoryIcons As New DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox
+    Dim focusedCategoryIcons As New DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox
 
 
     Private Sub frmViewUser_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -102,16 +102,16 @@ Public Class frmViewUser
     End Function
 
     Private Sub GridView1_RowCellStyle(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowCellStyleEventArgs) Handles GridView1.RowCellStyle
-        ' The focused row swaps the category column to xx5, whose icons are 8 to 15, and uses
-        ' white text to match its blue highlight. Other rows use xx4 (icons 0 to 7) and a colour
-        ' per category.
+        ' The focused row swaps the category column to focusedCategoryIcons, whose icons are 8 to
+        ' 15, and uses white text to match its blue highlight. Other rows use categoryIcons (icons
+        ' 0 to 7) and a colour per category.
         If GridView1.RowCount = 0 Or e.RowHandle = -1 Then Exit Sub
         If e.Column.FieldName = "类别" Then
             If e.RowHandle = GridView1.FocusedRowHandle Then
-                GridView1.Columns("类别").ColumnEdit = xx5
+                GridView1.Columns("类别").ColumnEdit = focusedCategoryIcons
                 e.Appearance.ForeColor = Color.White
             Else
-                GridView1.Columns("类别").ColumnEdit = xx4
+                GridView1.Columns("类别").ColumnEdit = categoryIcons
                 Dim lx As Object = GridView1.GetDataRow(e.RowHandle)("类别")
 
                 If lx = "云资讯" Then
@@ -147,11 +147,12 @@ Public Class frmViewUser
 
 
     ''' <summary>
-    ''' Must run before any row is drawn. Both lists hold the categories in the same order, with xx5
-    ''' exactly 8 icons after xx4, so img_icon needs at least 16 images.
+    ''' Must run before any row is drawn. Both lists hold the categories in the same order, with
+    ''' focusedCategoryIcons exactly 8 icons after categoryIcons, so img_icon needs at least 16
+    ''' images.
     ''' </summary>
     Function LoadGridImage()
-        With xx4
+        With categoryIcons
             .SmallImages = img_icon
             .Items.AddRange(New Object() {New DevExpress.XtraEditors.Controls.ImageComboBoxItem("云车源", "云车源", 0)})
             .Items.AddRange(New Object() {New DevExpress.XtraEditors.Controls.ImageComboBoxItem("云协作", "云协作", 1)})
@@ -163,7 +164,7 @@ Public Class frmViewUser
             .Items.AddRange(New Object() {New DevExpress.XtraEditors.Controls.ImageComboBoxItem("云交易", "云交易", 7)})
         End With
 
-        With xx5
+        With focusedCategoryIcons
             .SmallImages = img_icon
             .Items.AddRange(New Object() {New DevExpress.XtraEditors.Controls.ImageComboBoxItem("云车源", "云车源", 8)})
             .Items.AddRange(New Object() {New DevExpress.XtraEditors.Controls.ImageComboBoxItem("云协作", "云协作", 9)})

@@ -52,16 +52,16 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' The category column: its icon (xx1, xx2 on the focused row) and its colour, as
-    ''' FrmViewUser colours it.
+    ''' The category column: its icon (categoryIcons, focusedCategoryIcons on the focused row) and
+    ''' its colour, as FrmViewUser colours it.
     ''' </summary>
     Private Sub GridView1_RowCellStyle(ByVal sender As Object, ByVal e As RowCellStyleEventArgs) Handles GridView1.RowCellStyle
         If e.RowHandle < 0 OrElse e.Column.FieldName <> "类别" Then Return
         If e.RowHandle = GridView1.FocusedRowHandle AndAlso GridView1.OptionsSelection.EnableAppearanceFocusedRow Then
-            e.Column.ColumnEdit = xx2
+            e.Column.ColumnEdit = focusedCategoryIcons
             e.Appearance.ForeColor = Color.White
         Else
-            e.Column.ColumnEdit = xx1
+            e.Column.ColumnEdit = categoryIcons
             e.Appearance.ForeColor = TypeColor(Convert.ToString(GridView1.GetRowCellValue(e.RowHandle, "类别")))
         End If
     End Sub

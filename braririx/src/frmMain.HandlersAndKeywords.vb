@@ -287,13 +287,13 @@ Partial Public Class frmMain
 
 #Region "云搜索"
     ''' <summary>
-    ''' Fills the two image lists of the category column: xx1 with icons 0 to 7, xx2 (the focused
-    ''' row) with icons 8 to 15.
+    ''' Fills the two image lists of the category column: categoryIcons with icons 0 to 7,
+    ''' focusedCategoryIcons (the focused row) with icons 8 to 15.
     ''' </summary>
     Private Sub LoadGridImage()
-        xx1 = New DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox
-        xx2 = New DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox
-        FillCategoryImages(xx1, xx2, img_icon)
+        categoryIcons = New DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox
+        focusedCategoryIcons = New DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox
+        FillCategoryImages(categoryIcons, focusedCategoryIcons, img_icon)
     End Sub
 
     ''' <summary>

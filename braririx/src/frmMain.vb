@@ -160,12 +160,12 @@ Partial Public Class frmMain
     Dim needCustomDrawCell As Boolean
 
     ''' <summary>
-    ''' Declared with Dim, not WithEvents, so Handles clauses cannot bind to xx1 or xx2. Their
-    ''' events need AddHandler, and assigning a new object here does not carry existing handlers
-    ''' over to it.
+    ''' Declared with Dim, not WithEvents, so Handles clauses cannot bind to categoryIcons or
+    ''' focusedCategoryIcons. Their events need AddHandler, and assigning a new object here does
+    ''' not carry existing handlers over to it.
     ''' </summary>
-    Dim xx1 As DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox
-    Dim xx2 As DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox
+    Dim categoryIcons As DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox
+    Dim focusedCategoryIcons As DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox
 
     Dim webInfoDt As DataTable
     ''' <summary>

@@ -41,8 +41,8 @@ Partial Public Class frmSearchYunInfo
     ''' These are created with the form but are not added to components, so Dispose above does not
     ''' reach them.
     ''' </summary>
-    Private xx1 As New DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox
-    Private xx2 As New DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox
+    Private categoryIcons As New DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox
+    Private focusedCategoryIcons As New DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox
 
     ''' <summary>
     ''' The ANSI entry point does no harm here, since these messages pass only integers and no

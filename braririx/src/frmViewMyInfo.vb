@@ -12,8 +12,8 @@ Public Class frmViewMyInfo
     Dim code As New _56BusinessFacade.BF_Code
     Dim proc As New _tortaRel.DA_Proc
   Dim bf_user As New _56BusinessFacade.BF_User
-    Dim xx1 As New RepositoryItemImageComboBox
-    Dim xx2 As New RepositoryItemImageComboBox
+    Dim categoryIcons As New RepositoryItemImageComboBox
+    Dim focusedCategoryIcons As New RepositoryItemImageComboBox
 
     Private Const WM_NCLBUTTONDOWN As Integer = 161
     Private Const HTCAPTION As Integer = 2
@@ -250,30 +250,30 @@ Public Class frmViewMyInfo
             e.Appearance.BackColor = Color.FromArgb(248, 248, 248)
         End If
         If e.RowHandle = Me.GridView1.FocusedRowHandle Then
-            Me.GridView1.Columns(1).ColumnEdit = xx2
+            Me.GridView1.Columns(1).ColumnEdit = focusedCategoryIcons
         Else
-            Me.GridView1.Columns(1).ColumnEdit = xx1
+            Me.GridView1.Columns(1).ColumnEdit = categoryIcons
         End If
     End Sub
   Public Function LoadGridImage()
-    xx1.SmallImages = img_icon
-    xx1.Items.AddRange(New Object() {New ImageComboBoxItem("云车源", "云车源", 0)})
-    xx1.Items.AddRange(New Object() {New ImageComboBoxItem("云协作", "云协作", 1)})
-    xx1.Items.AddRange(New Object() {New ImageComboBoxItem("云曝光", "云曝光", 2)})
-    xx1.Items.AddRange(New Object() {New ImageComboBoxItem("云货源", "云货源", 3)})
-    xx1.Items.AddRange(New Object() {New ImageComboBoxItem("云人才", "云人才", 4)})
-    xx1.Items.AddRange(New Object() {New ImageComboBoxItem("云知道", "云知道", 5)})
-    xx1.Items.AddRange(New Object() {New ImageComboBoxItem("云资讯", "云资讯", 6)})
-    xx1.Items.AddRange(New Object() {New ImageComboBoxItem("云交易", "云交易", 7)})
-    xx2.SmallImages = img_icon
-    xx2.Items.AddRange(New Object() {New ImageComboBoxItem("云车源", "云车源", 8)})
-    xx2.Items.AddRange(New Object() {New ImageComboBoxItem("云协作", "云协作", 9)})
-    xx2.Items.AddRange(New Object() {New ImageComboBoxItem("云曝光", "云曝光", 10)})
-    xx2.Items.AddRange(New Object() {New ImageComboBoxItem("云货源", "云货源", 11)})
-    xx2.Items.AddRange(New Object() {New ImageComboBoxItem("云人才", "云人才", 12)})
-    xx2.Items.AddRange(New Object() {New ImageComboBoxItem("云知道", "云知道", 13)})
-    xx2.Items.AddRange(New Object() {New ImageComboBoxItem("云资讯", "云资讯", 14)})
-    xx2.Items.AddRange(New Object() {New ImageComboBoxItem("云交易", "云交易", 15)})
+    categoryIcons.SmallImages = img_icon
+    categoryIcons.Items.AddRange(New Object() {New ImageComboBoxItem("云车源", "云车源", 0)})
+    categoryIcons.Items.AddRange(New Object() {New ImageComboBoxItem("云协作", "云协作", 1)})
+    categoryIcons.Items.AddRange(New Object() {New ImageComboBoxItem("云曝光", "云曝光", 2)})
+    categoryIcons.Items.AddRange(New Object() {New ImageComboBoxItem("云货源", "云货源", 3)})
+    categoryIcons.Items.AddRange(New Object() {New ImageComboBoxItem("云人才", "云人才", 4)})
+    categoryIcons.Items.AddRange(New Object() {New ImageComboBoxItem("云知道", "云知道", 5)})
+    categoryIcons.Items.AddRange(New Object() {New ImageComboBoxItem("云资讯", "云资讯", 6)})
+    categoryIcons.Items.AddRange(New Object() {New ImageComboBoxItem("云交易", "云交易", 7)})
+    focusedCategoryIcons.SmallImages = img_icon
+    focusedCategoryIcons.Items.AddRange(New Object() {New ImageComboBoxItem("云车源", "云车源", 8)})
+    focusedCategoryIcons.Items.AddRange(New Object() {New ImageComboBoxItem("云协作", "云协作", 9)})
+    focusedCategoryIcons.Items.AddRange(New Object() {New ImageComboBoxItem("云曝光", "云曝光", 10)})
+    focusedCategoryIcons.Items.AddRange(New Object() {New ImageComboBoxItem("云货源", "云货源", 11)})
+    focusedCategoryIcons.Items.AddRange(New Object() {New ImageComboBoxItem("云人才", "云人才", 12)})
+    focusedCategoryIcons.Items.AddRange(New Object() {New ImageComboBoxItem("云知道", "云知道", 13)})
+    focusedCategoryIcons.Items.AddRange(New Object() {New ImageComboBoxItem("云资讯", "云资讯", 14)})
+    focusedCategoryIcons.Items.AddRange(New Object() {New ImageComboBoxItem("云交易", "云交易", 15)})
     End Function
 
     Private Sub frmViewMyInfo_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
