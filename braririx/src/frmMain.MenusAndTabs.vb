@@ -298,8 +298,8 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub m_reg_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles m_reg.Click
-        Dim m_reg As New frmRegister
-        m_reg.ShowDialog()
+        Dim frm As New frmRegister
+        frm.ShowDialog()
     End Sub
 
     Private Sub m_login_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles m_login.Click
@@ -397,8 +397,8 @@ Partial Public Class frmMain
                 Me.Hide()
             End If
         Else
-            Dim m_exit As New frmExit
-            Select Case m_exit.ShowDialog()
+            Dim frm As New frmExit
+            Select Case frm.ShowDialog()
                 ' 6 and 7 are the DialogResult values for Yes and No. Yes hides the window and No
                 ' exits. Any other result leaves the window open because Cancel stays True.
                 Case 6
@@ -705,8 +705,8 @@ Partial Public Class frmMain
 #End Region
 #Region "Box未登录时试图登录"
     Private Sub b_reg_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles b_reg.LinkClicked
-        Dim m_reg As New frmRegister
-        m_reg.ShowDialog()
+        Dim frm As New frmRegister
+        frm.ShowDialog()
     End Sub
 
     Private Sub b_login_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles b_login.LinkClicked

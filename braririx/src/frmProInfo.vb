@@ -11,10 +11,10 @@ Partial Public Class frmProInfo
         Dim strName As String = PictureBox.Name
         ' The box name is "pbox_" plus the image id, so the part after the first underscore is the
         ' id used for the lookup.
-        Dim intIndex As String = CType(strName.Split("_")(1), String)
+        Dim imgId As String = CType(strName.Split("_")(1), String)
         ' The id is compared as a quoted string, so it has to match the id column's text form
         ' exactly.
-        Dim arrDR() As DataRow = dtImg.Select("id = '" & intIndex & "'")
+        Dim arrDR() As DataRow = dtImg.Select("id = '" & imgId & "'")
         If (arrDR.Length > 0) Then
             Dim frm As New frmViewImg
             frm.imgSrc2 = arrDR(0)("imgsrc2")

@@ -42,7 +42,7 @@ Partial Public Class frmRegister
 
     '手机号码注册
     Private Sub b_reg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_reg.Click
-        Dim flag As String
+        Dim userNo As String
         Try
             If IsValid() = False Then
                 Exit Sub
@@ -82,9 +82,9 @@ Partial Public Class frmRegister
                 utype = 1
             End If
 
-            If da.SaveUserInfo(flag, uno, pwd, utype, PublicInfo.IpAddress, PublicInfo.SpreadMan, PublicInfo.Mac) = True Then
+            If da.SaveUserInfo(userNo, uno, pwd, utype, PublicInfo.IpAddress, PublicInfo.SpreadMan, PublicInfo.Mac) = True Then
                 Me.Cursor = Cursors.Default
-                PublicInfo.UserNo = flag
+                PublicInfo.UserNo = userNo
                 If MsgBox("恭喜您，您的用户名已注册成功！" & " 您当前密码为 " & pwd & " ，是否要重新设置您的密码？", MsgBoxStyle.YesNo, "56云提示") = MsgBoxResult.Yes Then
                     proc.Save_WebInfoLog("43", uno, PublicInfo.UserNo, "", "", "", "", uno)
                     Dim frm As New frmSetPwd

@@ -1,7 +1,7 @@
 Partial Public Class frmUpdateLoading
     Inherits _lanteFen.FormCss
     Public fileName As String
-    Private len As Integer = 0
+    Private totalLength As Integer = 0
     Public requestFileName As String
     Dim num As Short
 
@@ -22,7 +22,7 @@ Partial Public Class frmUpdateLoading
             t1.Start()
             Dim myRequest As System.Net.HttpWebRequest = System.Net.WebRequest.Create(requestFileName)
             Dim myReponse As System.Net.HttpWebResponse = myRequest.GetResponse
-            len = myReponse.ContentLength
+            totalLength = myReponse.ContentLength
             myReponse.Close()
             Me.Timer1.Start()
         Catch ex As Exception
@@ -74,8 +74,8 @@ Partial Public Class frmUpdateLoading
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Try
             Dim fl As New System.IO.FileInfo(fileName)
-            If len <= 0 OrElse Not fl.Exists Then Exit Sub
-            num = fl.Length / len * 100
+            If totalLength <= 0 OrElse Not fl.Exists Then Exit Sub
+            num = fl.Length / totalLength * 100
             p_Loading.Size = New System.Drawing.Size(4 * num, 20)
             Me.p_Loading.Update()
             l_Num.Text = "已完成 " & num & "%"

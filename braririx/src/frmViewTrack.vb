@@ -93,15 +93,15 @@ Public Class frmViewTrack
     End Sub
 
     Function ViewOrderInfo()
-        Dim job As frmEditTrack
+        Dim editForm As frmEditTrack
         If OrderInfoView.RowCount < 1 Then
             Exit Function
         End If
 
 
-        job = New frmEditTrack
-        job.ID = OrderInfoView.GetFocusedRowCellValue("id")
-        If job.ShowDialog() = Windows.Forms.DialogResult.Yes Then
+        editForm = New frmEditTrack
+        editForm.ID = OrderInfoView.GetFocusedRowCellValue("id")
+        If editForm.ShowDialog() = Windows.Forms.DialogResult.Yes Then
             Call SearchOrderInfo(Me.viewtransno)
         End If
     End Function

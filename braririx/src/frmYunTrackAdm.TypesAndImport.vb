@@ -276,7 +276,7 @@ Partial Public Class frmYunTrackAdm
         Dim tCom As String = Replace(PublicInfo.CompanyNo, "'", "''")
         Dim tComName As String = Replace(PublicInfo.CompanyName, "'", "''")
         Dim tMan As String = Replace(PublicInfo.UserName, "'", "''")
-        Dim tPerson As String = ""
+        Dim orderNos As String = ""
         Dim dt As DataTable = ImportOrderGrid.DataSource
         Dim tord As String
         Dim i, j As Integer
@@ -285,15 +285,15 @@ Partial Public Class frmYunTrackAdm
         ' ",123,".
         For i = 0 To dt.Rows.Count - 1
             tord = ImportOrderView.GetRowCellValue(i, "订单编号")
-            If tPerson = "" Then
-                tPerson = tord
+            If orderNos = "" Then
+                orderNos = tord
             Else
-                If ("," & tPerson & ",").IndexOf("," & tord & ",") = -1 Then
-                    tPerson = tPerson & "," & tord
+                If ("," & orderNos & ",").IndexOf("," & tord & ",") = -1 Then
+                    orderNos = orderNos & "," & tord
                 End If
             End If
         Next
-        Dim anum() As String = tPerson.Split(",")
+        Dim anum() As String = orderNos.Split(",")
         Dim td() As DataRow
         For i = 0 To anum.Length - 1
             ' Each distinct order number in the sheet gets one new code, and all of its detail
