@@ -76,10 +76,10 @@ Public Class UC_UserInfo
                 IsMsg = False
                 l_Message.Visible = False
                 PublicInfo.SysMsgState = 0
-                Dim DA_UI_OPEN As New DA_UserInfo
+                Dim daUser As New DA_UserInfo
                 ' Single quotes are doubled so the user number stays inside the SQL string
                 ' literal.
-                DA_UI_OPEN.Update("SysMsgState=0", "IsDel=0 and UserNo='" & Replace(PublicInfo.UserNo, "'", "''") & "'")
+                daUser.Update("SysMsgState=0", "IsDel=0 and UserNo='" & Replace(PublicInfo.UserNo, "'", "''") & "'")
             Case 2
                 IsMsg = False
                 l_Message.Visible = False

@@ -288,15 +288,15 @@ Partial Public Class frmProInfo
                     Dim dr As DataRow = dtBBS.Rows(intIndex)
                     intTop = intTop + 8
 
-                    Dim label0 As New Label
-                    label0.AutoSize = True
-                    label0.BackColor = Color.Transparent
-                    label0.Font = New System.Drawing.Font("宋体", 10.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-                    label0.ForeColor = Color.FromArgb(34, 147, 229)
-                    label0.Location = New System.Drawing.Point(8, intTop)
-                    label0.Text = dr("opman")
-                    label0.TextAlign = ContentAlignment.MiddleLeft
-                    p_bbs.Controls.Add(label0)
+                    Dim lblOpMan As New Label
+                    lblOpMan.AutoSize = True
+                    lblOpMan.BackColor = Color.Transparent
+                    lblOpMan.Font = New System.Drawing.Font("宋体", 10.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+                    lblOpMan.ForeColor = Color.FromArgb(34, 147, 229)
+                    lblOpMan.Location = New System.Drawing.Point(8, intTop)
+                    lblOpMan.Text = dr("opman")
+                    lblOpMan.TextAlign = ContentAlignment.MiddleLeft
+                    p_bbs.Controls.Add(lblOpMan)
 
                     '回复
                     Dim lbl_reply As New Label()
@@ -310,17 +310,17 @@ Partial Public Class frmProInfo
                     p_bbs.Controls.Add(lbl_reply)
 
                     '时间
-                    Dim label2 As New Label
-                    label2.BackColor = Color.Transparent
-                    label2.Font = New System.Drawing.Font("宋体", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-                    label2.ForeColor = Color.FromArgb(191, 191, 191)
-                    label2.Location = New System.Drawing.Point(448, intTop)
-                    label2.Size = New System.Drawing.Size(144, 16)
-                    label2.Text = CType(dr("optime"), Date).ToString("yyyy-MM-dd HH:mm:ss")
-                    label2.TextAlign = ContentAlignment.MiddleLeft
-                    p_bbs.Controls.Add(label2)
+                    Dim lblTime As New Label
+                    lblTime.BackColor = Color.Transparent
+                    lblTime.Font = New System.Drawing.Font("宋体", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+                    lblTime.ForeColor = Color.FromArgb(191, 191, 191)
+                    lblTime.Location = New System.Drawing.Point(448, intTop)
+                    lblTime.Size = New System.Drawing.Size(144, 16)
+                    lblTime.Text = CType(dr("optime"), Date).ToString("yyyy-MM-dd HH:mm:ss")
+                    lblTime.TextAlign = ContentAlignment.MiddleLeft
+                    p_bbs.Controls.Add(lblTime)
 
-                    intTop = intTop + label0.Height
+                    intTop = intTop + lblOpMan.Height
                     intTop = intTop + 5
 
                     Dim lblContext As New Label
@@ -343,35 +343,35 @@ Partial Public Class frmProInfo
                     For intI As Integer = 0 To dt.Rows.Count - 1
                         intTop = intTop + 5
 
-                        Dim label00 As New Label
+                        Dim lblDot As New Label
 
-                        label00.Name = "lbl_dot" & dt.Rows(intI)("id")
-                        label00.BackColor = Color.Transparent
-                        label00.Image = System.Drawing.Image.FromFile(Application.StartupPath & "\images\sw_dot.png")
-                        label00.Location = New System.Drawing.Point(40, intTop)
-                        label00.Size = New System.Drawing.Size(8, 16)
-                        p_bbs.Controls.Add(label00)
+                        lblDot.Name = "lbl_dot" & dt.Rows(intI)("id")
+                        lblDot.BackColor = Color.Transparent
+                        lblDot.Image = System.Drawing.Image.FromFile(Application.StartupPath & "\images\sw_dot.png")
+                        lblDot.Location = New System.Drawing.Point(40, intTop)
+                        lblDot.Size = New System.Drawing.Size(8, 16)
+                        p_bbs.Controls.Add(lblDot)
 
-                        Dim label11 As New Label
-                        label11.Name = "lbl_answer" & dt.Rows(intI)("id")
+                        Dim lblReplyMan As New Label
+                        lblReplyMan.Name = "lbl_answer" & dt.Rows(intI)("id")
                         ' Replies from this account get a highlighted 56 px badge. Other names get
                         ' a 130 px plain label.
                         If (dt.Rows(intI)("opman") = "56云客服") Then
-                            label11.BackColor = Color.FromArgb(207, 72, 52)
-                            label11.ForeColor = Color.White
-                            label11.Size = New System.Drawing.Size(56, 16)
-                            label11.TextAlign = ContentAlignment.MiddleCenter
+                            lblReplyMan.BackColor = Color.FromArgb(207, 72, 52)
+                            lblReplyMan.ForeColor = Color.White
+                            lblReplyMan.Size = New System.Drawing.Size(56, 16)
+                            lblReplyMan.TextAlign = ContentAlignment.MiddleCenter
                         Else
-                            label11.BackColor = Color.Transparent
-                            label11.ForeColor = Color.FromArgb(52, 137, 0)
-                            label11.Size = New System.Drawing.Size(130, 16)
-                            label11.TextAlign = ContentAlignment.MiddleLeft
+                            lblReplyMan.BackColor = Color.Transparent
+                            lblReplyMan.ForeColor = Color.FromArgb(52, 137, 0)
+                            lblReplyMan.Size = New System.Drawing.Size(130, 16)
+                            lblReplyMan.TextAlign = ContentAlignment.MiddleLeft
                         End If
-                        label11.Font = New System.Drawing.Font("宋体", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+                        lblReplyMan.Font = New System.Drawing.Font("宋体", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
 
-                        label11.Text = dt.Rows(intI)("opman")
-                        label11.Location = New System.Drawing.Point(56, intTop)
-                        p_bbs.Controls.Add(label11)
+                        lblReplyMan.Text = dt.Rows(intI)("opman")
+                        lblReplyMan.Location = New System.Drawing.Point(56, intTop)
+                        p_bbs.Controls.Add(lblReplyMan)
 
                         Dim lblAnswer As New Label
                         lblAnswer.Name = "t_answer" & dt.Rows(intI)("id")
@@ -379,12 +379,12 @@ Partial Public Class frmProInfo
                         lblAnswer.Text = "：" & dt.Rows(intI)("context")
                         lblAnswer.Font = New System.Drawing.Font("宋体", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
                         lblAnswer.ForeColor = Color.FromArgb(68, 68, 68)
-                        lblAnswer.Location = New System.Drawing.Point(56 + label11.Width, intTop)
+                        lblAnswer.Location = New System.Drawing.Point(56 + lblReplyMan.Width, intTop)
                         ' The answer width shrinks by the name width, so every reply ends at 56 +
                         ' 130 + t_answer.Width. For example, with a badge that is 56 + 56 +
                         ' (t_answer.Width + 74).
-                        intHeight = gp.MeasureString(lblAnswer.Text, t_answer.Font, New SizeF(t_answer.Width + 130 - label11.Width, 1000)).Height
-                        lblAnswer.Size = New System.Drawing.Size(t_answer.Width + 130 - label11.Width, intHeight)
+                        intHeight = gp.MeasureString(lblAnswer.Text, t_answer.Font, New SizeF(t_answer.Width + 130 - lblReplyMan.Width, 1000)).Height
+                        lblAnswer.Size = New System.Drawing.Size(t_answer.Width + 130 - lblReplyMan.Width, intHeight)
                         p_bbs.Controls.Add(lblAnswer)
                         lblAnswer.BringToFront()
 
@@ -393,12 +393,12 @@ Partial Public Class frmProInfo
 
 
                     intTop = intTop + 5
-                    Dim label3 As New Label
+                    Dim lblLine As New Label
 
-                    label3.Image = System.Drawing.Image.FromFile(Application.StartupPath & "\images\sw_line.png")
-                    label3.Location = New System.Drawing.Point(0, intTop)
-                    label3.Size = New System.Drawing.Size(598, 1)
-                    p_bbs.Controls.Add(label3)
+                    lblLine.Image = System.Drawing.Image.FromFile(Application.StartupPath & "\images\sw_line.png")
+                    lblLine.Location = New System.Drawing.Point(0, intTop)
+                    lblLine.Size = New System.Drawing.Size(598, 1)
+                    p_bbs.Controls.Add(lblLine)
 
                     intTop = intTop + 1
                 Next

@@ -152,7 +152,7 @@ Partial Public Class frmRegister
     End Function
 
     Private Sub b_send_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_send.Click
-        Dim st As String = Me.t_mob.Text.Trim : Dim tmpeg As String
+        Dim st As String = Me.t_mob.Text.Trim : Dim fallbackCode As String
         If (st = "") Then
             Me.t_mob.Focus()
             MsgBox("请先输入您的手机号！", MsgBoxStyle.OKOnly, "56云提示")
@@ -204,12 +204,12 @@ Partial Public Class frmRegister
                 Catch ex As Exception
                     MsgBox("目前网络可能存在异常，我们稍后会将验证码发送到你的手机，您也可以拨打客服联系电话021-55550100！", MsgBoxStyle.OKOnly, "56云提示")
                     proc.SaveExceptionLog("0", ex.Message, "短信注册失败", "", st)
-                    tmpeg = GetCode() '产生一个6位数的随机密码
+                    fallbackCode = GetCode() '产生一个6位数的随机密码
                     ' The fallback code is stored only when this check returns 3; for any other
                     ' result it is discarded.
-                    Select Case proc.Get_checkRegister(st, tmpeg)
+                    Select Case proc.Get_checkRegister(st, fallbackCode)
                         Case 3
-                            proc.Save_YunRegException(st, tmpeg)
+                            proc.Save_YunRegException(st, fallbackCode)
                     End Select
                 End Try
             End If

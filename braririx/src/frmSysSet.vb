@@ -11,13 +11,13 @@ Partial Public Class frmSysSet
 
     Dim code As New BF_Code
     Private Sub frmSysSet_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim _value As String
-        Dim _a() As String
-        _value = code.ReadExitRem
-        _a = _value.Split("|"c)
-        If _a.Length = 2 Then
-            c_rem.Checked = IIf(_a(0) = "1", True, False)
-            If _a(1) = "0" Then
+        Dim exitRem As String
+        Dim parts() As String
+        exitRem = code.ReadExitRem
+        parts = exitRem.Split("|"c)
+        If parts.Length = 2 Then
+            c_rem.Checked = IIf(parts(0) = "1", True, False)
+            If parts(1) = "0" Then
                 r_1.Checked = True
             Else
                 r_2.Checked = True

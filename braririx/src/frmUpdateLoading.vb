@@ -3,7 +3,7 @@ Partial Public Class frmUpdateLoading
     Public fileName As String
     Private totalLength As Integer = 0
     Public requestFileName As String
-    Dim num As Short
+    Dim percent As Short
 
     Public Sub New()
         MyBase.New()
@@ -75,10 +75,10 @@ Partial Public Class frmUpdateLoading
         Try
             Dim fl As New System.IO.FileInfo(fileName)
             If totalLength <= 0 OrElse Not fl.Exists Then Exit Sub
-            num = fl.Length / totalLength * 100
-            p_Loading.Size = New System.Drawing.Size(4 * num, 20)
+            percent = fl.Length / totalLength * 100
+            p_Loading.Size = New System.Drawing.Size(4 * percent, 20)
             Me.p_Loading.Update()
-            l_Num.Text = "已完成 " & num & "%"
+            l_Num.Text = "已完成 " & percent & "%"
             Me.l_Num.Update()
         Catch ex As Exception
             Me.Close()

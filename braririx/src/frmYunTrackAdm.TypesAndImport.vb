@@ -13,16 +13,16 @@ Partial Public Class frmYunTrackAdm
             Exit Sub
         End If
         Dim bfslog As New BF_SMSLog
-        Dim u As Integer = 0
+        Dim smsNum As Integer = 0
         Dim i As Integer
         For i = 0 To row.Length - 1
-            ' The check above allows exactly one selected row, so this loop runs once. u becomes
-            ' the number of SMS segments needed for that customer's notice text.
-            u = u + bfslog.GetMsgNum(bfslog.GetContent("1", PublicInfo.CompanyName, CustomerView.GetRowCellValue(row(0), "云跟踪专用帐号"), CustomerView.GetRowCellValue(row(0), "查询密码"), , ))
+            ' The check above allows exactly one selected row, so this loop runs once. smsNum
+            ' becomes the number of SMS segments needed for that customer's notice text.
+            smsNum = smsNum + bfslog.GetMsgNum(bfslog.GetContent("1", PublicInfo.CompanyName, CustomerView.GetRowCellValue(row(0), "云跟踪专用帐号"), CustomerView.GetRowCellValue(row(0), "查询密码"), , ))
         Next
         ' Cost is 0.1 per message, so a text that splits into 2 messages is shown as 0.2.
         ' Answering No stops before anything is sent.
-        If MsgBox("您选择了" & row.Length & "条记录，需要通过" & u & "条短信进行发送，账户余额将自动扣除费用" & u * 0.1 & "元，是否继续发送短信？", MsgBoxStyle.YesNo, "提示") = MsgBoxResult.No Then Exit Sub
+        If MsgBox("您选择了" & row.Length & "条记录，需要通过" & smsNum & "条短信进行发送，账户余额将自动扣除费用" & smsNum * 0.1 & "元，是否继续发送短信？", MsgBoxStyle.YesNo, "提示") = MsgBoxResult.No Then Exit Sub
         ' If the contact field is empty, nothing is sent and no message is shown.
         If CustomerView.GetRowCellValue(row(0), "联系方式") = "" Then
         Else
