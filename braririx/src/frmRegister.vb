@@ -91,9 +91,9 @@ Partial Public Class frmRegister
                     frm.mob = uno
                     frm.ShowDialog()
                 End If
-                ' MsgBoxResult.Yes and DialogResult.Yes share the value 6, so this closes the
-                ' dialog as Yes. This happens whether or not the user chose to reset the password.
-                Me.DialogResult = MsgBoxResult.Yes
+                ' This closes the dialog as Yes whether or not the user chose to reset the
+                ' password.
+                Me.DialogResult = DialogResult.Yes
             Else
                 Me.Cursor = Cursors.Default
                 MsgBox("您的用户名注册失败，请重试！" & vbCrLf & _
@@ -108,8 +108,7 @@ Partial Public Class frmRegister
     End Sub
 
     Private Sub b_cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_cancel.Click
-        ' MsgBoxResult.No equals DialogResult.No (7), so the caller sees No.
-        Me.DialogResult = MsgBoxResult.No
+        Me.DialogResult = DialogResult.No
     End Sub
     '手机号码
     Private Function IsValid() As Boolean

@@ -109,7 +109,7 @@ Partial Public Class frmYunTrackAdm
 
     Private Sub b_searchorder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_searchorder.Click
         Dim frmTrackSer As New frmTrackSear
-        If frmTrackSer.ShowDialog = MsgBoxResult.Yes Then
+        If frmTrackSer.ShowDialog = DialogResult.Yes Then
             SearchOrder(True, frmTrackSer.selstr)
         End If
     End Sub
@@ -185,7 +185,7 @@ Partial Public Class frmYunTrackAdm
 
     Function AddOrder()
         Dim frmAOT As New frmAddTrackOrder
-        If frmAOT.ShowDialog = MsgBoxResult.Yes Then
+        If frmAOT.ShowDialog = DialogResult.Yes Then
             SearchOrder(False)
         End If
     End Function
@@ -234,7 +234,7 @@ Partial Public Class frmYunTrackAdm
         If OrderView.RowCount < 1 Then Exit Sub
         Dim frmAOT As New frmAddTrackOrder
         frmAOT.ID = OrderView.GetFocusedRowCellValue("id")
-        If frmAOT.ShowDialog = MsgBoxResult.Yes Then
+        If frmAOT.ShowDialog = DialogResult.Yes Then
             SearchOrder(False)
         End If
     End Sub
@@ -353,7 +353,7 @@ Partial Public Class frmYunTrackAdm
 
     Private Sub b_searchcustomer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_searchcustomer.Click
         Dim frmtsc As New frmCustomerSear
-        If frmtsc.ShowDialog = MsgBoxResult.Yes Then
+        If frmtsc.ShowDialog = DialogResult.Yes Then
             SearchCustomer(frmtsc.selstr)
         End If
     End Sub
@@ -428,7 +428,7 @@ Partial Public Class frmYunTrackAdm
 
     Function AddCustomer()
         Dim frmaddCus As New frmAddCustomer
-        If frmaddCus.ShowDialog = MsgBoxResult.Yes Then
+        If frmaddCus.ShowDialog = DialogResult.Yes Then
             SearchCustomer()
         End If
     End Function
@@ -444,7 +444,7 @@ Partial Public Class frmYunTrackAdm
         If CustomerView.RowCount < 1 Then Exit Function
         Dim frmaddCus As New frmAddCustomer
         frmaddCus.ID = CustomerView.GetFocusedRowCellValue("id")
-        If frmaddCus.ShowDialog = MsgBoxResult.Yes Then
+        If frmaddCus.ShowDialog = DialogResult.Yes Then
             SearchCustomer()
         End If
     End Function
