@@ -136,7 +136,7 @@ Public Class YunManage
         Dim r As DataRow = dtPro.Rows(i)
         Dim url As String = Txt(r, "downUrl")
         If url = "" Then
-            MsgBox("暂无该软件的下载地址！", 64, "温馨提示")
+            MsgBox("暂无该软件的下载地址！", MsgBoxStyle.Information, "温馨提示")
             Exit Sub
         End If
         Dim d As New Download

@@ -347,12 +347,12 @@ Partial Public Class frmMain
     Private Sub m_sysUpdate_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles m_sysUpdate.Click, m_checkupdate.Click
         Dim ds As DataSet = proc.Get_YunVersion(PublicInfo.CurVersion)
         If ds.Tables.Count = 0 OrElse ds.Tables(0).Rows.Count = 0 Then
-            MsgBox("暂时无法获取版本信息，请稍候重试！", 64, "56云提示")
+            MsgBox("暂时无法获取版本信息，请稍候重试！", MsgBoxStyle.Information, "56云提示")
             Return
         End If
         Dim r As DataRow = ds.Tables(0).Rows(0)
         If CInt(r("updatetype")) = 0 Then
-            MsgBox("您使用的已是最新版本！", 64, "56云提示")
+            MsgBox("您使用的已是最新版本！", MsgBoxStyle.Information, "56云提示")
             Return
         End If
         Dim frm As New frmUpdate

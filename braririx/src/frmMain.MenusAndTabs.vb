@@ -399,11 +399,11 @@ Partial Public Class frmMain
         Else
             Dim frm As New frmExit
             Select Case frm.ShowDialog()
-                ' 6 and 7 are the DialogResult values for Yes and No. Yes hides the window and No
-                ' exits. Any other result leaves the window open because Cancel stays True.
-                Case 6
+                ' Yes hides the window and No exits. Any other result leaves the window open
+                ' because Cancel stays True.
+                Case DialogResult.Yes
                     Me.Hide()
-                Case 7
+                Case DialogResult.No
                     Me.Dispose()
                     Application.Exit()
             End Select
@@ -541,8 +541,7 @@ Partial Public Class frmMain
         Dim selKey As Integer
         Dim allkey As New frmMoreKeyWords
         allkey.InitType = -1
-        ' 6 is DialogResult.Yes.
-        If allkey.ShowDialog() = 6 Then
+        If allkey.ShowDialog() = DialogResult.Yes Then
             ' Only search flags 1, 2, 9 and 10 are passed on. Any other current flag falls back to
             ' 1.
             If SearFlag <> 1 And SearFlag <> 2 And SearFlag <> 9 And SearFlag <> 10 Then '委托、
@@ -686,8 +685,7 @@ Partial Public Class frmMain
         ' returns Yes and a user name is then set.
         IsLogin = False
         If PublicInfo.UserName = "" Then
-            ' 6 is the Yes answer of the message box.
-            If MsgBox("发布56云信息需要【手机】验证登录，不登录无法发布56云信息，是否手机登录发布？", MsgBoxStyle.YesNo, "提示") = 6 Then
+            If MsgBox("发布56云信息需要【手机】验证登录，不登录无法发布56云信息，是否手机登录发布？", MsgBoxStyle.YesNo, "提示") = MsgBoxResult.Yes Then
                 Dim frm As New frmLogin2
                 If frm.ShowDialog = DialogResult.Yes Then
                     If PublicInfo.UserName <> "" Then

@@ -98,7 +98,7 @@ Partial Public Class frmProInfo
     Private Sub b_down_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles b_down.Click
         Dim url As String = YunManage.Txt(pro, "downUrl")
         If url = "" Then
-            MsgBox("暂无该软件的下载地址！", 64, "温馨提示")
+            MsgBox("暂无该软件的下载地址！", MsgBoxStyle.Information, "温馨提示")
             Exit Sub
         End If
         Dim d As New Download2

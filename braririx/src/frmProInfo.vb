@@ -228,7 +228,7 @@ Partial Public Class frmProInfo
         Try
             ' Blank input and the untouched placeholder are both rejected.
             If (t_content.Text.Trim = "" Or t_content.Text = "请输入您要发布的信息（200字以内）") Then
-                MsgBox("请输入互动内容", 64, "温馨提示")
+                MsgBox("请输入互动内容", MsgBoxStyle.Information, "温馨提示")
                 t_content.Focus()
                 Exit Sub
             End If

@@ -83,7 +83,7 @@ Public Class frmSortTrackType
         Dim ary() As Integer = TypeView.GetSelectedRows()
         ' The view allows multiple selection, so moving requires exactly one selected row.
         If ary.Length <> 1 Then
-            MsgBox("请选择一条需要改变顺序的跟踪类型！", 0 + 0, "56云提示")
+            MsgBox("请选择一条需要改变顺序的跟踪类型！", MsgBoxStyle.OkOnly, "56云提示")
             Exit Sub
         End If
         Dim dt As DataTable = TypeGrid.DataSource
@@ -125,7 +125,7 @@ Public Class frmSortTrackType
         End If
         Dim ary() As Integer = TypeView.GetSelectedRows()
         If ary.Length <> 1 Then
-            MsgBox("请选择一条需要改变顺序的跟踪类型！", 0 + 0, "56云提示")
+            MsgBox("请选择一条需要改变顺序的跟踪类型！", MsgBoxStyle.OkOnly, "56云提示")
             Exit Sub
         End If
         Dim dt As DataTable = TypeGrid.DataSource
@@ -164,7 +164,7 @@ Public Class frmSortTrackType
                 sqlText += " update [braririx].dbo.tracktype set orderindex='" & CStr(i) & "' where id=" & TypeView.GetRowCellValue(i, "id")
             Next
             da.Update(sqlText)
-            MsgBox("跟踪类型排序已成功保存！", 0 + 0, "56云提示")
+            MsgBox("跟踪类型排序已成功保存！", MsgBoxStyle.OkOnly, "56云提示")
             Me.DialogResult = DialogResult.Yes
         Catch ex As Exception
             MsgBox(Err.Description)

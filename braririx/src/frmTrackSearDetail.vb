@@ -115,7 +115,7 @@ Public Class frmTrackSearDetail
 
     Private Sub b_SaveOrder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_SaveOrder.Click
         If PublicInfo.UserName = "" Then
-            MsgBox("登录用户才可保存查询的订单信息！", 0, "货运通提示")
+            MsgBox("登录用户才可保存查询的订单信息！", MsgBoxStyle.OkOnly, "货运通提示")
             Exit Sub
         End If
         If GridView1.RowCount < 1 Then Exit Sub
@@ -142,7 +142,7 @@ Public Class frmTrackSearDetail
             Finally
                 sw.Close()
             End Try
-            MsgBox("已成功保存订单信息！", 0, "货运通提示")
+            MsgBox("已成功保存订单信息！", MsgBoxStyle.OkOnly, "货运通提示")
         End If
         SaveFileDialog1.Dispose()
     End Sub

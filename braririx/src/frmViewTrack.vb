@@ -144,11 +144,11 @@ Public Class frmViewTrack
         rowIndex = OrderInfoView.GetSelectedRows
 
         If rowIndex.Length <> 1 Then
-            MsgBox("请选择一条需要更改状态的订单信息！", 0, "56云提示")
+            MsgBox("请选择一条需要更改状态的订单信息！", MsgBoxStyle.OkOnly, "56云提示")
             Exit Sub
         End If
         da.Update_Order(" typename='" + Replace(Trim(OrderInfoView.GetFocusedRowCellValue("typename")), "'", "''") + "',optime='" & Replace(OrderInfoView.GetFocusedRowCellValue("optime"), "'", "''") & "'", " isdel=0 and transno='" & Replace(OrderInfoView.GetFocusedRowCellValue("transno"), "'", "''") & "' and companyno='" & PublicInfo.CompanyNo & "'")
-        MsgBox("已成功设置该订单信息的最新状态！", 0, "56云提示")
+        MsgBox("已成功设置该订单信息的最新状态！", MsgBoxStyle.OkOnly, "56云提示")
     End Sub
     Private Sub b_backorder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_backorder.Click
         Me.Close()
@@ -177,7 +177,7 @@ Public Class frmViewTrack
         rowIndex = OrderInfoView.GetSelectedRows
 
         If rowIndex.Length <> 1 Then
-            MsgBox("请选择一条要发送通知短信的订单跟踪信息", 0, "56云提示")
+            MsgBox("请选择一条要发送通知短信的订单跟踪信息", MsgBoxStyle.OkOnly, "56云提示")
             Exit Sub
         End If
 
@@ -198,21 +198,21 @@ Public Class frmViewTrack
         For i = 0 To rowIndex.Length - 1
             totalsmsnum = totalsmsnum + pbs.GetMsgNum(pbs.GetContent(3, PublicInfo.CompanyName, customerno, customerpwd, viewtransno, OrderInfoView.GetRowCellValue(rowIndex(0), "typename")))
         Next
-        If MsgBox("您选择了" + rowIndex.Length.ToString + "条记录，需要通过" + totalsmsnum.ToString + "条短信进行发送，账户余额将自动扣除费用" + CStr(totalsmsnum * 0.1) + "元，是否继续发送短信？", 4, "提示") = 7 Then
+        If MsgBox("您选择了" + rowIndex.Length.ToString + "条记录，需要通过" + totalsmsnum.ToString + "条短信进行发送，账户余额将自动扣除费用" + CStr(totalsmsnum * 0.1) + "元，是否继续发送短信？", MsgBoxStyle.YesNo, "提示") = MsgBoxResult.No Then
             Exit Sub
         End If
         If customertel <> "" Then
             Select Case pbs.Add(PublicInfo.UserName, 3, PublicInfo.CompanyNo, PublicInfo.CompanyName, customerno, customerpwd, viewtransno, OrderInfoView.GetRowCellValue(rowIndex(0), "id"), customertel, OrderInfoView.GetRowCellValue(rowIndex(0), "typename"))
                 Case 1
-                    MsgBox("通知短信将在10分钟内发送到客户手机！", 4096, "56云提示")
+                    MsgBox("通知短信将在10分钟内发送到客户手机！", MsgBoxStyle.SystemModal, "56云提示")
                 Case 2
-                    MsgBox("发送失败，未能成功生成发送短信！", 0, "56云提示")
+                    MsgBox("发送失败，未能成功生成发送短信！", MsgBoxStyle.OkOnly, "56云提示")
                 Case 3
-                    MsgBox("发送失败，公司信息不存在！", 0, "56云提示")
+                    MsgBox("发送失败，公司信息不存在！", MsgBoxStyle.OkOnly, "56云提示")
                 Case 4
-                    MsgBox("发送失败，账户余额不足！", 0, "56云提示")
+                    MsgBox("发送失败，账户余额不足！", MsgBoxStyle.OkOnly, "56云提示")
                 Case Else
-                    MsgBox("发送失败！", 0, "56云提示")
+                    MsgBox("发送失败！", MsgBoxStyle.OkOnly, "56云提示")
             End Select
         End If
 

@@ -43,9 +43,8 @@ Partial Public Class frmYunTrackAdm
                     MsgBox("发送失败！", MsgBoxStyle.OkOnly, "56云提示")
                     Exit Sub
             End Select
-            ' 4096 is MsgBoxStyle.SystemModal, which keeps the confirmation on top of other
-            ' windows.
-            MsgBox("通知短信将在10分钟内发送到客户手机！", 4096, "56云提示")
+            ' SystemModal keeps the confirmation on top of other windows.
+            MsgBox("通知短信将在10分钟内发送到客户手机！", MsgBoxStyle.SystemModal, "56云提示")
         End If
 
     End Sub
@@ -73,7 +72,7 @@ Partial Public Class frmYunTrackAdm
             ' Only this exact server message produces a network hint. Every other exception is
             ' shown with its own message.
             If ex.Message = "SQL Server 不存在或访问被拒绝。" Then
-                MsgBox("使用56云平台需要连接互联网，请检查网络是否正确连接。", 64, "56云提示")
+                MsgBox("使用56云平台需要连接互联网，请检查网络是否正确连接。", MsgBoxStyle.Information, "56云提示")
             Else
                 MsgBox(ex.Message, MsgBoxStyle.OkOnly, "56云提示")
             End If
@@ -360,7 +359,7 @@ Partial Public Class frmYunTrackAdm
     ''' </summary>
     Private Sub frmYunTrackAdm_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         ReleaseCapture()
-        SendMessage(Me.Handle.ToInt32, WM_NCLBUTTONDOWN, 2, 0)
+        SendMessage(Me.Handle.ToInt32, WM_NCLBUTTONDOWN, HTCAPTION, 0)
     End Sub
     Private hoverImage As Image
     Private Function GetHoverImage() As Image
