@@ -6,7 +6,7 @@ Public Class UC_UserInfo
     Private IsMsg As Boolean = False
 #Region "函数"
     Private Sub UC_UserInfo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(49, Byte), Integer), CType(CType(119, Byte), Integer), CType(CType(170, Byte), Integer))
+        Me.BackColor = System.Drawing.Color.FromArgb(49, 119, 170)
         InitInfo()
     End Sub
     Private Sub InitInfo()

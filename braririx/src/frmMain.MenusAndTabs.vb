@@ -488,7 +488,7 @@ Partial Public Class frmMain
 
     Private Sub b_exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ClearActiveImage()
-        If MsgBox("您是否真的要退出56云平台？", MsgBoxStyle.YesNo, "56云提示") = CType(MsgBoxResult.Yes, Integer) Then
+        If MsgBox("您是否真的要退出56云平台？", MsgBoxStyle.YesNo, "56云提示") = MsgBoxResult.Yes Then
             Me.Dispose()
             Application.Exit()
         End If

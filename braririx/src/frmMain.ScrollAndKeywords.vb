@@ -21,7 +21,7 @@ Partial Public Class frmMain
             Return CStr(dr(0).Item(1))
         Else
             ' A category with no row counts as "0".
-            Return CStr(0)
+            Return "0"
         End If
     End Function
 

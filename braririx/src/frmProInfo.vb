@@ -11,7 +11,7 @@ Partial Public Class frmProInfo
         Dim strName As String = PictureBox.Name
         ' The box name is "pbox_" plus the image id, so the part after the first underscore is the
         ' id used for the lookup.
-        Dim imgId As String = CType(strName.Split("_")(1), String)
+        Dim imgId As String = strName.Split("_")(1)
         ' The id is compared as a quoted string, so it has to match the id column's text form
         ' exactly.
         Dim arrDR() As DataRow = dtImg.Select("id = '" & imgId & "'")
@@ -242,7 +242,7 @@ Partial Public Class frmProInfo
             strOpMan = "手机尾号为" & Strings.Right(PublicInfo.UserName, 4) & "的用户"
             ' A value of 1 marks a top-level topic. Replies are stored with isTopic = 0 and are
             ' read back under their topicid.
-            strIsTopic = CType(1, String)
+            strIsTopic = "1"
             strInptMan = PublicInfo.UserNo
 
             ' Single quotes are doubled in every value so that each one stays inside its SQL

@@ -29,7 +29,7 @@ Public Class frmSetNick
         daUser = New DA_UserInfo
         ' Single quotes are doubled so values stay inside their SQL string literals; only rows
         ' with isdel=0 are updated.
-        daUser.Update(" name='" & Replace(nick, "'", "''") & "'", " isdel=0 and userno='" & Replace(CStr(_lanteFen.PublicInfo.UserNo), "'", "''") & "'")
+        daUser.Update(" name='" & Replace(nick, "'", "''") & "'", " isdel=0 and userno='" & Replace(_lanteFen.PublicInfo.UserNo, "'", "''") & "'")
         ' Reached only if Update returns without throwing.
         _lanteFen.PublicInfo.Name = nick
         MsgBox("修改成功！", , "提示")
