@@ -234,8 +234,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub m_downEnc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles m_downEnc.Click
-        Dim link As String = "http://www.logistics.example/product/productenc.aspx"
-        PublicClass.OpenUrl(link)
+        PublicClass.OpenUrl("http://www.logistics.example/product/productenc.aspx")
     End Sub
 
     Private Sub m_logoff_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles m_logoff.Click

@@ -38,7 +38,6 @@ Partial Public Class frmReply
             istopic = 0
             topicid = Me.ID
             inptman = _lanteFen.PublicInfo.UserNo
-            Dim affix As String = ""
             ' Every value is quoted and passed through SqlText, so an embedded quote cannot
             ' end the literal early; istopic goes in as the text '0'.
             db_bbs.update(" insert into [braririx].dbo.BBS (kindNo,kindName,typeno, typename, title, context, opman, istopic, topicid, inptman) values ('" + SqlText(proNo) + "','" + SqlText(proName) + "','" + SqlText(type) + "','" + SqlText(typename) + "','" + SqlText(title) + "','" + SqlText(context) + "','" + SqlText(opman) + "','" + SqlText(istopic) + "','" + SqlText(topicid) + "','" + SqlText(inptman) + "') ")

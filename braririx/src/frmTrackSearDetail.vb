@@ -37,7 +37,7 @@ Public Class frmTrackSearDetail
             Grid.DataSource = Nothing
             ' Single quotes are doubled so the order number stays inside the SQL string literal.
             Dim where As String = " and transno='" + Replace(transno, "'", "''") + "'"
-            Dim dt As New DataTable
+            Dim dt As DataTable
             dt = da.Info(" id,optime as 订单跟踪时间,typename,infocontent,istypehide,opman,optel,companyno", where, " order by optime desc ")
             Me.Cursor = Cursors.Default
             If dt.Rows.Count = 0 Then

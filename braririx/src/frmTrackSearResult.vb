@@ -50,7 +50,7 @@ Partial Public Class frmTrackSearResult
                 Case Else
                     Return Nothing
             End Select
-            Dim dt As New DataTable
+            Dim dt As DataTable
             dt = da.Info_Order("companyname,transno,username,typename,optime,companyno,usertel,ordername", fil, "")
             Me.Cursor = Cursors.Default
             msg = msg & "共有 " & dt.Rows.Count & " 条记录"

@@ -127,9 +127,7 @@ Public Class frmViewTrack
         Next
         tmpStr = tmpStr + ")"
 
-        Dim up As String
-        up = "isdel=1,delman='" + PublicInfo.UserName + "',deltime=getdate()"
-        da.Update(up, tmpStr)
+        da.Update("isdel=1,delman='" + PublicInfo.UserName + "',deltime=getdate()", tmpStr)
 
         PublicClass.DeleteSuccess()
         SearchOrderInfo(Me.viewtransno)

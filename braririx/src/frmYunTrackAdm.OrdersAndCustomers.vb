@@ -133,7 +133,7 @@ Partial Public Class frmYunTrackAdm
             If isAll = False Then
                 top = " top 100 "
             End If
-            Dim dt As New DataTable
+            Dim dt As DataTable
             '订单编号,状态,客户,订单类型,联系人,寄件人电话,提交时间
             dt = da.Info_Order(top & " transno 订单编号,'' SMS,ordername,typename,username,usertel,inpttime,id,SMSState,customerno", selstr, " order by id desc ")
             Me.Cursor = Cursors.Default

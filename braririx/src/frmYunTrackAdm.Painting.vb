@@ -19,33 +19,23 @@ Partial Public Class frmYunTrackAdm
     ''' 10 for six.
     ''' </summary>
     Private Sub B_OrderAdm_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles B_OrderAdm.Paint
-        Dim g2 As System.Drawing.Graphics
-        g2 = e.Graphics
-        g2.DrawString("订单管理", Me.btnFont, Me.brNick, 20, 48)
+        e.Graphics.DrawString("订单管理", Me.btnFont, Me.brNick, 20, 48)
     End Sub
 
     Private Sub B_CustomerAdm_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles B_CustomerAdm.Paint
-        Dim g2 As System.Drawing.Graphics
-        g2 = e.Graphics
-        g2.DrawString("客户关系管理", Me.btnFont, Me.brNick, 10, 48)
+        e.Graphics.DrawString("客户关系管理", Me.btnFont, Me.brNick, 10, 48)
     End Sub
 
     Private Sub B_TrackTypeAdm_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles B_TrackTypeAdm.Paint
-        Dim g2 As System.Drawing.Graphics
-        g2 = e.Graphics
-        g2.DrawString("跟踪类型管理", Me.btnFont, Me.brNick, 10, 48)
+        e.Graphics.DrawString("跟踪类型管理", Me.btnFont, Me.brNick, 10, 48)
     End Sub
 
     Private Sub B_CompanyInfo_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles B_CompanyInfo.Paint
-        Dim g2 As System.Drawing.Graphics
-        g2 = e.Graphics
-        g2.DrawString("关于云跟踪", Me.btnFont, Me.brNick, 17, 48)
+        e.Graphics.DrawString("关于云跟踪", Me.btnFont, Me.brNick, 17, 48)
     End Sub
 
     Private Sub B_exitsys_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles B_exitsys.Paint
-        Dim g2 As System.Drawing.Graphics
-        g2 = e.Graphics
-        g2.DrawString("退    出", Me.btnFont, Me.brNick, 20, 48)
+        e.Graphics.DrawString("退    出", Me.btnFont, Me.brNick, 20, 48)
     End Sub
 
     ''' <summary>
