@@ -1,6 +1,6 @@
 ''' <summary>
 ''' The title bar of the info forms (frmAddInfo, frmAddReply, frmFeedBack, frmReplyInfo): the
-''' 002 mySysTitle, which shows the guest or member tip across the width its form gives it.
+''' lanteFen mySysTitle, which shows the guest or member tip across the width its form gives it.
 ''' </summary>
 Public Class myInfoTitle
     Inherits _lanteFen.mySysTitle
