@@ -39,13 +39,13 @@ Public Class frmSetCustomer
         userid = strop.LeftStr(t_customer.Text)
         username = strop.RightStr(t_customer.Text)
 
-        Dim f() As DataRow
-        f = PublicInfo.CustomerDT.Select("客户编号='" & Replace(userid, "'", "''") & "'")
+        Dim rows() As DataRow
+        rows = PublicInfo.CustomerDT.Select("客户编号='" & Replace(userid, "'", "''") & "'")
 
-        If f.Length > 0 Then
-            customerno = f(0)("云跟踪专用帐号").ToString()
-            userpwd = f(0)("查询密码").ToString()
-            usertel = f(0)("联系方式").ToString()
+        If rows.Length > 0 Then
+            customerno = rows(0)("云跟踪专用帐号").ToString()
+            userpwd = rows(0)("查询密码").ToString()
+            usertel = rows(0)("联系方式").ToString()
         Else
             MsgBox("客户信息不正确，请重新输入客户信息", , "系统提示")
             Exit Sub
