@@ -29,8 +29,8 @@ Public Class frmSupplier
     Public Function BindComTrack()
         Me.Cursor = Cursors.WaitCursor
         Try
-            Dim lblNext As Integer = 0
-            Dim myArr As String() = {"abcdefg", "hijklmn", "opqrst", "uvwxyz"}
+            Dim groupIndex As Integer = 0
+            Dim letterGroups As String() = {"abcdefg", "hijklmn", "opqrst", "uvwxyz"}
             Dim comName As String
             Dim comEN As String
             Dim comTop As Integer
@@ -46,8 +46,8 @@ Public Class frmSupplier
                 ' new row. The group advances by only one step per entry, so a letter beyond the
                 ' "uvwxyz" group throws and stops the listing. For example, "H 汇通快递" opens row
                 ' two, 24 px lower.
-                If myArr(lblNext).IndexOf(comEN.ToLower) < 0 Then
-                    lblNext = lblNext + 1
+                If letterGroups(groupIndex).IndexOf(comEN.ToLower) < 0 Then
+                    groupIndex = groupIndex + 1
                     comLeft = 0
                     comTop = comTop + 24
                 End If
