@@ -47,7 +47,7 @@ Partial Public Class frmYunTrackAdm
     Private components As System.ComponentModel.IContainer
 
     ''' <summary>
-    ''' Each form instance creates its own belrotec objects when it is constructed, before the
+    ''' Each form instance creates its own data-access objects when it is constructed, before the
     ''' constructor body runs.
     ''' </summary>
     Dim da As New DA_TrackInfo
