@@ -15,14 +15,6 @@ Public Class AdvanceDG
 	Private dgWidth As Integer
 	Private DevNum As Double
 
-	Private Shared ReadOnly stripeBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(248, 248, 248))
-	Private Shared ReadOnly selectedBackBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(121, 226, 255))
-	Private Shared ReadOnly selectedForeBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(201, 5, 5))
-	Private Shared ReadOnly tradeBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(153, 153, 0))
-	Private Shared ReadOnly cooperateBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(102, 115, 72))
-	Private Shared ReadOnly talentBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(68, 161, 67))
-	Private Shared ReadOnly exposureBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(63, 3, 89))
-
 	Public Sub New(ByVal dg As DataGrid)
 		MyBase.New(dg)
 

@@ -13,13 +13,6 @@ Public Class BusiDG
 	Private DevNum As Double
 
 	' 单元格画刷只创建一次，各次重绘共用
-	Private Shared ReadOnly StripeBackBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(248, 248, 248))
-	Private Shared ReadOnly SelectedBackBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(121, 226, 255))
-	Private Shared ReadOnly SelectedForeBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(201, 5, 5))
-	Private Shared ReadOnly TradeForeBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(153, 153, 0))
-	Private Shared ReadOnly CoopForeBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(102, 115, 72))
-	Private Shared ReadOnly TalentForeBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(68, 161, 67))
-	Private Shared ReadOnly ExposeForeBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(63, 3, 89))
 
 	Public Sub New(ByVal dg As DataGrid)
 		MyBase.New(dg)
@@ -39,7 +32,7 @@ Public Class BusiDG
 		If e.Row Mod 2 = 0 Then
 			e.BackBrush = System.Drawing.Brushes.White
 		Else	 ' 表示浅灰色
-			e.BackBrush = StripeBackBrush
+			e.BackBrush = StripeBrush
 		End If
 		If e.Row = grid.CurrentRowIndex Or grid.IsSelected(e.Row) Then
 			e.BackBrush = SelectedBackBrush
@@ -56,10 +49,10 @@ Public Class BusiDG
 					Case "云资讯" : e.ForeBrush = Brushes.Blue
 					Case "云货源" : e.ForeBrush = Brushes.OrangeRed
 					Case "云车源" : e.ForeBrush = Brushes.DarkOrange
-					Case "云交易" : e.ForeBrush = TradeForeBrush	' 暗黄
-					Case "云协作" : e.ForeBrush = CoopForeBrush	' 暗绿
-					Case "云人才" : e.ForeBrush = TalentForeBrush
-					Case "云曝光" : e.ForeBrush = ExposeForeBrush
+					Case "云交易" : e.ForeBrush = TradeBrush	' 暗黄
+					Case "云协作" : e.ForeBrush = CooperateBrush	' 暗绿
+					Case "云人才" : e.ForeBrush = TalentBrush
+					Case "云曝光" : e.ForeBrush = ExposureBrush
 					Case "云知道" : e.ForeBrush = Brushes.Indigo  ' 茄色
 				End Select
 			End If

@@ -12,13 +12,6 @@ Public Class CollectDG
 	Public DGID As String   ' datagrid 类别  30--
 	Public ColumnCount As Integer ' datagrid 栏位数
 
-	Private Shared ReadOnly oddRowBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(248, 248, 248))
-	Private Shared ReadOnly selectedRowBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(121, 226, 255))
-	Private Shared ReadOnly selectedForeBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(201, 5, 5))
-	Private Shared ReadOnly tradeBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(153, 153, 0))
-	Private Shared ReadOnly coopBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(102, 115, 72))
-	Private Shared ReadOnly talentBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(68, 161, 67))
-	Private Shared ReadOnly exposeBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(63, 3, 89))
 
 	Public Sub New(ByVal dg As DataGrid)
 		MyBase.New(dg)
@@ -29,12 +22,12 @@ Public Class CollectDG
 		If e.Row Mod 2 = 0 Then
 			e.BackBrush = System.Drawing.Brushes.White
 		Else	 ' 表示浅灰色
-			e.BackBrush = oddRowBrush
+			e.BackBrush = StripeBrush
 		End If
 		' Checks both the current row and IsSelected, so the focused row is highlighted even
 		' when it is not selected.
 		If e.Row = grid.CurrentRowIndex Or grid.IsSelected(e.Row) Then
-			e.BackBrush = selectedRowBrush
+			e.BackBrush = SelectedBackBrush
 		End If
 
 		' 列-资讯类别用颜色区分
@@ -48,9 +41,9 @@ Public Class CollectDG
 					Case "云货源" : e.ForeBrush = Brushes.OrangeRed
 					Case "云车源" : e.ForeBrush = Brushes.DarkOrange
 					Case "云交易" : e.ForeBrush = tradeBrush	' 暗黄
-					Case "云协作" : e.ForeBrush = coopBrush	' 暗绿
+					Case "云协作" : e.ForeBrush = CooperateBrush	' 暗绿
 					Case "云人才" : e.ForeBrush = talentBrush
-					Case "云曝光" : e.ForeBrush = exposeBrush
+					Case "云曝光" : e.ForeBrush = ExposureBrush
 					Case "云知道" : e.ForeBrush = Brushes.Indigo  ' 茄色
 				End Select
 			End If

@@ -14,10 +14,6 @@ Public Class InfoDG
 	Private dgWidth As Integer
 	Private DevNum As Double
 
-	Private Shared ReadOnly StripeBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(248, 248, 248))
-	Private Shared ReadOnly SelectedBackBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(121, 226, 255))
-	Private Shared ReadOnly SelectedForeBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(201, 5, 5))
-	Private Shared ReadOnly SkyBlueBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(102, 175, 236))
 
 	Public Sub New(ByVal dg As DataGrid)
 		MyBase.New(dg)

@@ -12,13 +12,6 @@ Public Class MyInfoDG
 	Public DGID As String   ' datagrid 类别  30--
 	Public ColumnCount As Integer ' datagrid 栏位数
 
-	Private Shared ReadOnly StripeBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(248, 248, 248))
-	Private Shared ReadOnly SelectedBackBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(121, 226, 255))
-	Private Shared ReadOnly SelectedForeBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(201, 5, 5))
-	Private Shared ReadOnly DarkYellowBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(153, 153, 0))
-	Private Shared ReadOnly DarkGreenBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(102, 115, 72))
-	Private Shared ReadOnly GreenBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(68, 161, 67))
-	Private Shared ReadOnly PurpleBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(63, 3, 89))
 
 	Public Sub New(ByVal dg As DataGrid)
 		MyBase.New(dg)
@@ -46,10 +39,10 @@ Public Class MyInfoDG
 				Select Case grid(e.Row, 1)
 					Case "云货源" : e.ForeBrush = Brushes.OrangeRed
 					Case "云车源" : e.ForeBrush = Brushes.DarkOrange
-					Case "云交易" : e.ForeBrush = DarkYellowBrush	' 暗黄
-					Case "云协作" : e.ForeBrush = DarkGreenBrush	' 暗绿
-					Case "云人才" : e.ForeBrush = GreenBrush
-					Case "云曝光" : e.ForeBrush = PurpleBrush
+					Case "云交易" : e.ForeBrush = TradeBrush	' 暗黄
+					Case "云协作" : e.ForeBrush = CooperateBrush	' 暗绿
+					Case "云人才" : e.ForeBrush = TalentBrush
+					Case "云曝光" : e.ForeBrush = ExposureBrush
 					Case "云知道" : e.ForeBrush = Brushes.Indigo  ' 茄色
 				End Select
 			End If

@@ -11,8 +11,6 @@ Public Class MyOrderDG
 	Public DGID As String   ' datagrid 类别  30--
 	Public ColumnCount As Integer ' datagrid 栏位数
 
-	Private Shared ReadOnly StripeBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(248, 248, 248))
-	Private Shared ReadOnly SelectBrush As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(121, 226, 255))
 
 	Public Sub New(ByVal dg As DataGrid)
 		MyBase.New(dg)
@@ -26,7 +24,7 @@ Public Class MyOrderDG
 			e.BackBrush = StripeBrush
 		End If
 		If e.Row = grid.CurrentRowIndex Or grid.IsSelected(e.Row) Then
-			e.BackBrush = SelectBrush
+			e.BackBrush = SelectedBackBrush
 		End If
 
 
