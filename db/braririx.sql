@@ -1230,7 +1230,8 @@ CREATE PROCEDURE Get_TrackCustomerDt(IN P0 VARCHAR(50))
 -- RETURN_VALUE 1 saved (transno = its number), 2 the number exists in the company, 0 no company.
 CREATE PROCEDURE SaveTrackOrder(IN companyno VARCHAR(50), IN companyname VARCHAR(100), IN ordername VARCHAR(100),
   INOUT transno VARCHAR(50), IN customerno VARCHAR(50), IN userid VARCHAR(50), IN customerpwd VARCHAR(50),
-  IN username VARCHAR(100), IN usertel VARCHAR(50), IN remark VARCHAR(500), IN inptman VARCHAR(50), OUT RETURN_VALUE INT)
+  IN username VARCHAR(100), IN usertel VARCHAR(50), IN remark VARCHAR(500), IN inptman VARCHAR(50), IN needpwd INT,
+  OUT RETURN_VALUE INT)
 BEGIN
   DECLARE v_no VARCHAR(50) DEFAULT TRIM(IFNULL(transno, ''));
   SET RETURN_VALUE = 0;
@@ -1239,9 +1240,9 @@ BEGIN
     IF EXISTS (SELECT 1 FROM trackorder o WHERE o.companyno = companyno AND o.transno = v_no AND o.isdel = 0) THEN
       SET RETURN_VALUE = 2;
     ELSE
-      INSERT INTO trackorder (transno, ordername, username, usertel, userid, customerno, userpwd, remark, companyno, companyname, inptman)
+      INSERT INTO trackorder (transno, ordername, username, usertel, userid, customerno, userpwd, remark, companyno, companyname, inptman, needpwd)
       VALUES (v_no, IFNULL(ordername, ''), IFNULL(username, ''), IFNULL(usertel, ''), IFNULL(userid, ''), IFNULL(customerno, ''),
-              IFNULL(customerpwd, ''), IFNULL(remark, ''), companyno, IFNULL(companyname, ''), IFNULL(inptman, ''));
+              IFNULL(customerpwd, ''), IFNULL(remark, ''), companyno, IFNULL(companyname, ''), IFNULL(inptman, ''), IFNULL(needpwd, 0));
       SET RETURN_VALUE = 1;
     END IF;
     SET transno = v_no;

@@ -46,7 +46,7 @@ Public Class BusinessTests
     Public Sub SmsCostsATenthAMessageOfTheBalance()
         Dim mob As String = Nothing, userno As String = NewUser(mob)
         Dim companyno As String = New DA_Proc().SaveCompanyInfo(mob, "测试物流"), tr As New DA_TrackInfo
-        Assert.Equal("1", tr.SaveTrackOrder(companyno, "测试物流", "钢材", "", "", "", "", "李四", "13900000000", "", mob))
+        Assert.Equal("1", tr.SaveTrackOrder(companyno, "测试物流", "钢材", "", "", "", "", "李四", "13900000000", "", mob, "0"))
         Dim order As DataRow = tr.Info_Order("id,transno", " and companyno='" & companyno & "'", "").Rows(0)
         Dim sms As New BF_SMSLog, ofUser As String = " and userno='" & userno & "'"
         ' A message holds 70 characters, 9 of them the signature.

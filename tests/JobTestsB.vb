@@ -22,7 +22,7 @@ Public Class TrackJobTests
     Public Sub AClosedOrderDetailIsDisposed()
         ' 看明细 of frmTrackSearResult; a closed dialog left undisposed is finalized later, where Mono fails.
         Dim mob As String = NewMob(), companyno As String = New DA_Proc().SaveCompanyInfo(mob, "测试物流"), tr As New DA_TrackInfo
-        Assert.Equal("1", tr.SaveTrackOrder(companyno, "测试物流", "钢材", "", "", "", "", "李四", "13900000000", "", mob))
+        Assert.Equal("1", tr.SaveTrackOrder(companyno, "测试物流", "钢材", "", "", "", "", "李四", "13900000000", "", mob, "0"))
         Dim detail As Form = Nothing
         Using f As New frmTrackSearResult With {.keystr = tr.Info_Order("transno", " and companyno='" & companyno & "'", "").Rows(0)(0)}, t As New Timer With {.Interval = 200}
             AddHandler t.Tick, Sub()
@@ -37,15 +37,28 @@ Public Class TrackJobTests
     End Sub
 
     <Fact>
-    Public Sub EditAnOrderThatNeedsItsPassword()
-        ' 编辑订单 (frmYunTrackAdm.b_editOrder) opens frmAddTrackOrder on the order: its 查询需密码 stays ticked.
-        Dim mob As String = NewMob(), companyno As String = New DA_Proc().SaveCompanyInfo(mob, "测试物流"), tr As New DA_TrackInfo
-        Assert.Equal("1", tr.SaveTrackOrder(companyno, "测试物流", "钢材", "", "", "", "", "李四", "13900000000", "", mob))
-        tr.Update_Order("needpwd=1", "companyno='" & companyno & "'")
-        Using f As New frmAddTrackOrder With {.ID = tr.Info_Order("id", " and companyno='" & companyno & "'", "").Rows(0)(0).ToString}
-            f.Show()
-            Assert.True(f.Controls.Find("c_needPwd", True).OfType(Of CheckBox).Single().Checked)
-        End Using
+    Public Sub AddAndEditAnOrderThatNeedsItsPassword()
+        ' 新增订单 (frmYunTrackAdm.b_addorder) with 查询需密码 ticked; 编辑订单 (b_editOrder) opens
+        ' frmAddTrackOrder on that order with it still ticked.
+        Dim mob As String = LogIn(), tr As New DA_TrackInfo
+        PublicInfo.CompanyName = "测试物流"
+        PublicInfo.CompanyNo = New DA_Proc().SaveCompanyInfo(mob, PublicInfo.CompanyName)
+        PublicInfo.CustomerDT = New DA_Customer().Info(" id,userid 客户编号,username as 客户名称,customerno '云跟踪专用帐号',userpwd 查询密码,linktel as 联系方式,remark as 备注  ", " and companyno='" & PublicInfo.CompanyNo & "'", "")
+        Try
+            Using f As New frmAddTrackOrder
+                f.Show()
+                f.Controls.Find("t_ordername", True)(0).Text = "钢材"
+                f.Controls.Find("t_customer", True)(0).Text = "C001/李四"
+                f.Controls.Find("c_needPwd", True).OfType(Of CheckBox).Single().Checked = True
+                Assert.Equal(1, Answered(Sub() ClickOn(f, "b_save")))
+            End Using
+            Using f As New frmAddTrackOrder With {.ID = tr.Info_Order("id", " and companyno='" & PublicInfo.CompanyNo & "'", "").Rows(0)(0).ToString}
+                f.Show()
+                Assert.True(f.Controls.Find("c_needPwd", True).OfType(Of CheckBox).Single().Checked)
+            End Using
+        Finally
+            LogOut()
+        End Try
     End Sub
 
     Private Shared Function Tracking(ByVal com As String, ByVal no As String) As String

@@ -98,7 +98,7 @@ Public Class ProcedureTests
         Assert.Equal("True", proc.SaveDefaultTrackType(mob, companyno))
         Dim tr As New DA_TrackInfo, ofCompany As String = " and companyno='" & companyno & "'"
         Assert.Equal(5, tr.Info_TrackType("TypeName", ofCompany, "").Rows.Count)
-        Assert.Equal("1", tr.SaveTrackOrder(companyno, "测试物流", "钢材", "", "", "", "", "李四", "13900000000", "", mob))
+        Assert.Equal("1", tr.SaveTrackOrder(companyno, "测试物流", "钢材", "", "", "", "", "李四", "13900000000", "", mob, "0"))
         Dim transno As String = tr.Info_Order("transno", ofCompany, "").Rows(0)(0)
         Assert.True(tr.SaveTrackInfo(companyno, "测试物流", "", transno, "已发货", "已从上海发出", "王五", "2024-05-01 10:00", "", mob))
         Assert.True(tr.SaveTrackInfo(companyno, "测试物流", "", transno, "运输中", "途经南京", "王五", "2024-05-02 10:00", "", mob))

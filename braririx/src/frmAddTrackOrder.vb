@@ -65,7 +65,7 @@ Public Class frmAddTrackOrder
         b_save.Enabled = False
         Try
             If ID = "" Then '新增
-                Dim result As String = da.SaveTrackOrder(PublicInfo.CompanyNo, PublicInfo.CompanyName, OrderName, TransNo, CustomerNo, UserId, CustomerPW, UserName, UserTel, Remark, [Operator])
+                Dim result As String = da.SaveTrackOrder(PublicInfo.CompanyNo, PublicInfo.CompanyName, OrderName, TransNo, CustomerNo, UserId, CustomerPW, UserName, UserTel, Remark, [Operator], needpwd)
                 Select Case result
                     Case "1"
                         MsgBox("保存成功！", MsgBoxStyle.DefaultButton1, "货讯提示")

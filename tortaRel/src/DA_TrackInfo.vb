@@ -47,10 +47,10 @@ Public Class DA_TrackInfo
     Public Function SaveTrackInfo(ByVal companyno As String, ByVal companyname As String, ByVal id As String, ByVal transno As String, ByVal typename As String, ByVal infocontent As String, ByVal opman As String, ByVal optime As String, ByVal optel As String, ByVal inptman As String) As Boolean
         Return ProcReturn(NewProc("SaveTrackInfo", "@companyno", companyno, "@companyname", companyname, "@id", id, "@transno", transno, "@typename", typename, "@infocontent", infocontent, "@opman", opman, "@optime", optime, "@optel", optel, "@inptman", inptman)) = 1
     End Function
-    ' Adds an order (its number is made when transno is empty); the procedure's return status as text,
-    ' "1" when saved.
-    Public Function SaveTrackOrder(ByVal companyno As String, ByVal companyname As String, ByVal ordername As String, ByVal transno As String, ByVal customerno As String, ByVal userid As String, ByVal userpwd As String, ByVal username As String, ByVal usertel As String, ByVal remark As String, ByVal inptman As String) As String
-        Return ProcReturn(NewProc("SaveTrackOrder", "@companyno", companyno, "@companyname", companyname, "@ordername", ordername, "@transno", transno, "@customerno", customerno, "@userid", userid, "@customerpwd", userpwd, "@username", username, "@usertel", usertel, "@remark", remark, "@inptman", inptman)).ToString
+    ' Adds an order (its number is made when transno is empty; needpwd "1" when its query needs the
+    ' password); the procedure's return status as text, "1" when saved.
+    Public Function SaveTrackOrder(ByVal companyno As String, ByVal companyname As String, ByVal ordername As String, ByVal transno As String, ByVal customerno As String, ByVal userid As String, ByVal userpwd As String, ByVal username As String, ByVal usertel As String, ByVal remark As String, ByVal inptman As String, ByVal needpwd As String) As String
+        Return ProcReturn(NewProc("SaveTrackOrder", "@companyno", companyno, "@companyname", companyname, "@ordername", ordername, "@transno", transno, "@customerno", customerno, "@userid", userid, "@customerpwd", userpwd, "@username", username, "@usertel", usertel, "@remark", remark, "@inptman", inptman, "@needpwd", needpwd)).ToString
     End Function
     ' Adds a tracking type of the company: 1 saved, 2 the name exists already, other values failed.
     Public Function SaveTrackType(ByVal typename As String, ByVal displaycon As String, ByVal opman As String, ByVal optel As String, ByVal companyno As String, ByVal inptman As String) As Integer
