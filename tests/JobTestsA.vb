@@ -205,6 +205,8 @@ Public Class JobTestsA
                 Dim dr As DataRow = proc.Get_YunInfo(id).Rows(0)
                 Dim station As String = String.Join(",", proc.Get_InfoStationRel(dr("infono")).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("station"))))
                 Assert.Equal("2", New DA_Info().SaveReYunInfo(dr("type"), dr("area"), dr("contents"), dr("name"), dr("mob"), dr("MobArea"), dr("tel"), dr("qq"), station, "", "", dr("ishide"), mob, "", "", userno, dr("pid"), 0))
+                ' An update the database refuses reaches b_del, which would otherwise report the delete done.
+                Assert.ThrowsAny(Of System.Data.SqlClient.SqlException)(Sub() Call New DA_Info().Update("isdel=1,nosuchcolumn=1", " id in('" & id & "')"))
                 ' b_del's call for the selected row, then its search.
                 Call New DA_Info().Update("isdel=1,delman='" & mob & "',deltime=getdate()", " id in('" & id & "')")
                 f.search()

@@ -40,6 +40,7 @@ Public Class DA_Info
         Try
             db.Update(strupdt)
         Catch ex As Exception
+            Throw
         Finally
             db.close()
             db.Dispose()
