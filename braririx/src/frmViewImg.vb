@@ -55,7 +55,7 @@ Public Class frmViewImg
                 myStream = myRequest.GetResponse().GetResponseStream()
 
                 '取出图像
-                img2 = Image.FromStream(myStream)
+                img2 = New Bitmap(Image.FromStream(myStream))
                 width2 = img2.Width
                 height2 = img2.Height
 
@@ -63,12 +63,12 @@ Public Class frmViewImg
                 PictureBox1.Height = height2
                 PictureBox1.Image = img2
                 PictureBox1.SizeMode = PictureBoxSizeMode.StretchImage
-                ' The start position is kept so each tick can place the window relative to it.
-                startX = Me.Location.X
-                startY = Me.Location.Y
                 ' The window is resized to the first picture while keeping its old centre.
                 ' Example: a 100 wide window becoming 300 wide moves 100 pixels left.
                 Me.Location = New Point(Me.Location.X - (width1 - Me.Width) / 2, Me.Location.Y - (height1 - Me.Height) / 2)
+                ' The re-centred position is kept so each tick can place the window relative to it.
+                startX = Me.Location.X
+                startY = Me.Location.Y
                 Me.Width = width1
                 Me.Height = height1
 
