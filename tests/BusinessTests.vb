@@ -21,9 +21,11 @@ Public Class BusinessTests
         ' frmLogin2.Login: not a user yet, a 56135 member whose password matches (any case) becomes one.
         Dim da As New DA_UserInfo
         Assert.Equal(0, da.Login(mob, "passw0rd").Tables(0).Rows.Count)
+        ' The password is checked by the database; the member's row does not carry it.
         Dim m As DataRow = da.Login56135(mob).Rows(0)
-        Assert.Equal("passw0rd", CStr(m("Pwd")).ToLower)
-        Assert.True(da.YunLogin56135(m("memberno"), m("username"), m("mob"), m("pwd"), m("name"), m("tel"), m("qq"), "127.0.0.1", ""))
+        Assert.False(m.Table.Columns.Contains("pwd"))
+        Assert.Equal({0, 1}, {da.Login56135(mob, "passw0rd1").Rows.Count, da.Login56135(mob, "passw0rd").Rows.Count})
+        Assert.True(da.YunLogin56135(m("memberno"), m("username"), m("mob"), "passw0rd", m("name"), m("tel"), m("qq"), "127.0.0.1", ""))
         Dim user As DataTable = da.Login(mob, "passw0rd").Tables(0)
         Try
             Call New BF_Login().ReadLoginData(user)
@@ -36,7 +38,7 @@ Public Class BusinessTests
             da.Update("pwd='newpw1',isEditPwd=1", " isdel=0 and userno='" & PublicInfo.UserNo & "'")
             da.Update56135Pwd(PublicInfo.UserNo, "newpw1")
             Assert.Equal(1, da.Login(mob, "newpw1").Tables(0).Rows.Count)
-            Assert.Equal("newpw1", da.Login56135(mob).Rows(0)("pwd"))
+            Assert.Equal(1, da.Login56135(mob, "newpw1").Rows.Count)
         Finally
             ResetPublicInfo()
         End Try

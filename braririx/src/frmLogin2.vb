@@ -143,8 +143,8 @@ Public Class frmLogin2
                     Exit Function
                 Else
                     Dim rowUser56135 As DataRow = dtUser56135.Rows(0)
-                    If CStr(rowUser56135("Pwd")).ToLower = Pwd.ToLower Then
-                        If da.YunLogin56135(rowUser56135("memberno"), rowUser56135("username"), rowUser56135("mob"), rowUser56135("pwd"), rowUser56135("name"), rowUser56135("tel"), rowUser56135("qq"), _lanteFen.PublicInfo.IpAddress, _lanteFen.PublicInfo.Mac) Then
+                    If da.Login56135(UserName, Pwd).Rows.Count > 0 Then
+                        If da.YunLogin56135(rowUser56135("memberno"), rowUser56135("username"), rowUser56135("mob"), Pwd, rowUser56135("name"), rowUser56135("tel"), rowUser56135("qq"), _lanteFen.PublicInfo.IpAddress, _lanteFen.PublicInfo.Mac) Then
                             ds = da.Login(UserName, Pwd.ToLower)
                             If ds.Tables.Item(0).Rows.Count > 0 Then
                                 bf.ReadLoginData(ds.Tables.Item(0))

@@ -39,9 +39,11 @@ Public Class DA_UserInfo
         Return If(TextRun(sql, "@mob", mob, "@pwd", pwd), New DataSet)
     End Function
     ' The member of the 56135 platform with this mobile (yunmember, memberfrom 1): memberno, username,
-    ' mob, pwd, name, tel, qq.
-    Public Function Login56135(ByVal mob As String) As DataTable
-        Dim ds As DataSet = TextRun("select memberno,username,mob,pwd,LinkMan name,tel,qq from [braririx].dbo.yunmember where isdel=0 and memberfrom=1 and mob=@mob", "@mob", mob)
+    ' mob, name, tel, qq; with pwd, only when it is his password (in any case), as in Login.
+    Public Function Login56135(ByVal mob As String, Optional ByVal pwd As String = Nothing) As DataTable
+        Dim sql As String = "select memberno,username,mob,LinkMan name,tel,qq from [braririx].dbo.yunmember where isdel=0 and memberfrom=1 and mob=@mob"
+        If pwd IsNot Nothing Then sql &= " and lower(pwd)=lower(@pwd)"
+        Dim ds As DataSet = TextRun(sql, "@mob", mob, "@pwd", pwd)
         If ds Is Nothing OrElse ds.Tables.Count = 0 Then Return New DataTable
         Return ds.Tables(0)
     End Function
