@@ -117,8 +117,9 @@ Public Class frmNoticeSupplier
             .Charset = "gb2312"
             .Silent = False
             .Priority = 1
-            .MailServerUserName = "notice@mail.example"
-            .MailServerPassWord = "<MAIL_PASSWORD>"
+            ' The mail account is the program's config (appSettings), not the code.
+            .MailServerUserName = System.Configuration.ConfigurationManager.AppSettings("MailServerUserName")
+            .MailServerPassWord = System.Configuration.ConfigurationManager.AppSettings("MailServerPassWord")
             .FromName = "远航平台"
             .From = "notice@mail.example"
         End With
