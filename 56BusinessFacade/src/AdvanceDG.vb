@@ -30,26 +30,26 @@ Public Class AdvanceDG
 		If e.Row Mod 2 = 0 Then
 			e.BackBrush = System.Drawing.Brushes.White
 		Else	 ' 表示浅灰色
-			e.BackBrush = stripeBrush
+			e.BackBrush = StripeBrush
 		End If
 		' This comes after the stripe, so a current or selected row always overrides it.
 		If e.Row = grid.CurrentRowIndex Or grid.IsSelected(e.Row) Then
-			e.BackBrush = selectedBackBrush
+			e.BackBrush = SelectedBackBrush
 		End If
 
 		' 列-资讯类别用颜色区分
 		If e.Column = 3 Then	' 第四列
 			If e.Row = grid.CurrentRowIndex Or grid.IsSelected(e.Row) Then
-				e.ForeBrush = selectedForeBrush
+				e.ForeBrush = SelectedForeBrush
 			Else ' 非选中行，用颜色显示
 				' Values not listed keep the default text colour.
 				Select Case grid(e.Row, 3)
 					Case "云货源" : e.ForeBrush = Brushes.OrangeRed
 					Case "云车源" : e.ForeBrush = Brushes.DarkOrange
-					Case "云交易" : e.ForeBrush = tradeBrush	' 暗黄
-					Case "云协作" : e.ForeBrush = cooperateBrush	' 暗绿
-					Case "云人才" : e.ForeBrush = talentBrush
-					Case "云曝光" : e.ForeBrush = exposureBrush
+					Case "云交易" : e.ForeBrush = TradeBrush	' 暗黄
+					Case "云协作" : e.ForeBrush = CooperateBrush	' 暗绿
+					Case "云人才" : e.ForeBrush = TalentBrush
+					Case "云曝光" : e.ForeBrush = ExposureBrush
 					Case "云知道" : e.ForeBrush = Brushes.Indigo  ' 茄色
 				End Select
 

@@ -12,8 +12,6 @@ Public Class BusiDG
 	Private dgWidth As Integer
 	Private DevNum As Double
 
-	' 单元格画刷只创建一次，各次重绘共用
-
 	Public Sub New(ByVal dg As DataGrid)
 		MyBase.New(dg)
 

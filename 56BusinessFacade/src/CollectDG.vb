@@ -12,7 +12,6 @@ Public Class CollectDG
 	Public DGID As String   ' datagrid 类别  30--
 	Public ColumnCount As Integer ' datagrid 栏位数
 
-
 	Public Sub New(ByVal dg As DataGrid)
 		MyBase.New(dg)
 	End Sub
@@ -33,16 +32,16 @@ Public Class CollectDG
 		' 列-资讯类别用颜色区分
 		If e.Column = 1 Then	' 第二列
 			If e.Row = grid.CurrentRowIndex Or grid.IsSelected(e.Row) Then
-				e.ForeBrush = selectedForeBrush
+				e.ForeBrush = SelectedForeBrush
 			Else	 ' 非选中行，用颜色显示
 				' Selected rows skip this and always show dark red. Unmatched categories keep
 				' the default colour.
 				Select Case grid(e.Row, 1)
 					Case "云货源" : e.ForeBrush = Brushes.OrangeRed
 					Case "云车源" : e.ForeBrush = Brushes.DarkOrange
-					Case "云交易" : e.ForeBrush = tradeBrush	' 暗黄
+					Case "云交易" : e.ForeBrush = TradeBrush	' 暗黄
 					Case "云协作" : e.ForeBrush = CooperateBrush	' 暗绿
-					Case "云人才" : e.ForeBrush = talentBrush
+					Case "云人才" : e.ForeBrush = TalentBrush
 					Case "云曝光" : e.ForeBrush = ExposureBrush
 					Case "云知道" : e.ForeBrush = Brushes.Indigo  ' 茄色
 				End Select

@@ -14,7 +14,6 @@ Public Class InfoDG
 	Private dgWidth As Integer
 	Private DevNum As Double
 
-
 	Public Sub New(ByVal dg As DataGrid)
 		MyBase.New(dg)
 

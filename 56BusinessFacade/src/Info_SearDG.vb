@@ -14,7 +14,6 @@ Public Class Info_SearDG
 	Private dgWidth As Integer
 	Private DevNum As Double
 
-
 	' 主状态栏多余空间自适应
 	Public Sub New(ByVal dg As DataGrid)
 		MyBase.New(dg)

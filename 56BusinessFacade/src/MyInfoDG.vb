@@ -12,7 +12,6 @@ Public Class MyInfoDG
 	Public DGID As String   ' datagrid 类别  30--
 	Public ColumnCount As Integer ' datagrid 栏位数
 
-
 	Public Sub New(ByVal dg As DataGrid)
 		MyBase.New(dg)
 	End Sub

@@ -11,7 +11,6 @@ Public Class MyOrderDG
 	Public DGID As String   ' datagrid 类别  30--
 	Public ColumnCount As Integer ' datagrid 栏位数
 
-
 	Public Sub New(ByVal dg As DataGrid)
 		MyBase.New(dg)
 	End Sub
