@@ -105,8 +105,8 @@ Public Class frmAddInfo
     ''' <summary>
     ''' Builds the fill-in editor from the template text. "∽" separates lines, and each 【...】
     ''' becomes a text box while the text around it becomes labels. Every control is named with the
-    ''' running counter modelControlCount, so reading them in counter order rebuilds the content. Example:
-    ''' "从【起点】到【终点】" gives lbl 1 "从", txt 2, lbl 3 "到", txt 4.
+    ''' running counter modelControlCount, so reading them in counter order rebuilds the content.
+    ''' Example: "从【起点】到【终点】" gives lbl 1 "从", txt 2, lbl 3 "到", txt 4.
     ''' </summary>
     Public Function GenerateInfo(ByVal mdlID As String)
         '获取选择的模板信息内容
@@ -247,8 +247,8 @@ Public Class frmAddInfo
     Public Function DisplayModelContent()
         Dim str As String = ""
 
-        ' Walks the controls in creation order, 1 to modelControlCount. A number with no matching control adds "",
-        ' so modelControlCount must equal the number of controls created.
+        ' Walks the controls in creation order, 1 to modelControlCount. A number with no matching
+        ' control adds "", so modelControlCount must equal the number of controls created.
         For j As Integer = 1 To modelControlCount
             str += Get_myControlText(p_modelControl, j)
         Next

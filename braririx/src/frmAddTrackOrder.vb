@@ -32,7 +32,7 @@ Public Class frmAddTrackOrder
                     t_customer.Text = .Item("userid") & "/" & .Item("username")
                     t_customertel.Text = .Item("usertel")
                     t_remark.Text = .Item("remark")
-                    c_needPwd.Checked = (.Item("needpwd").ToString() = "1" OrElse String.Equals(.Item("needpwd").ToString(), "True", StringComparison.OrdinalIgnoreCase))
+                    c_needPwd.Checked = CBool(.Item("needpwd"))
                 End With
             End If
         End If

@@ -55,7 +55,9 @@ Public Class frmViewImg
                 myStream = myRequest.GetResponse().GetResponseStream()
 
                 '取出图像
-                img2 = New Bitmap(Image.FromStream(myStream))
+                Using streamImage As Image = Image.FromStream(myStream)
+                    img2 = New Bitmap(streamImage)
+                End Using
                 width2 = img2.Width
                 height2 = img2.Height
 
